@@ -210,7 +210,7 @@ Partial Public Class 系统设定
             If mysqlreader.Read() Then
                 MessageBox.Show("该状态已被使用，请重新设定", "警告", MessageBoxButtons.OK)
             Else
-                Dim sSql As String = "update house_lx set house_lxt=@title where qy_id=@id"
+                Dim sSql As String = "update house_lx set house_lxt=@title where house_id=@id"
                 Dim sqlCon As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
                 Dim sCmd As New SqlCommand(sSql, sqlCon)
                 sCmd.Parameters.AddWithValue("@title", TextBoxX12.Text)

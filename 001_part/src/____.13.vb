@@ -42,7 +42,7 @@ Partial Public Class 系统设定
                 sqlConnection.Close()
             End If
             MessageBox.Show("成功添加客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            业务状态下拉列表()
+            l8()
             ' The box is cleared after the list is reloaded, ready for the next entry.
             Me.TextBoxX24.Text = ""
         End Try
@@ -87,7 +87,7 @@ Partial Public Class 系统设定
             Me.TextBoxX23.Text = ""
             Me.TextBoxX22.Text = ""
             Me.客户状态.Text = ""
-            客户状态下拉列表()
+            l8()
         End Try
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class 系统设定
             Me.TextBoxX22.Text = ""
             客户状态.Text = ""
             MessageBox.Show("成功删除客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            业务状态下拉列表()
+            l8()
         End Try
 
     End Sub
@@ -151,7 +151,7 @@ Partial Public Class 系统设定
                 sqlConnection.Close()
             End If
             MessageBox.Show("成功添加物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            物业类别下拉列表()
+            l9()
             Me.TextBoxX27.Text = ""
         End Try
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class 系统设定
             Me.TextBoxX26.Text = ""
             Me.TextBoxX25.Text = ""
             Me.物业类别.Text = ""
-            物业类别下拉列表()
+            l9()
         End Try
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class 系统设定
             Me.TextBoxX25.Text = ""
             物业类别.Text = ""
             MessageBox.Show("成功删除物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            物业类别下拉列表()
+            l9()
         End Try
 
     End Sub
@@ -254,7 +254,7 @@ Partial Public Class 系统设定
                 sqlConnection.Close()
             End If
             MessageBox.Show("成功添加用途名称", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-            物业用途下拉列表()
+            l10()
             Me.TextBoxX30.Text = ""
         End Try
     End Sub
@@ -295,7 +295,7 @@ Partial Public Class 系统设定
             Me.TextBoxX29.Text = ""
             Me.TextBoxX28.Text = ""
             物业用途.Text = ""
-            物业用途下拉列表()
+            l10()
         End Try
     End Sub
 

@@ -46,8 +46,8 @@ Partial Public Class 编辑房源
             myCommand.Parameters.AddWithValue("@业主手机", TextBoxX27.Text)
             myCommand.Parameters.AddWithValue("@业主说明", TextBoxX28.Text)
             myCommand.Parameters.AddWithValue("@房", f1.Text)
-            myCommand.Parameters.AddWithValue("@卫", f2.Text)
-            myCommand.Parameters.AddWithValue("@厅", f3.Text)
+            myCommand.Parameters.AddWithValue("@卫", f3.Text)
+            myCommand.Parameters.AddWithValue("@厅", f2.Text)
             myCommand.Parameters.AddWithValue("@id", Command9.Text & "")
             Try
                 ' Open is inside the Try, so connection failures are reported in the same message
@@ -107,8 +107,8 @@ Partial Public Class 编辑房源
             myCommand.Parameters.AddWithValue("@业主手机", TextBoxX27.Text)
             myCommand.Parameters.AddWithValue("@业主说明", TextBoxX28.Text)
             myCommand.Parameters.AddWithValue("@房", f1.Text)
-            myCommand.Parameters.AddWithValue("@卫", f2.Text)
-            myCommand.Parameters.AddWithValue("@厅", f3.Text)
+            myCommand.Parameters.AddWithValue("@卫", f3.Text)
+            myCommand.Parameters.AddWithValue("@厅", f2.Text)
             myCommand.Parameters.AddWithValue("@房源类型", 单选 & "")
             ' The click handlers empty the inactive side's boxes. After CheckBoxX1 is clicked, for
             ' example, the sale columns are written as empty strings.

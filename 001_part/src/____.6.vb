@@ -21,7 +21,7 @@ Module 登陆模块
             登陆用户记录.真实姓名 = "超级系统用户"
             登陆用户记录.用户名 = "超级系统用户"
             登陆用户记录.用户登陆时间 = Format(Now(), "yyyy-MM-dd HH:mm:ss")
-            登陆用户记录.登陆ip = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList(1).ToString
+            登陆用户记录.登陆ip = Convert.ToString(Array.Find(System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList, Function(a) a.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork))
             Exit Sub
         End If
         '普通用户的登陆查询
@@ -43,7 +43,7 @@ Module 登陆模块
             登陆用户记录.真实姓名 = _rd("login_username")
             登陆用户记录.用户名 = _rd("login_name")
             登陆用户记录.用户登陆时间 = Format(Now(), "yyyy-MM-dd HH:mm:ss")
-            登陆用户记录.登陆ip = System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList(1).ToString
+            登陆用户记录.登陆ip = Convert.ToString(Array.Find(System.Net.Dns.GetHostEntry(System.Net.Dns.GetHostName).AddressList, Function(a) a.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork))
 
 
             '读取登陆用户的权限功能列表

@@ -201,9 +201,22 @@ Partial Public Class 编辑客源
             End Try
         End If
     End Sub
-    '重置按钮
+    '保存按钮
     Private Sub ButtonX2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
+        Call update_kehu()
         Call 重置空白()
+    End Sub
+    '清空编辑内容
+    Sub 重置空白()
+        For Each t In {TextBoxX2, TextBoxX3, TextBoxX4, TextBoxX5, TextBoxX6, TextBoxX7, TextBoxX8, TextBoxX9, TextBoxX10, TextBoxX11, TextBoxX16, TextBoxX17, TextBoxX18, TextBoxX19, TextBoxX20, TextBoxX21, TextBoxX24, TextBoxX25, TextBoxX26, TextBoxX27, TextBoxX28, TextBoxX29}
+            t.Text = ""
+        Next
+        For Each c In {ComboBoxEx1, ComboBoxEx2, ComboBoxEx3, ComboBoxEx4, ComboBoxEx5, ComboBoxEx6, ComboBoxEx7}
+            c.SelectedIndex = 0
+        Next
+        CheckBoxX1.Checked = False
+        CheckBoxX2.Checked = False
+        Command1.Text = ""
     End Sub
     Private Sub CheckBoxX1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxX1.CheckedChanged
         ' Unchecking empties and locks TextBoxX16, 18 and 20 so no stale range values remain;

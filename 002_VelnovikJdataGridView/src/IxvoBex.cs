@@ -130,15 +130,14 @@ namespace Velnovik.JdataGridView
                                             // IndexOutOfRangeException, which blanks that column.
                                             if (valA[j] == "C")
                                             {
-                                                val = RowCount.ToString();
+                                                val = (Rows.Count - 1).ToString();
                                             }
                                             else if (valA[j] == "S")
                                             {
                                                 double fVal = 0;
                                                 // Loops stop at Rows.Count - 1, leaving out the last
                                                 // row, which with AllowUserToAddRows set is the
-                                                // empty new row; the "C" count uses RowCount and so
-                                                // includes it.
+                                                // empty new row; the "C" count leaves it out too.
                                                 for (int k = 0; k < Rows.Count - 1; k++)
                                                 {
                                                     // Each cell is read through Convert.ToInt32, so a

@@ -1,0 +1,33 @@
+Public Class 启动和登陆Tests
+    Private Function 登陆(用户 As String, 密码 As String) As String
+        Return 消息于(Sub()
+                       窗体.Form1.TextBoxX1.Text = 用户
+                       窗体.Form1.TextBoxX2.Text = 密码
+                       '在密码框按回车：窗体的 AcceptButton（隐藏的 ButtonX1）
+                       CType(窗体.Form1.AcceptButton, IButtonControl).PerformClick()
+                   End Sub)
+    End Function
+
+    <Fact>
+    Sub 启动画面连接数据库后打开登陆窗口()
+        启动()
+        Assert.True(取值(Function() 窗体.Form1.IsHandleCreated))
+        Assert.Contains("数据库连接成功", 取值(Function() 窗体.SplashScreen1.LabelX1.Text))
+        Assert.False(取值(Function() 窗体.SplashScreen1.Visible))
+    End Sub
+
+    <Fact>
+    Sub 登陆检查用户名和密码并接受超级用户()
+        Assert.Equal("请填写用户名", 登陆("", "x"))
+        Assert.Equal("请填写密码", 登陆("someone", ""))
+        Assert.Equal("超级用户登陆成功", 登陆("#*123@", "#*123@"))
+        执行(Sub()
+               Assert.True(窗体.父窗体.Visible)
+               Assert.False(窗体.Form1.Visible)
+               Assert.Equal("超级系统用户", 登陆用户记录.真实姓名)
+               For Each 按钮 In {窗体.父窗体.ButtonItem1, 窗体.父窗体.ButtonItem8, 窗体.父窗体.ButtonItem13, 窗体.父窗体.ButtonItem17}
+                   Assert.True(按钮.Visible)
+               Next
+           End Sub)
+    End Sub
+End Class
