@@ -48,7 +48,7 @@ Partial Class 锁定系统
         Me.AcceptButton = Me.ButtonX1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 76)
+        Me.ClientSize = New System.Drawing.Size(290, 84)
         Me.ControlBox = False
         Me.Controls.Add(Me.ButtonX1)
         Me.Controls.Add(Me.TextBoxX1)

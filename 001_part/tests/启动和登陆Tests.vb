@@ -1,13 +1,4 @@
 Public Class 启动和登陆Tests
-    Private Function 登陆(用户 As String, 密码 As String) As String
-        Return 消息于(Sub()
-                       窗体.Form1.TextBoxX1.Text = 用户
-                       窗体.Form1.TextBoxX2.Text = 密码
-                       '在密码框按回车：窗体的 AcceptButton（隐藏的 ButtonX1）
-                       CType(窗体.Form1.AcceptButton, IButtonControl).PerformClick()
-                   End Sub)
-    End Function
-
     <Fact>
     Sub 启动画面连接数据库后打开登陆窗口()
         启动()

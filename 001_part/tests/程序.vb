@@ -41,6 +41,12 @@ Friend Module 程序
         界面.Invoke(动作)
     End Sub
 
+    '在界面线程上开始一步而不等它结束，用于打开模态窗口的一步
+    Public Sub 开始(动作 As Action)
+        启动()
+        界面.BeginInvoke(动作)
+    End Sub
+
     Public Function 取值(Of T)(函数 As Func(Of T)) As T
         Dim 结果 As T
         执行(Sub() 结果 = 函数())
@@ -62,6 +68,28 @@ Friend Module 程序
         End SyncLock
         执行(动作)
         Return String.Join("|", 消息)
+    End Function
+
+    '在登陆窗口填写用户名和密码后按回车（窗体的 AcceptButton），返回弹出的消息
+    Public Function 登陆(用户 As String, 密码 As String) As String
+        Return 消息于(Sub()
+                       窗体.Form1.TextBoxX1.Text = 用户
+                       窗体.Form1.TextBoxX2.Text = 密码
+                       CType(窗体.Form1.AcceptButton, IButtonControl).PerformClick()
+                   End Sub)
+    End Function
+
+    Public Sub 超级用户登陆()
+        登陆("#*123@", "#*123@")
+    End Sub
+
+    '点击主窗口侧栏的按钮，返回它打开的 MDI 子窗口
+    Public Function 打开(按钮 As String) As Form
+        Return 取值(Function()
+                      Dim 原有 = 窗体.父窗体.MdiChildren
+                      点击(窗体.父窗体, 按钮)
+                      Return 窗体.父窗体.MdiChildren.Except(原有).Single()
+                  End Function)
     End Function
 
     Private Sub 应答消息框(sender As Object, e As EventArgs)

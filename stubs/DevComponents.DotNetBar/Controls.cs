@@ -126,8 +126,10 @@ namespace DevComponents.DotNetBar
     }
 
     // Shows a button for each tab and the TabControlPanel attached to the selected one.
-    public class TabControl : Panel
+    public class TabControl : Panel, ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly FlowLayoutPanel strip = new FlowLayoutPanel { Dock = DockStyle.Top, Height = 26, WrapContents = false };
         readonly TabCollection tabs;
         int selected;
@@ -198,12 +200,12 @@ namespace DevComponents.DotNetBar
         void Sync()
         {
             var children = mdiForm.MdiChildren;
-            if (children.Length == Controls.Count) return;
+            if (children.Length == Controls.Count && Array.TrueForAll(children, f => Controls.ContainsKey(f.GetHashCode().ToString()))) return;
             Controls.Clear();
             foreach (var child in children)
             {
                 var form = child;
-                var b = new Button { Text = form.Text, AutoSize = true, FlatStyle = FlatStyle.Flat };
+                var b = new Button { Text = form.Text, Name = form.GetHashCode().ToString(), AutoSize = true, FlatStyle = FlatStyle.Flat };
                 b.Click += (s, e) => form.Activate();
                 Controls.Add(b);
             }

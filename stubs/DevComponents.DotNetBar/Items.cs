@@ -138,11 +138,24 @@ namespace DevComponents.DotNetBar
 
         internal void AddItems(IEnumerable<BaseItem> items)
         {
-            foreach (var item in items)
-            {
-                roots.Add(item);
-                Show(item);
-            }
+            roots.AddRange(items);
+            if (IsHandleCreated) Rebuild();
+        }
+
+        // The designer fills an item's SubItems after adding the item, so the views are laid out once the bar is shown.
+        protected override void OnHandleCreated(EventArgs e)
+        {
+            base.OnHandleCreated(e);
+            Rebuild();
+        }
+
+        void Rebuild()
+        {
+            SuspendLayout();
+            foreach (var item in AllItems())
+                if (item.View != null && item.View.Parent == this) Controls.Remove(item.View);
+            foreach (var item in roots) Show(item);
+            ResumeLayout();
         }
 
         void Show(BaseItem item)
@@ -222,8 +235,10 @@ namespace DevComponents.Editors
 
 namespace DevComponents.Editors.DateTimeAdv
 {
-    public class DateTimeInput : DateTimePicker
+    public class DateTimeInput : DateTimePicker, System.ComponentModel.ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         public DevComponents.DotNetBar.ElementStyle BackgroundStyle { get; } = new DevComponents.DotNetBar.ElementStyle();
         public DropDownButton ButtonDropDown { get; } = new DropDownButton();
         public CalendarSettings MonthCalendar { get; } = new CalendarSettings();
@@ -232,6 +247,14 @@ namespace DevComponents.Editors.DateTimeAdv
             get => (eDateTimePickerFormat)Enum.Parse(typeof(eDateTimePickerFormat), base.Format.ToString());
             set => base.Format = (DateTimePickerFormat)Enum.Parse(typeof(DateTimePickerFormat), value.ToString());
         }
+        DateTime? early;
+        // Also holds a date before the picker's MinDate (the designers set the year 1000).
+        public new DateTime Value
+        {
+            get => early ?? base.Value;
+            set { early = value < MinDate ? value : (DateTime?)null; if (early == null) base.Value = value; }
+        }
+        protected override void OnValueChanged(EventArgs e) { early = null; base.OnValueChanged(e); }
         // A Date, or a string that parses as one; anything else leaves the value as it is.
         public object ValueObject
         {
