@@ -8,6 +8,21 @@ Public Class 启动和登陆Tests
     End Sub
 
     <Fact>
+    Sub 连不上数据库时启动画面显示红字和按钮()
+        执行(Sub()
+               Dim 原服务器 = 房产中介管理系统.My.Settings.server
+               房产中介管理系统.My.Settings.server = "127.0.0.1,1;Connect Timeout=2"
+               Dim 画面 As New 房产中介管理系统.SplashScreen1
+               房产中介管理系统.My.Settings.server = 原服务器
+               画面.Show()
+               Assert.StartsWith("<font color=#ED1C24>数据库连接错误", 画面.LabelX1.Text)
+               Assert.Equal(Drawing.ColorTranslator.FromHtml("#ED1C24"), 画面.LabelX1.ForeColor)
+               Assert.True(画面.ButtonX1.Visible)
+               画面.Dispose()
+           End Sub)
+    End Sub
+
+    <Fact>
     Sub 登陆检查用户名和密码并接受超级用户()
         Assert.Equal("请填写用户名", 登陆("", "x"))
         Assert.Equal("请填写密码", 登陆("someone", ""))

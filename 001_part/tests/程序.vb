@@ -18,7 +18,8 @@ Friend Module 程序
 
     Public Sub 启动()
         SyncLock 消息
-            If 界面 IsNot Nothing Then Return
+            '数据库恢复 会结束程序，之后的测试重新启动它
+            If 界面 IsNot Nothing AndAlso Not 界面.IsDisposed Then Return
             Dim 线程 As New Thread(Sub() GetType(房产中介管理系统.SplashScreen1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
             线程.SetApartmentState(ApartmentState.STA)
             线程.IsBackground = True
