@@ -10,13 +10,17 @@ done
 runner=$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 export PATH=$PWD/stubs/bin:$PATH MONO_IOMAP=all
 rm -rf test-results && mkdir test-results
-status=0
-for t in 001_part/tests/bin/Debug/net48/PartTests.dll 002_VelnovikJdataGridView/tests/bin/Debug/net48/Tests.dll; do
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$t" -parallel none -noappdomain -xml "test-results/$(basename "$t" .dll).xml" || status=1
-done
+run() { timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$@" -parallel none -noappdomain || true; }
+# 数据库恢复 ends the program, so its test runs in a process of its own.
+run 001_part/tests/bin/Debug/net48/PartTests.dll -noclass PartTests.数据库Tests -xml test-results/PartTests.xml
+run 001_part/tests/bin/Debug/net48/PartTests.dll -class PartTests.数据库Tests -xml test-results/数据库.xml
+run 002_VelnovikJdataGridView/tests/bin/Debug/net48/Tests.dll -xml test-results/Tests.xml
+# Mono may crash while it tears down after the last test, so the results files decide.
 python3 - <<'PY'
-import glob, xml.etree.ElementTree as ET
+import glob, sys, xml.etree.ElementTree as ET
 a = [ET.parse(f).getroot().find('assembly') for f in glob.glob('test-results/*.xml')]
-print(f"{sum(int(x.get('passed')) for x in a)} passed, {sum(int(x.get('failed')) + int(x.get('errors', 0)) for x in a)} failed")
+passed = sum(int(x.get('passed')) for x in a)
+failed = sum(int(x.get('failed')) + int(x.get('errors', 0)) for x in a) + 3 - len(a)
+print(f"{passed} passed, {failed} failed")
+sys.exit(1 if failed else 0)
 PY
-exit $status

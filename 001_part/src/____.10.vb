@@ -358,8 +358,8 @@ Partial Public Class 系统设定
                     If connection.State = ConnectionState.Open Then
                         connection.Close()
                     End If
-                    TextBoxX2.Text = ""
-                    TextBoxX3.Text = ""
+                    TextBoxX5.Text = ""
+                    TextBoxX6.Text = ""
                     状态设定.Text = ""
                     MessageBox.Show("成功删除房屋状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     l2()

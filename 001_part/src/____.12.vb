@@ -274,7 +274,7 @@ Partial Public Class 系统设定
             If conform.State = ConnectionState.Open Then
                 conform.Close()
             End If
-            MessageBox.Show("成功添加房屋类型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("成功添加产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l7()
             TextBoxX19.Text = ""
         End Try
@@ -352,7 +352,7 @@ Partial Public Class 系统设定
             TextBoxX20.Text = ""
             TextBoxX21.Text = ""
             Command1.Text = ""
-            MessageBox.Show("成功删除户型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("成功删除产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l7()
         End Try
     End Sub

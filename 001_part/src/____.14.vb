@@ -37,10 +37,10 @@ Partial Public Class 系统设定
             If (sc.State = ConnectionState.Open) Then
                 sc.Close()
             End If
-            TextBoxX26.Text = ""
-            TextBoxX25.Text = ""
-            物业类别.Text = ""
-            MessageBox.Show("成功删除物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            TextBoxX29.Text = ""
+            TextBoxX28.Text = ""
+            物业用途.Text = ""
+            MessageBox.Show("成功删除物业用途", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l10()
         End Try
     End Sub

@@ -100,14 +100,15 @@ Partial Public Class 编辑客源
                 houseroom = DRR("房间数量")
                 chak = True
                 ' Range columns are stored as "low→high". For example, "2→3" puts 2 in TextBoxX4
-                ' and 3 in TextBoxX5. An empty half writes nothing here, so that box keeps its old
-                ' text.
+                ' and 3 in TextBoxX5. An empty half clears its box.
                 arr = Split(houseroom, "→")
                 If arr(0) = "" Then
+                    TextBoxX4.Text = ""
                 Else
                     TextBoxX4.Text = arr(0)
                 End If
                 If arr(1) = "" Then
+                    TextBoxX5.Text = ""
                 Else
                     TextBoxX5.Text = arr(1)
                 End If
@@ -123,8 +124,7 @@ Partial Public Class 编辑客源
                 Dim arr
                 houseroom = DRR("建筑面积")
                 chak = True
-                ' Unlike 房间数量, an empty half clears its box. For example, "→120" gives a blank
-                ' TextBoxX6 and 120 in TextBoxX7.
+                ' As for 房间数量, "→120" gives a blank TextBoxX6 and 120 in TextBoxX7.
                 arr = Split(houseroom, "→")
                 If arr(0) = "" Then
                     TextBoxX6.Text = ""
@@ -199,7 +199,7 @@ Partial Public Class 编辑客源
 
 
             ' 需求状态 decides which price group is editable. 求租 opens the rent boxes 16/18/20, 求购
-            ' opens the purchase boxes 17/19/21, and 租购 opens both.
+            ' opens the purchase boxes 17/19/21, 租购 opens both, and any other value locks both.
             If DRR("需求状态") = "求租" Then
                 TextBoxX16.Text = ""
                 TextBoxX17.Text = ""
@@ -307,7 +307,9 @@ Partial Public Class 编辑客源
                 TextBoxX18.ReadOnly = False
                 TextBoxX20.ReadOnly = False
 
-
+            Else
+                CheckBoxX1.Checked = False
+                CheckBoxX2.Checked = False
             End If
         End If
 

@@ -245,7 +245,7 @@ Public Class 楼盘成交
                 form.TextBoxX9.Text = dr.Item("联系地址")
                 form.TextBoxX10.Text = dr.Item("合同编号")
                 form.TextBoxX13.Text = dr.Item("交易价格")
-                form.ComboBoxEx1.SelectedItem = dr.Item("付款方式")
+                form.ComboBoxEx1.Text = dr.Item("付款方式")
                 form.TextBoxX11.Text = dr.Item("客户佣金")
                 form.TextBoxX12.Text = dr.Item("业主佣金")
                 form.TextBoxX14.Text = dr.Item("佣金总额")

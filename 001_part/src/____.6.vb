@@ -75,15 +75,15 @@ Module 登陆模块
             End If
             If 权限分离(4) = "Y" Then
                 父窗体.ButtonItem20.Visible = True
+                父窗体.ButtonItem21.Visible = True
             Else
                 父窗体.ButtonItem20.Visible = False
+                父窗体.ButtonItem21.Visible = False
             End If
             If 权限分离(5) = "Y" Then
                 父窗体.ButtonItem4.Visible = True
-                父窗体.ButtonItem21.Visible = True
             Else
                 父窗体.ButtonItem4.Visible = False
-                父窗体.ButtonItem21.Visible = False
             End If
             If 权限分离(6) = "Y" Then
                 父窗体.ButtonItem5.Visible = True

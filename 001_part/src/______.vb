@@ -67,9 +67,9 @@ Public Class 客户跟进管理
         Dim conn As New SqlClient.SqlConnection
         conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
         conn.Open()
-        ' Follow-up notes are looked up by comparing 对应客户编号 with this customer's ID column.
+        ' Follow-up notes are looked up by comparing 对应客户编号 with this customer's 客户编号.
         Dim ccc As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @id", conn)
-        ccc.SelectCommand.Parameters.AddWithValue("@id", Convert.ToString(ID))
+        ccc.SelectCommand.Parameters.AddWithValue("@id", Me.客户编号.Text)
         Dim dataset As New DataTable
         ccc.Fill(dataset)
         DataGridViewX2.DataSource = dataset

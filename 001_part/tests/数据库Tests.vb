@@ -1,3 +1,4 @@
+'恢复会结束程序，所以 test.sh 在单独的进程里运行这个类
 Public Class 数据库Tests
     <Fact>
     Sub 备份后恢复找回之后删除的房源并结束程序()

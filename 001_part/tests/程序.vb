@@ -18,14 +18,13 @@ Friend Module 程序
 
     Public Sub 启动()
         SyncLock 消息
-            '数据库恢复 会结束程序，之后的测试重新启动它
-            If 界面 IsNot Nothing AndAlso Not 界面.IsDisposed Then Return
+            If 界面 IsNot Nothing Then Return
             Dim 线程 As New Thread(Sub() GetType(房产中介管理系统.SplashScreen1).Assembly.EntryPoint.Invoke(Nothing, {New String() {}}))
             线程.SetApartmentState(ApartmentState.STA)
             线程.IsBackground = True
             线程.Start()
-            等待(Function() Application.OpenForms.OfType(Of 房产中介管理系统.SplashScreen1).Any(Function(f) f.IsHandleCreated))
-            界面 = Application.OpenForms.OfType(Of 房产中介管理系统.SplashScreen1).First()
+            等待(Function() Application.OpenForms.OfType(Of 房产中介管理系统.SplashScreen1).Any(Function(f) f.IsHandleCreated AndAlso Not f.IsDisposed))
+            界面 = Application.OpenForms.OfType(Of 房产中介管理系统.SplashScreen1).First(Function(f) Not f.IsDisposed)
             '等启动画面打开登陆窗口并隐藏自己
             等待(Function() 取值(Function() Not 界面.Visible), 20)
             执行(Sub()
@@ -101,7 +100,7 @@ Friend Module 程序
                 消息.Add(字段("msgbox_text"))
             End SyncLock
             Dim 按钮 = CType(字段("buttons"), Button()).Where(Function(b) b IsNot Nothing).ToArray()
-            Dim 选 = If(按钮.FirstOrDefault(Function(b) b.DialogResult = 回答), 按钮(0))
+            Dim 选 = If(按钮.FirstOrDefault(Function(b) b.DialogResult = 回答 OrElse b.Text = 回答.ToString()), 按钮(0))
             选.PerformClick()
         Next
     End Sub

@@ -180,7 +180,8 @@ namespace DevComponents.DotNetBar
         }
     }
 
-    // The MDI document tab strip: one button per MDI child of MdiForm, which activates it.
+    // The MDI document tab strip: one tab per MDI child of MdiForm, which activates it. The tabs are
+    // button-like radio buttons, not Buttons, so that they are not taken for the side-bar buttons.
     public class TabStrip : FlowLayoutPanel
     {
         Form mdiForm;
@@ -205,7 +206,7 @@ namespace DevComponents.DotNetBar
             foreach (var child in children)
             {
                 var form = child;
-                var b = new Button { Text = form.Text, Name = form.GetHashCode().ToString(), AutoSize = true, FlatStyle = FlatStyle.Flat };
+                var b = new RadioButton { Appearance = Appearance.Button, Text = form.Text, Name = form.GetHashCode().ToString(), AutoSize = true, FlatStyle = FlatStyle.Flat };
                 b.Click += (s, e) => form.Activate();
                 Controls.Add(b);
             }
