@@ -48,7 +48,7 @@ Public Class 成交Tests
                                          d.ButtonX2.PerformClick()
                                      End Sub))
         执行(Sub()
-               d.ComboBoxEx2.SelectedValue = 客户
+               d.ComboBoxEx2.Text = 客户
                d.ButtonX2.PerformClick()
                Assert.Equal({"姓名" & 编号, "13900000000", "02100000000", "地址" & 编号}, {d.TextBoxX6.Text, d.TextBoxX7.Text, d.TextBoxX8.Text, d.TextBoxX9.Text})
                d.TextBoxX10.Text = 合同
