@@ -231,8 +231,11 @@ namespace DevComponents.DotNetBar.Controls
 
     public class CheckBoxX : CheckBox
     {
+        string raw;
         public eCheckBoxStyle CheckBoxStyle { get; set; }
         public bool EnableMarkup { get; set; }
+        // Text keeps its markup; the box shows it without tags.
+        public override string Text { get => raw ?? base.Text; set { raw = value; base.Text = Markup.Strip(value); } }
         // "Y" when checked, "N" when not; setting "Y" checks the box.
         public object CheckValue { get => Checked ? "Y" : "N"; set => Checked = "Y".Equals(value); }
 
