@@ -1,14 +1,5 @@
-Imports System.Reflection
-
 '新建客源、编辑客源、查询客户（客源查询）
 Public Class 客源Tests
-    '像用户点击那样点 列 中值为 值 的那一行
-    Private Shared Sub 点行(表 As DataGridView, 列 As Integer, 值 As String)
-        Dim 行 = 表.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(列).Value.ToString() = 值)
-        表.CurrentCell = 行.Cells(列)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行.Index)})
-    End Sub
-
     Private Shared Function 列值(表 As DataGridView, 列 As Integer) As String()
         Return 表.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(列).Value.ToString()).ToArray()
     End Function

@@ -33,7 +33,7 @@ Public Class 成交Tests
                      f.TextBoxX1.Text = 编号
                      f.ButtonX3.PerformClick()
                      Assert.Equal(1, f.DataGridViewX1.Rows.Count)
-                     选行(f.DataGridViewX1, 编号)
+                     点行(f.DataGridViewX1, "房源编号", 编号)
                  End Sub
         执行(Sub()
                选中()
@@ -108,7 +108,7 @@ Public Class 成交Tests
                Assert.Contains(编号 & "内1", 列表)
                Assert.Contains(编号 & "内2", 列表)
                Assert.DoesNotContain(编号 & "外", 列表)
-               选行(f.DataGridViewX1, 编号 & "内2")
+               点行(f.DataGridViewX1, "房源编号", 编号 & "内2")
                Assert.Equal({编号 & "内2", "物业内2", "业主" & 编号, 客户 & "内2", "合同内2", "姓名" & 编号, "13900000000", "02100000000", "地址" & 编号},
                             {f.TextBoxX1.Text, f.TextBoxX2.Text, f.TextBoxX3.Text, f.TextBoxX4.Text, f.TextBoxX10.Text, f.TextBoxX6.Text, f.TextBoxX7.Text, f.TextBoxX8.Text, f.TextBoxX9.Text})
                Assert.Equal({"内2万元", "支票", "900", "5%", "45", "备注内2"},

@@ -22,18 +22,6 @@ Public Class 房源Tests
         Return 窗口.Controls.Find(名称, True).Single()
     End Function
 
-    '像鼠标单击那样单击复选框（CheckBox 没有 PerformClick）
-    Private Shared Sub 单击(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    '选中表格中 房源编号 为 编号 的行并引发单元格单击（成交Tests 也用）
-    Friend Shared Sub 选行(表格 As DataGridView, 编号 As String)
-        Dim 行 = 表格.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("房源编号").Value = 编号)
-        表格.CurrentCell = 行.Cells(1)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表格, {New DataGridViewCellEventArgs(1, 行.Index)})
-    End Sub
-
     Private Shared Function 房源(编号 As String) As DataRow
         Return 查询("select * from house where 房源编号=@p0", 编号).Rows.Cast(Of DataRow)().SingleOrDefault()
     End Function
@@ -72,7 +60,7 @@ Public Class 房源Tests
                    e.TextBoxX1.Text = 编号
                    e.ButtonX1.PerformClick()
                    Assert.Equal(1, e.DataGridViewX1.Rows.Count)
-                   选行(e.DataGridViewX1, 编号)
+                   点行(e.DataGridViewX1, "房源编号", 编号)
                    For Each k In 文字框.Keys : Assert.Equal(值(k), 控件(e, 文字框(k)).Text) : Next
                    For i = 0 To 下拉框.GetLength(0) - 1 : Assert.Equal(值(下拉框(i, 0)), 控件(e, 下拉框(i, 1)).SelectedValue) : Next
                    Assert.Equal({"3", "2", "1"}, {e.f1.Text, e.f2.Text, e.f3.Text})
@@ -134,7 +122,7 @@ Public Class 房源Tests
         Assert.Equal("成功保存房源信息", 消息于(Sub()
                                            e.TextBoxX1.Text = 编号
                                            e.ButtonX1.PerformClick()
-                                           选行(e.DataGridViewX1, 编号)
+                                           点行(e.DataGridViewX1, "房源编号", 编号)
                                            Assert.True(e.CheckBoxX7.Checked)
                                            e.f1.Text = "3" : e.f2.Text = "2" : e.f3.Text = "1" : e.TextBoxX16.Text = "7"
                                            e.ButtonX2.PerformClick()
@@ -144,7 +132,7 @@ Public Class 房源Tests
         Assert.Equal({"出租", "10", "1000", "900"}, {行("房源类型"), 行("租单价"), 行("租总价"), 行("租底价")})
 
         Assert.Equal("成功保存房源信息", 消息于(Sub()
-                                           选行(e.DataGridViewX1, 编号)
+                                           点行(e.DataGridViewX1, "房源编号", 编号)
                                            Assert.Equal({"3", "2", "1"}, {e.f1.Text, e.f2.Text, e.f3.Text})
                                            单击(e.CheckBoxX2)
                                            e.TextBoxX19.Text = "500" : e.TextBoxX20.Text = "60" : e.TextBoxX15.Text = "55"
@@ -165,7 +153,7 @@ Public Class 房源Tests
         执行(Sub()
                e.TextBoxX1.Text = 编号
                e.ButtonX1.PerformClick()
-               选行(e.DataGridViewX1, 编号)
+               点行(e.DataGridViewX1, "房源编号", 编号)
            End Sub)
         回答 = DialogResult.No
         Try
@@ -212,7 +200,7 @@ Public Class 房源Tests
             执行(Sub()
                    f.TextBoxX1.Text = 用户
                    f.ButtonX1.PerformClick()
-                   选行(f.DataGridViewX1, 用户)
+                   点行(f.DataGridViewX1, "房源编号", 用户)
                    Assert.StartsWith("房源类型： 出租", f.TextBoxX2.Text)
                    点击(f, "房源保密信息")
                    Assert.Equal({True, False}, {f.TextBoxX4.Visible, f.TextBoxX3.Visible})

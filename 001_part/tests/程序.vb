@@ -110,6 +110,18 @@ Friend Module 程序
         找控件(Of Button)(容器, Function(b) b.Text = 文字).PerformClick()
     End Sub
 
+    '像用户点击那样点表格中 列（序号或列名）的值为 值 的那一行：设为当前格并引发 CellClick
+    Public Sub 点行(表 As DataGridView, 列 As Object, 值 As String)
+        Dim 行 = 表.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(列).Value.ToString() = 值)
+        表.CurrentCell = 行.Cells(列)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(表.CurrentCell.ColumnIndex, 行.Index)})
+    End Sub
+
+    '像鼠标单击那样单击控件（复选框、列表没有 PerformClick）
+    Public Sub 单击(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Public Function 找控件(Of T As Control)(容器 As Control, 条件 As Func(Of T, Boolean)) As T
         For Each c As Control In 容器.Controls
             If TypeOf c Is T AndAlso 条件(CType(c, T)) Then Return CType(c, T)

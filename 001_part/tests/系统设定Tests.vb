@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevComponents.DotNetBar
 
 '房屋参数设定（系统设定）：十个下拉列表的列出、添加、选择、改名、删除
@@ -24,7 +23,7 @@ Public Class 系统设定Tests
         For Each 项 As ListViewItem In 表.Items
             项.Selected = 项.SubItems(1).Text = 名
         Next
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表, {EventArgs.Empty})
+        单击(表)
     End Sub
 
     Private Shared Function 列出(表 As ListView) As List(Of String)

@@ -1,14 +1,5 @@
-Imports System.Reflection
-
 '客户跟进管理（进度查询管理）、增加客户跟进记录、详细跟进内容
 Public Class 跟进Tests
-    '像用户点击那样点 列 中值为 值 的那一行
-    Private Shared Sub 点行(表 As DataGridView, 列 As Integer, 值 As String)
-        Dim 行 = 表.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(列).Value.ToString() = 值)
-        表.CurrentCell = 行.Cells(列)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表, {New DataGridViewCellEventArgs(列, 行.Index)})
-    End Sub
-
     Private Shared Function 跟进内容(f As 客户跟进管理) As String()
         Return 取值(Function() f.DataGridViewX2.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value.ToString()).OrderBy(Function(s) s).ToArray())
     End Function
