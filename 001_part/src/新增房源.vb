@@ -6,30 +6,14 @@ Public Class 新增房源
     Dim pwd = My.Settings.pwd
     Dim database = My.Settings.datebase
 
-    ''' <summary>
-    ''' Fills one lookup combo from its table with 请选择 as the first row, as 编辑房源_Load does.
-    ''' </summary>
-    Sub 填充(ByVal combo As DevComponents.DotNetBar.Controls.ComboBoxEx, ByVal table As String, ByVal title As String)
-        Dim cnn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim ds As DataSet = New DataSet
-        Dim da As SqlDataAdapter = New SqlDataAdapter("select * from " & table, cnn)
-        da.Fill(ds, "dw")
-        Dim myRow As DataRow = ds.Tables(0).NewRow()
-        myRow(title) = "请选择"
-        ds.Tables(0).Rows.InsertAt(myRow, 0)
-        combo.DataSource = ds.Tables(0)
-        combo.DisplayMember = title
-        combo.ValueMember = title
-    End Sub
-
     Private Sub 新增房源_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        填充(ComboBoxEx1, "HOUSE_FROM", "FORMTITEL")
-        填充(ComboBoxEx2, "HOUSE_zt", "zt_title")
-        填充(ComboBoxEx3, "house_qy", "qy_title")
-        填充(ComboBoxEx5, "house_lx", "house_lxt")
-        填充(ComboBoxEx6, "house_zx", "zx_title")
-        填充(ComboBoxEx4, "house_hx", "hx_title")
-        填充(ComboBoxEx7, "house_cq", "cq_title")
+        下拉列表.填充(ComboBoxEx1, "HOUSE_FROM", "FORMTITEL")
+        下拉列表.填充(ComboBoxEx2, "HOUSE_zt", "zt_title")
+        下拉列表.填充(ComboBoxEx3, "house_qy", "qy_title")
+        下拉列表.填充(ComboBoxEx5, "house_lx", "house_lxt")
+        下拉列表.填充(ComboBoxEx6, "house_zx", "zx_title")
+        下拉列表.填充(ComboBoxEx4, "house_hx", "hx_title")
+        下拉列表.填充(ComboBoxEx7, "house_cq", "cq_title")
     End Sub
 
     '只能从列表中选择
