@@ -15,11 +15,18 @@ Public Class 启动和登陆Tests
                Dim 画面 As New 房产中介管理系统.SplashScreen1
                房产中介管理系统.My.Settings.server = 原服务器
                画面.Show()
-               Assert.StartsWith("<font color=#ED1C24>数据库连接错误", 画面.LabelX1.Text)
+               Assert.StartsWith("数据库连接错误", 画面.LabelX1.Text)
                Assert.Equal(Drawing.ColorTranslator.FromHtml("#ED1C24"), 画面.LabelX1.ForeColor)
                Assert.True(画面.ButtonX1.Visible)
                画面.Dispose()
            End Sub)
+    End Sub
+
+    <Fact>
+    Sub 点击网址后程序继续运行()
+        启动()
+        执行(Sub() 单击(窗体.SplashScreen1.LabelX2))
+        Assert.False(取值(Function() 窗体.Form1.IsDisposed))
     End Sub
 
     <Fact>

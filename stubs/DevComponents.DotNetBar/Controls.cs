@@ -47,15 +47,13 @@ namespace DevComponents.DotNetBar
     public class LabelX : Label
     {
         Color? plainColor;
-        string raw;
         public LabelX() { AutoSize = false; }
-        // Text keeps its markup; the label shows it without tags, in the colour a <font color=…> tag names.
+        // The label shows its text without markup tags, in the colour a <font color=…> tag names.
         public override string Text
         {
-            get => raw ?? base.Text;
+            get => base.Text;
             set
             {
-                raw = value;
                 if (plainColor == null) plainColor = ForeColor;
                 ForeColor = Markup.Color(value) ?? plainColor.Value;
                 base.Text = Markup.Strip(value);
@@ -231,11 +229,10 @@ namespace DevComponents.DotNetBar.Controls
 
     public class CheckBoxX : CheckBox
     {
-        string raw;
         public eCheckBoxStyle CheckBoxStyle { get; set; }
         public bool EnableMarkup { get; set; }
-        // Text keeps its markup; the box shows it without tags.
-        public override string Text { get => raw ?? base.Text; set { raw = value; base.Text = Markup.Strip(value); } }
+        // The box shows its text without markup tags.
+        public override string Text { get => base.Text; set => base.Text = Markup.Strip(value); }
         // "Y" when checked, "N" when not; setting "Y" checks the box.
         public object CheckValue { get => Checked ? "Y" : "N"; set => Checked = "Y".Equals(value); }
 
@@ -260,7 +257,17 @@ namespace DevComponents.DotNetBar.Controls
         }
     }
 
-    public class ComboBoxEx : ComboBox { }
+    public class ComboBoxEx : ComboBox
+    {
+        // Owner-drawn, as the designers set it, each item is drawn as its text.
+        protected override void OnDrawItem(DrawItemEventArgs e)
+        {
+            e.DrawBackground();
+            if (e.Index >= 0) TextRenderer.DrawText(e.Graphics, GetItemText(Items[e.Index]), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter);
+            e.DrawFocusRectangle();
+            base.OnDrawItem(e);
+        }
+    }
 
     public class DataGridViewX : DataGridView { }
 
@@ -269,8 +276,22 @@ namespace DevComponents.DotNetBar.Controls
         public ElementStyle Border { get; } = new ElementStyle();
     }
 
+    // Draws its Text as a caption across the top; the children move down below it once, when it is first shown.
     public class GroupPanel : Panel
     {
+        bool captioned;
+        int CaptionHeight => string.IsNullOrEmpty(Text) ? 0 : Font.Height + 4;
+        protected override void OnHandleCreated(EventArgs e)
+        {
+            if (!captioned) foreach (Control c in Controls) c.Top += CaptionHeight;
+            captioned = true;
+            base.OnHandleCreated(e);
+        }
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            TextRenderer.DrawText(e.Graphics, Text, Font, new Rectangle(4, 0, Width - 8, CaptionHeight), ForeColor, TextFormatFlags.VerticalCenter);
+        }
         public ElementStyle Style { get; } = new ElementStyle();
         public Color CanvasColor { get; set; }
         public eDotNetBarStyle ColorSchemeStyle { get; set; }
