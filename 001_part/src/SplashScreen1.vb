@@ -13,12 +13,12 @@ Public NotInheritable Class SplashScreen1
                 "; database=" + database + "")
         Try
             myConnection.Open()
+            ' The countdown to the login window runs only once Open has succeeded.
+            Timer1.Start()
         Catch ex As Exception
             LabelX1.Text = "<font color=#ED1C24>数据库连接错误</font>" & Chr(10) & "请检查数据库连接"
             ButtonX1.Visible = True
         Finally
-            ' Started in Finally, so the countdown runs whether or not Open succeeded.
-            Timer1.Start()
             myConnection.Close()
         End Try
     End Sub

@@ -144,10 +144,10 @@ Public Class 查询成交楼盘
             Dim conn2 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             conn2.Open()
             Dim v_cmd2 As SqlCommand '定义命令行变量 
-            ' Contracts are matched by customer number, not by property, and only the first row
-            ' returned is shown.
-            v_cmd2 = New SqlCommand("select * from house_cj where 客户编号 =@kehu", conn2)
+            ' The contract of this deal: this customer's row for the clicked listing.
+            v_cmd2 = New SqlCommand("select * from house_cj where 客户编号 =@kehu and 房源编号 =@fangyuan", conn2)
             v_cmd2.Parameters.AddWithValue("@kehu", objdata)
+            v_cmd2.Parameters.AddWithValue("@fangyuan", TextBoxX1.Text)
             Dim v_dr2 As SqlDataReader '定义查询语句变量
 
             v_dr2 = v_cmd2.ExecuteReader() ' 运行数据库查询语句

@@ -8,16 +8,21 @@ Public Class 启动和登陆Tests
     End Sub
 
     <Fact>
-    Sub 连不上数据库时启动画面显示红字和按钮()
+    Sub 连不上数据库时启动画面停在红字和按钮()
+        Dim 画面 As 房产中介管理系统.SplashScreen1 = Nothing
         执行(Sub()
                Dim 原服务器 = 房产中介管理系统.My.Settings.server
                房产中介管理系统.My.Settings.server = "127.0.0.1,1;Connect Timeout=2"
-               Dim 画面 As New 房产中介管理系统.SplashScreen1
+               画面 = New 房产中介管理系统.SplashScreen1
                房产中介管理系统.My.Settings.server = 原服务器
                画面.Show()
+           End Sub)
+        '连上时约 1.7 秒后就换成登陆窗口
+        Threading.Thread.Sleep(2500)
+        执行(Sub()
                Assert.StartsWith("数据库连接错误", 画面.LabelX1.Text)
                Assert.Equal(Drawing.ColorTranslator.FromHtml("#ED1C24"), 画面.LabelX1.ForeColor)
-               Assert.True(画面.ButtonX1.Visible)
+               Assert.True(画面.ButtonX1.Visible AndAlso 画面.Visible)
                画面.Dispose()
            End Sub)
     End Sub

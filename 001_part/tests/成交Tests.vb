@@ -92,13 +92,14 @@ Public Class 成交Tests
     Sub 查询成交楼盘列出日期范围内的成交并显示详情()
         超级用户登陆()
         Dim 编号 = 新编号(), 客户 = "客" & 编号
+        '同一客户的三笔成交：点哪一笔就显示哪一笔的合同
         For Each r In {({"内1", "2003-03-10 10:00:00"}), ({"内2", "2003-03-15 10:00:00"}), ({"外", "2003-04-02 10:00:00"})}
             查询("insert into house(房源编号,物业名称,业主姓名,房屋状态,成交时间,客户编号,成交对应合同号) values(@p0,@p1,@p2,'已成交',@p3,@p4,@p5)",
-                 编号 & r(0), "物业" & r(0), "业主" & 编号, Date.Parse(r(1)), 客户 & r(0), "合同" & r(0))
+                 编号 & r(0), "物业" & r(0), "业主" & 编号, Date.Parse(r(1)), 客户, "合同" & r(0))
             查询("insert into house_cj(房源编号,客户编号,合同编号,交易价格,付款方式,佣金总额,提成比例,提成总额,到期日期,备注) values(@p0,@p1,@p2,@p3,'支票','900','5%','45',@p4,@p5)",
-                 编号 & r(0), 客户 & r(0), "合同" & r(0), r(0) & "万元", New Date(2004, 1, 2), "备注" & r(0))
+                 编号 & r(0), 客户, "合同" & r(0), r(0) & "万元", New Date(2004, 1, 2), "备注" & r(0))
         Next
-        查询("insert into house_kehu(客户编号,客户姓名,联系手机,联系电话,联系地址) values(@p0,@p1,'13900000000','02100000000',@p2)", 客户 & "内2", "姓名" & 编号, "地址" & 编号)
+        查询("insert into house_kehu(客户编号,客户姓名,联系手机,联系电话,联系地址) values(@p0,@p1,'13900000000','02100000000',@p2)", 客户, "姓名" & 编号, "地址" & 编号)
         Dim f As 查询成交楼盘 = 打开("查看成交楼盘")
         执行(Sub()
                f.DateTimeInput1.Value = New Date(2003, 3, 1)
@@ -109,7 +110,7 @@ Public Class 成交Tests
                Assert.Contains(编号 & "内2", 列表)
                Assert.DoesNotContain(编号 & "外", 列表)
                点行(f.DataGridViewX1, "房源编号", 编号 & "内2")
-               Assert.Equal({编号 & "内2", "物业内2", "业主" & 编号, 客户 & "内2", "合同内2", "姓名" & 编号, "13900000000", "02100000000", "地址" & 编号},
+               Assert.Equal({编号 & "内2", "物业内2", "业主" & 编号, 客户, "合同内2", "姓名" & 编号, "13900000000", "02100000000", "地址" & 编号},
                             {f.TextBoxX1.Text, f.TextBoxX2.Text, f.TextBoxX3.Text, f.TextBoxX4.Text, f.TextBoxX10.Text, f.TextBoxX6.Text, f.TextBoxX7.Text, f.TextBoxX8.Text, f.TextBoxX9.Text})
                Assert.Equal({"内2万元", "支票", "900", "5%", "45", "备注内2"},
                             {f.TextBoxX13.Text, f.ComboBoxEx1.Text, f.TextBoxX14.Text, f.TextBoxX15.Text, f.TextBoxX16.Text, f.TextBoxX17.Text})
