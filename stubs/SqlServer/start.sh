@@ -10,9 +10,9 @@ export PGBIN=$pgbin PGHOST=127.0.0.1 PGPORT=${PGPORT:-15432} PGUSER=postgres
 state=/tmp/sqlserver-$(echo -n "$here" | md5sum | cut -c1-8)
 echo "SQL Server stand-in: data and logs in $state"
 cd /
+mkdir -p "$state"
 if [ "$(id -u)" = 0 ]; then as_pg() { su postgres -s /bin/sh -c "$1"; }; else as_pg() { sh -c "$1"; }; fi
 if ! "$pgbin/pg_isready" -q; then
-  mkdir -p "$state"
   [ "$(id -u)" = 0 ] && chown postgres "$state"
   [ -f "$state/pg/PG_VERSION" ] || as_pg "'$pgbin/initdb' -D '$state/pg' -U postgres --auth=trust -E UTF8 --locale=C" > "$state/initdb.log"
   as_pg "'$pgbin/pg_ctl' -D '$state/pg' -l '$state/postgres.log' -w -o \"-c listen_addresses=127.0.0.1 -p $PGPORT -c unix_socket_directories=''\" start" > /dev/null
