@@ -204,6 +204,10 @@ Partial Public Class 系统设定
                     command.Connection.Open()
                     '执行sql方法
                     command.ExecuteNonQuery()
+                    MessageBox.Show("成功添加房屋来源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' Only a stored name clears the input box; after a failure the text stays for
+                    ' correction.
+                    TextBoxX1.Text = ""
                 Catch ex As Exception
                     ' Show the exception's message.
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -214,14 +218,13 @@ Partial Public Class 系统设定
                         conn.Close()
 
                     End If
-                    MessageBox.Show("成功添加房屋来源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' The source list is reloaded so it shows the new row, then the input box is
-                    ' cleared.
+                    If connection.State = ConnectionState.Open Then connection.Close()
+                    ' The source list is reloaded so it shows the new row.
                     l1()
-                    TextBoxX1.Text = ""
                 End Try
 
             End If
+            conn.Close()
         End If
     End Sub
     ''' <summary>
@@ -229,6 +232,8 @@ Partial Public Class 系统设定
     ''' looks at every row, so keeping the same name on the same row is also refused.
     ''' </summary>
     Sub 编辑来源()
+        If TextBoxX2.Text = "" Or 来源设定.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If TextBoxX3.Text = "" Then MessageBox.Show("请输入新名称") : Exit Sub
         '创建连接字符串
         Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         conn.Open()
@@ -276,6 +281,7 @@ Partial Public Class 系统设定
 
         End Try
     End If
+        conn.Close()
 
     End Sub
 
@@ -302,6 +308,7 @@ Partial Public Class 系统设定
                 command.Connection.Open()
                 '执行sql方法
                 command.ExecuteNonQuery()
+                MessageBox.Show("成功删除房屋来源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 ' Show the exception's message.
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -314,7 +321,6 @@ Partial Public Class 系统设定
                 TextBoxX2.Text = ""
                 TextBoxX3.Text = ""
                 来源设定.Text = ""
-                MessageBox.Show("成功删除房屋来源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 l1()
             End Try
         End If
@@ -350,6 +356,7 @@ Partial Public Class 系统设定
                     command.Connection.Open()
                     '执行sql方法
                     command.ExecuteNonQuery()
+                    MessageBox.Show("成功删除房屋状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     ' Show the exception's message.
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -361,7 +368,6 @@ Partial Public Class 系统设定
                     TextBoxX5.Text = ""
                     TextBoxX6.Text = ""
                     状态设定.Text = ""
-                    MessageBox.Show("成功删除房屋状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     l2()
                 End Try
             End If
@@ -404,6 +410,10 @@ Partial Public Class 系统设定
                     command.Connection.Open()
                     '执行sql方法
                     command.ExecuteNonQuery()
+                    MessageBox.Show("成功添加房屋状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' The input box is cleared so the next entry starts empty; after a failure
+                    ' the text stays for correction.
+                    TextBoxX4.Text = ""
                 Catch ex As Exception
                     ' Show the exception's message.
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -417,13 +427,10 @@ Partial Public Class 系统设定
                         connection.Close()
                     End If
 
-                    MessageBox.Show("成功添加房屋状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' The status list is reloaded and the input box cleared so the next entry
-                    ' starts empty.
                     l2()
-                    TextBoxX4.Text = ""
                 End Try
             End If
+            conn.Close()
         End If
     End Sub
 

@@ -8,8 +8,10 @@ Partial Public Class 系统设定
     ''' that name.
     ''' </summary>
     Public Sub 编辑状态()
-        If Me.TextBoxX5.Text = "" And 状态设定.Text = "" Then
+        If Me.TextBoxX5.Text = "" Or 状态设定.Text = "" Then
             MessageBox.Show("请先选择要编辑的状态名称")
+        ElseIf TextBoxX6.Text = "" Then
+            MessageBox.Show("请输入新名称")
         Else
             ' The duplicate check gets its own connection because an open data reader keeps its
             ' connection busy; the update that follows opens a second connection.
@@ -48,6 +50,7 @@ Partial Public Class 系统设定
                     l2()
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
     ''' <summary>
@@ -55,8 +58,10 @@ Partial Public Class 系统设定
     ''' as statuses.
     ''' </summary>
     Public Sub 编辑区域()
-        If Me.TextBoxX8.Text = "" And 房屋区域.Text = "" Then
+        If Me.TextBoxX8.Text = "" Or 房屋区域.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
+        ElseIf TextBoxX9.Text = "" Then
+            MessageBox.Show("请输入新名称")
         Else
             Dim mysqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             mysqlConnection.Open()
@@ -85,6 +90,7 @@ Partial Public Class 系统设定
                     l3()
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
     ''' <summary>
@@ -104,6 +110,7 @@ Partial Public Class 系统设定
             Try
                 sc.Connection.Open()
                 sc.ExecuteNonQuery()
+                MessageBox.Show("成功删除房屋区域", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             Finally
@@ -111,7 +118,6 @@ Partial Public Class 系统设定
                 TextBoxX8.Text = ""
                 TextBoxX9.Text = ""
                 房屋区域.Text = ""
-                MessageBox.Show("成功删除房屋区域", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 l3()
             End Try
         End If
@@ -142,6 +148,9 @@ Partial Public Class 系统设定
                 Try
                     sCmd.Connection.Open()
                     sCmd.ExecuteNonQuery()
+                    MessageBox.Show("成功添加房屋区域", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    ' The input box is cleared only after a successful insert.
+                    TextBoxX7.Text = ""
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Finally
@@ -149,13 +158,10 @@ Partial Public Class 系统设定
                     ' insert connection.
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    MessageBox.Show("成功添加房屋区域", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                     l3()
-                    ' The input box is cleared only after the success message and the list
-                    ' refresh.
-                    TextBoxX7.Text = ""
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
 
@@ -182,16 +188,17 @@ Partial Public Class 系统设定
                 Try
                     sCmd.Connection.Open()
                     sCmd.ExecuteNonQuery()
+                    MessageBox.Show("成功添加房屋类型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    TextBoxX10.Text = ""
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Finally
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    MessageBox.Show("成功添加房屋类型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                     l4()
-                    TextBoxX10.Text = ""
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
     ''' <summary>
@@ -199,8 +206,10 @@ Partial Public Class 系统设定
     ''' on house_lxt.
     ''' </summary>
     Public Sub 编辑类型()
-        If Me.TextBoxX11.Text = "" And 房屋类型.Text = "" Then
+        If Me.TextBoxX11.Text = "" Or 房屋类型.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
+        ElseIf TextBoxX12.Text = "" Then
+            MessageBox.Show("请输入新名称")
         Else
             Dim mysqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             mysqlConnection.Open()
@@ -229,6 +238,7 @@ Partial Public Class 系统设定
                     l4()
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
     ''' <summary>
@@ -254,16 +264,17 @@ Partial Public Class 系统设定
                 Try
                     sCmd.Connection.Open()
                     sCmd.ExecuteNonQuery()
+                    MessageBox.Show("成功添加装修项目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    TextBoxX13.Text = ""
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                 Finally
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    MessageBox.Show("成功添加装修项目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
                     l5()
-                    TextBoxX13.Text = ""
                 End Try
             End If
+            mysqlConnection.Close()
         End If
     End Sub
 

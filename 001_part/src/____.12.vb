@@ -2,9 +2,9 @@ Partial Public Class 系统设定
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
     Sub 编辑装修()
-        ' Editing goes ahead unless both the old-name box and the selection are empty. The new
-        ' name must then be non-empty.
-        If TextBoxX14.Text = "" And 装修标准.Text = "" Then
+        ' Editing needs both the old-name box and the selection to be filled. The new name must
+        ' then be non-empty.
+        If TextBoxX14.Text = "" Or 装修标准.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
         ElseIf TextBoxX15.Text = "" Then
             MessageBox.Show("请输入新名称")
@@ -22,6 +22,7 @@ Partial Public Class 系统设定
             dr = cm.ExecuteReader
             If dr.Read Then
                 MessageBox.Show("该状态已被使用，请重新设定", "警告", MessageBoxButtons.OK)
+                cn.Close()
                 Exit Sub
             End If
 
@@ -47,6 +48,7 @@ Partial Public Class 系统设定
                 If conform.State = ConnectionState.Open Then
                     conform.Close()
                 End If
+                cn.Close()
                 TextBoxX14.Text = ""
                 TextBoxX15.Text = ""
                 装修标准.Text = ""
@@ -72,6 +74,7 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功删除房屋类型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -82,7 +85,6 @@ Partial Public Class 系统设定
             TextBoxX11.Text = ""
             TextBoxX12.Text = ""
             房屋类型.Text = ""
-            MessageBox.Show("成功删除房屋类型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l4()
         End Try
     End Sub
@@ -100,6 +102,7 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功删除装修标准", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -110,7 +113,6 @@ Partial Public Class 系统设定
             TextBoxX14.Text = ""
             TextBoxX15.Text = ""
             装修标准.Text = ""
-            MessageBox.Show("成功删除装修标准", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l5()
         End Try
     End Sub
@@ -134,6 +136,7 @@ Partial Public Class 系统设定
         dr = cm.ExecuteReader
         If dr.Read Then
             MessageBox.Show("该类型名称已被使用，请重新设定", "警告", MessageBoxButtons.OK)
+            cn.Close()
             Exit Sub
         End If
 
@@ -147,6 +150,8 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功添加户型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            TextBoxX16.Text = ""
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Finally
@@ -157,17 +162,15 @@ Partial Public Class 系统设定
             If conform.State = ConnectionState.Open Then
                 conform.Close()
             End If
-            MessageBox.Show("成功添加户型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l6()
-            TextBoxX16.Text = ""
         End Try
     End Sub
     ''' <summary>
-    ''' 户型 follows the same rules as 装修标准: either the old-name box or the selection must be set, and
+    ''' 户型 follows the same rules as 装修标准: the old-name box and the selection must be set, and
     ''' the new name must be non-empty.
     ''' </summary>
     Sub 编辑户型()
-        If TextBoxX17.Text = "" And 户型.Text = "" Then
+        If TextBoxX17.Text = "" Or 户型.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
         ElseIf TextBoxX18.Text = "" Then
             MessageBox.Show("请输入新名称")
@@ -183,6 +186,7 @@ Partial Public Class 系统设定
             dr = cm.ExecuteReader
             If dr.Read Then
                 MessageBox.Show("该状态已被使用，请重新设定", "警告", MessageBoxButtons.OK)
+                cn.Close()
                 Exit Sub
             End If
 
@@ -204,6 +208,7 @@ Partial Public Class 系统设定
                 If conform.State = ConnectionState.Open Then
                     conform.Close()
                 End If
+                cn.Close()
                 TextBoxX17.Text = ""
                 TextBoxX18.Text = ""
                 户型.Text = ""
@@ -224,6 +229,7 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功删除户型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -234,7 +240,6 @@ Partial Public Class 系统设定
             TextBoxX17.Text = ""
             TextBoxX18.Text = ""
             户型.Text = ""
-            MessageBox.Show("成功删除户型", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l6()
         End Try
     End Sub
@@ -254,6 +259,7 @@ Partial Public Class 系统设定
         dr = cm.ExecuteReader
         If dr.Read Then
             MessageBox.Show("该产权名称已被使用，请重新设定", "警告", MessageBoxButtons.OK)
+            cn.Close()
             Exit Sub
         End If
 
@@ -265,6 +271,8 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功添加产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            TextBoxX19.Text = ""
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Finally
@@ -274,16 +282,16 @@ Partial Public Class 系统设定
             If conform.State = ConnectionState.Open Then
                 conform.Close()
             End If
-            MessageBox.Show("成功添加产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l7()
-            TextBoxX19.Text = ""
         End Try
     End Sub
     Sub 编辑产权()
-        ' This guard checks the old-name box and the selection, in the same way as the other
-        ' edits.
-        If TextBoxX20.Text = "" And Command1.Text = "" Then
+        ' This guard checks the old-name box, the selection and the new name, in the same way as
+        ' the other edits.
+        If TextBoxX20.Text = "" Or Command1.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
+        ElseIf TextBoxX21.Text = "" Then
+            MessageBox.Show("请输入新名称")
         Else
             Dim str As String
             Dim strConnect As String = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
@@ -296,6 +304,7 @@ Partial Public Class 系统设定
             dr = cm.ExecuteReader
             If dr.Read Then
                 MessageBox.Show("该产权条目已被使用，请重新设定", "警告", MessageBoxButtons.OK)
+                cn.Close()
                 Exit Sub
             End If
 
@@ -318,6 +327,7 @@ Partial Public Class 系统设定
                 If conform.State = ConnectionState.Open Then
                     conform.Close()
                 End If
+                cn.Close()
                 ' The old name, new name and selection are all cleared, whatever the outcome of
                 ' the update.
                 TextBoxX20.Text = ""
@@ -342,6 +352,7 @@ Partial Public Class 系统设定
         Try
             command.Connection.Open()
             command.ExecuteNonQuery()
+            MessageBox.Show("成功删除产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch Ex As Exception
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -352,7 +363,6 @@ Partial Public Class 系统设定
             TextBoxX20.Text = ""
             TextBoxX21.Text = ""
             Command1.Text = ""
-            MessageBox.Show("成功删除产权条目", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             l7()
         End Try
     End Sub

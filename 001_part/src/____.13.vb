@@ -20,7 +20,7 @@ Partial Public Class 系统设定
         reader = sqlCommand1.ExecuteReader()
         ' A match exits before the Try, so nothing is inserted and the typed name stays in the box
         ' for correction.
-        If reader.Read() Then MessageBox.Show("该状态名称已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该状态名称已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "insert house_kh_zt(zt_title)values(@title)"
         ' The insert uses its own connection because sqlConnection1 still holds an open reader.
@@ -31,6 +31,8 @@ Partial Public Class 系统设定
         Try
             sqlCommand.Connection.Open()
             sqlCommand.ExecuteNonQuery() '执行语句
+            MessageBox.Show("成功添加客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Me.TextBoxX24.Text = ""
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally
@@ -41,16 +43,14 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            MessageBox.Show("成功添加客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l8()
-            ' The box is cleared after the list is reloaded, ready for the next entry.
-            Me.TextBoxX24.Text = ""
         End Try
     End Sub
 
     '''''编辑客户状态
     Sub 编辑客户状态()
-        If Me.TextBoxX23.Text = "" And Me.客户状态.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX23.Text = "" Or Me.客户状态.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX22.Text = "" Then MessageBox.Show("请输入新名称") : Exit Sub
         Dim sqlConnection1 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         sqlConnection1.Open()
         Dim sqlCommand1 As SqlCommand
@@ -61,7 +61,7 @@ Partial Public Class 系统设定
         sqlCommand1.Parameters.AddWithValue("@title", Me.TextBoxX22.Text)
         Dim reader As SqlDataReader
         reader = sqlCommand1.ExecuteReader()
-        If reader.Read() Then MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "update house_kh_zt set zt_title=@title where id=@id"
         Dim sqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -82,6 +82,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
+            sqlConnection1.Close()
             ' These fields and the selected id are cleared whether the update succeeded or failed.
             ' Staff must pick the entry again before retrying.
             Me.TextBoxX23.Text = ""
@@ -102,6 +103,7 @@ Partial Public Class 系统设定
         Try
             sqlCommand.Connection.Open()
             sqlCommand.ExecuteNonQuery() '执行语句
+            MessageBox.Show("成功删除客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally
@@ -113,7 +115,6 @@ Partial Public Class 系统设定
             Me.TextBoxX23.Text = ""
             Me.TextBoxX22.Text = ""
             客户状态.Text = ""
-            MessageBox.Show("成功删除客户状态", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l8()
         End Try
 
@@ -131,7 +132,7 @@ Partial Public Class 系统设定
         sqlCommand1.Parameters.AddWithValue("@name", Me.TextBoxX27.Text)
         Dim reader As SqlDataReader
         reader = sqlCommand1.ExecuteReader()
-        If reader.Read() Then MessageBox.Show("该类别已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该类别已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "insert house_class(class_name)values(@name)"
         Dim sqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -140,6 +141,8 @@ Partial Public Class 系统设定
         Try
             sqlCommand.Connection.Open()
             sqlCommand.ExecuteNonQuery() '执行语句
+            MessageBox.Show("成功添加物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Me.TextBoxX27.Text = ""
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally
@@ -150,9 +153,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            MessageBox.Show("成功添加物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l9()
-            Me.TextBoxX27.Text = ""
         End Try
     End Sub
 
@@ -160,7 +161,8 @@ Partial Public Class 系统设定
     Sub 编辑物业类别()
         ' Same steps as editing a client status. The new name is in TextBoxX25, and rows are keyed
         ' by classid.
-        If Me.TextBoxX26.Text = "" And Me.物业类别.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX26.Text = "" Or Me.物业类别.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX25.Text = "" Then MessageBox.Show("请输入新名称") : Exit Sub
         Dim sqlConnection1 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         sqlConnection1.Open()
         Dim sqlCommand1 As SqlCommand
@@ -170,7 +172,7 @@ Partial Public Class 系统设定
         sqlCommand1.Parameters.AddWithValue("@name", Me.TextBoxX25.Text)
         Dim reader As SqlDataReader
         reader = sqlCommand1.ExecuteReader()
-        If reader.Read() Then MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "update house_class set class_name=@name where classid=@id"
         Dim sqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -188,6 +190,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
+            sqlConnection1.Close()
             ' Cleared on success and on failure alike.
             Me.TextBoxX26.Text = ""
             Me.TextBoxX25.Text = ""
@@ -206,6 +209,7 @@ Partial Public Class 系统设定
         Try
             sqlCommand.Connection.Open()
             sqlCommand.ExecuteNonQuery() '执行语句
+            MessageBox.Show("成功删除物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally
@@ -215,7 +219,6 @@ Partial Public Class 系统设定
             Me.TextBoxX26.Text = ""
             Me.TextBoxX25.Text = ""
             物业类别.Text = ""
-            MessageBox.Show("成功删除物业类别", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l9()
         End Try
 
@@ -233,7 +236,7 @@ Partial Public Class 系统设定
         sqlCommand1.Parameters.AddWithValue("@title", Me.TextBoxX30.Text)
         Dim reader As SqlDataReader
         reader = sqlCommand1.ExecuteReader()
-        If reader.Read() Then MessageBox.Show("该用途已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该用途已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "insert house_purpose(purpose_title)values(@title)"
         ' A separate connection, because sqlConnection1 still holds the lookup's open reader.
@@ -243,6 +246,8 @@ Partial Public Class 系统设定
         Try
             sqlCommand.Connection.Open()
             sqlCommand.ExecuteNonQuery() '执行语句
+            MessageBox.Show("成功添加用途名称", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Me.TextBoxX30.Text = ""
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Finally
@@ -253,9 +258,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            MessageBox.Show("成功添加用途名称", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l10()
-            Me.TextBoxX30.Text = ""
         End Try
     End Sub
 
@@ -263,7 +266,8 @@ Partial Public Class 系统设定
     Sub 编辑物业用途()
         ' Same steps as editing a client status. The new name is in TextBoxX28, and rows are keyed
         ' by id.
-        If Me.TextBoxX29.Text = "" And Me.物业用途.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX29.Text = "" Or Me.物业用途.Text = "" Then MessageBox.Show("请先选择要编辑的条目") : Exit Sub
+        If Me.TextBoxX28.Text = "" Then MessageBox.Show("请输入新名称") : Exit Sub
         Dim sqlConnection1 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         sqlConnection1.Open()
         Dim sqlCommand1 As SqlCommand
@@ -273,7 +277,7 @@ Partial Public Class 系统设定
         sqlCommand1.Parameters.AddWithValue("@title", Me.TextBoxX28.Text)
         Dim reader As SqlDataReader
         reader = sqlCommand1.ExecuteReader()
-        If reader.Read() Then MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
+        If reader.Read() Then sqlConnection1.Close() : MessageBox.Show("该类型条目已被使用，请重新设定", "警告", MessageBoxButtons.OK) : Exit Sub
         Dim sqlString As String
         sqlString = "update house_purpose set purpose_title=@title where id=@id"
         Dim sqlConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -291,6 +295,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
+            sqlConnection1.Close()
             ' Cleared on success and on failure alike.
             Me.TextBoxX29.Text = ""
             Me.TextBoxX28.Text = ""

@@ -27,6 +27,7 @@ Partial Public Class 系统设定
             ' the delete succeeds.
             sqlcmd.Connection.Open()
             sqlcmd.ExecuteNonQuery()
+            MessageBox.Show("成功删除物业用途", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Catch err As Exception
             ' The error is shown and the routine carries on. The Finally block still clears the
             ' fields and reloads the list.
@@ -40,7 +41,6 @@ Partial Public Class 系统设定
             TextBoxX29.Text = ""
             TextBoxX28.Text = ""
             物业用途.Text = ""
-            MessageBox.Show("成功删除物业用途", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             l10()
         End Try
     End Sub

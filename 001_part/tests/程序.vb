@@ -131,6 +131,18 @@ Friend Module 程序
         Return Nothing
     End Function
 
+    '程序开着没关的数据库连接数：清空连接池后仍与 SQL Server（端口 1433 = 0599）连通（01）的 TCP 连接。
+    '作起点时（回收）先让连接池收回已无人引用的连接，免得之前漏关的连接在测试中途被收回。
+    '在界面线程上数，主窗口的计时器这时不会正开着连接
+    Public Function 开着的连接数(Optional 回收 As Boolean = False) As Integer
+        Return 取值(Function()
+                      If 回收 Then GC.Collect() : GC.WaitForPendingFinalizers()
+                      SqlConnection.ClearAllPools()
+                      Dim 列 = Function(l As String) l.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                      Return IO.File.ReadAllLines("/proc/net/tcp").Skip(1).Count(Function(l) 列(l)(2).EndsWith(":0599") AndAlso 列(l)(3) = "01")
+                  End Function)
+    End Function
+
     '直接读写数据库，用于准备和核对测试数据
     Public Function 查询(sql As String, ParamArray 值() As Object) As DataTable
         Using 连接 As New SqlConnection("server=" & 房产中介管理系统.My.Settings.server & ";UID=" & 房产中介管理系统.My.Settings.id & ";PWD=" & 房产中介管理系统.My.Settings.pwd & "; database=" & 房产中介管理系统.My.Settings.datebase)

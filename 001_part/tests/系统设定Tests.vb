@@ -49,6 +49,7 @@ Public Class 系统设定Tests
         Dim 行数 = Function(值 As String) 查询($"select * from {表名} where {名称列}=@p0", 值).Rows.Count
         查询($"insert into {表名}({名称列}) values(@p0)", 已有)
         Dim f As 系统设定 = 打开("房屋参数设定")
+        Dim 连接数 = 开着的连接数(True)
         Try
             Dim c = 取值(Function() 控件(f, 列表))
             执行(Sub() f.TabControl1.SelectedTab = c.页.TabItem)
@@ -68,16 +69,29 @@ Public Class 系统设定Tests
             Assert.Contains(列表, 添加消息)
             Assert.Equal(1, 行数(名))
             Assert.Contains(名, 取值(Function() 列出(c.列表框)))
+            '存不下的名称：报错而不报成功，输入框留着待改
+            Dim 长名 = New String("长"c, 51)
+            Assert.DoesNotContain("成功", 添加(长名))
+            Assert.Equal(长名, 取值(Function() c.添加框.Text))
 
             Dim id = 查询($"select {键列} from {表名} where {名称列}=@p0", 名).Rows(0)(0).ToString()
             执行(Sub() 选中(c.列表框, 名))
             Assert.Equal((名, id), 取值(Function() (c.原名框.Text, c.所选.Text)))
+            Assert.Equal("请输入新名称", 消息于(Sub() 点击(c.页, "编辑")))
+            Assert.Equal(1, 行数(名))
             Assert.StartsWith("成功编辑", 消息于(Sub()
                                                  c.新名框.Text = 新名
                                                  点击(c.页, "编辑")
                                              End Sub))
             Assert.Equal(新名, 查询($"select {名称列} from {表名} where {键列}=@p0", CInt(id)).Rows(0)(0))
             Assert.Equal((True, False, ""), 取值(Function() (列出(c.列表框).Contains(新名), 列出(c.列表框).Contains(名), c.所选.Text)))
+            '没选条目只填了原名：不改
+            Assert.StartsWith("请先选择要编辑的", 消息于(Sub()
+                                                     c.原名框.Text = 新名
+                                                     c.新名框.Text = 名
+                                                     点击(c.页, "编辑")
+                                                 End Sub))
+            Assert.Equal(1, 行数(新名))
 
             执行(Sub() 选中(c.列表框, 新名))
             Dim 删除消息 = 消息于(Sub() 点击(c.页, "删除"))
@@ -85,6 +99,7 @@ Public Class 系统设定Tests
             Assert.Contains(列表, 删除消息)
             Assert.Equal(0, 行数(新名))
             Assert.Equal((False, "", ""), 取值(Function() (列出(c.列表框).Contains(新名), c.原名框.Text, c.所选.Text)))
+            Assert.Equal(连接数, 开着的连接数())
         Finally
             执行(Sub() f.Close())
             查询($"delete from {表名} where {名称列} in (@p0, @p1, @p2)", 已有, 名, 新名)
