@@ -244,10 +244,13 @@ Partial Public Class 编辑房源
                     CheckBoxX6.Checked = False
                     CheckBoxX4.Checked = False
                     ' Sale-only listings blank the rent boxes (X8 unit, X7 total, X4 floor) and
-                    ' leave them editable.
+                    ' leave them editable; the sale boxes are unlocked after a rent-only row.
                     TextBoxX8.ReadOnly = False
                     TextBoxX7.ReadOnly = False
                     TextBoxX4.ReadOnly = False
+                    TextBoxX3.ReadOnly = False
+                    TextBoxX5.ReadOnly = False
+                    TextBoxX6.ReadOnly = False
                     TextBoxX8.Text = ("")
                     TextBoxX7.Text = ("")
                     TextBoxX4.Text = ("")
@@ -320,21 +323,22 @@ Partial Public Class 编辑房源
 
                         End If
 
-                        ' Only the rent boxes are unlocked here. The sale boxes keep whatever
-                        ' ReadOnly state an earlier rent-only load set on them.
+                        ' Both the rent and the sale boxes are unlocked here, whatever an earlier
+                        ' rent-only load set on them.
                         TextBoxX8.ReadOnly = False
                         TextBoxX7.ReadOnly = False
                         TextBoxX4.ReadOnly = False
 
 
-                        TextBoxX8.ReadOnly = False
-                        TextBoxX7.ReadOnly = False
-                        TextBoxX4.ReadOnly = False
+                        TextBoxX3.ReadOnly = False
+                        TextBoxX5.ReadOnly = False
+                        TextBoxX6.ReadOnly = False
                     End If
                 End If
             End If
 
         End If
+        cnn.Close()
 
     End Sub
 
@@ -506,7 +510,7 @@ Partial Public Class 编辑房源
                 Try
                     cmd.Connection.Open()
                     cmd.ExecuteNonQuery()
-
+                    MessageBox.Show("成功删除房源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Finally
@@ -521,7 +525,6 @@ Partial Public Class 编辑房源
                     ' deleting the same id again.
                     Command9.Text = ""
 
-                    MessageBox.Show("成功删除房源", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     se()
                 End Try
             End If

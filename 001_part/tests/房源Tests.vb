@@ -113,6 +113,29 @@ Public Class 房源Tests
            End Sub)
     End Sub
 
+    '点行载入当前价格：出租 锁住售价框，之后点 出售 或 租售 的房源，售价框又可改；点行不留下开着的连接
+    <Fact>
+    Sub 编辑房源点行后售价框随房源类型解锁()
+        超级用户登陆()
+        Dim 编号 = 新编号()
+        For Each 类型 In {"出租", "出售", "租售"}
+            查询("insert into house(房源编号,房源类型,售单价) values(@p0,@p1,'8')", 编号 & 类型, 类型)
+        Next
+        Dim e As 编辑房源 = 打开("编辑房源")
+        Dim 连接数 = 开着的连接数(True)
+        执行(Sub()
+               e.TextBoxX1.Text = 编号
+               e.ButtonX1.PerformClick()
+               For Each 类型 In {"出售", "租售"}
+                   点行(e.DataGridViewX1, "房源编号", 编号 & "出租")
+                   Assert.True(e.TextBoxX6.ReadOnly)
+                   点行(e.DataGridViewX1, "房源编号", 编号 & 类型)
+                   Assert.Equal({False, False, False, "8"}, {e.TextBoxX3.ReadOnly, e.TextBoxX5.ReadOnly, e.TextBoxX6.ReadOnly, e.TextBoxX6.Text})
+               Next
+           End Sub)
+        Assert.Equal(连接数, 开着的连接数())
+    End Sub
+
     <Fact>
     Sub 编辑房源保存保留类型或改为新类型和价格()
         超级用户登陆()
