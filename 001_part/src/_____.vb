@@ -198,8 +198,8 @@ Public Class 成交对话框
         Dim purchase = TextBoxX10.Text
         ' The price is stored with its unit label, for example "2500" plus "元/月" gives "2500元/月".
         Dim paymenet = TextBoxX13.Text + LabelX21.Text
-        ' A payment mode must be chosen before saving. With no selection SelectedItem is Nothing
-        ' and ToString throws.
+        ' A payment mode must be chosen before saving; with no selection nothing is saved.
+        If ComboBoxEx1.SelectedItem Is Nothing Then MessageBox.Show("请选择付款方式", "警告") : Exit Sub
         Dim paymentmode = ComboBoxEx1.SelectedItem.ToString
         Dim kehuCommission = TextBoxX11.Text
         Dim ownerCommission = TextBoxX12.Text
@@ -245,14 +245,16 @@ Public Class 成交对话框
             l由SQL语句创建.ExecuteNonQuery() '执行SQL
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
         Finally
             If l创建SQL语句连接对象.State = ConnectionState.Open Then
                 l创建SQL语句连接对象.Close()
             End If
+        End Try
             '----------------------更新的SQL语句
             Dim strSql2 As String
-            ' The house update sits in the outer Finally, so it runs whether or not the insert
-            ' succeeded. The row is matched on 房源编号 from TextBoxX1.
+            ' The house is marked sold only after the insert succeeded. The row is matched on
+            ' 房源编号 from TextBoxX1.
             strSql2 = "update house set 成交时间=@settime,成交对应合同号=@purchase,房屋状态='已成交',客户名称=@kehuName,客户编号=@kehuID where 房源编号=@houseID"
             '----------------------创建SQL连接对象
             Dim MyConnection2 As SqlConnection
@@ -268,15 +270,13 @@ Public Class 成交对话框
             Try
                 MyCommand2.Connection.Open()
                 MyCommand2.ExecuteNonQuery()
+                MessageBox.Show("成功添加成交记录", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
                 If MyConnection2.State = ConnectionState.Open Then
                     MyConnection2.Close()
                 End If
-                ' This message sits in the inner Finally, so it follows either outcome of the
-                ' update.
-                MessageBox.Show("成功添加成交记录", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' Close does not end this method; the property list below is still reloaded.
                 Me.Close()
                 Dim MyConnect As SqlConnection
@@ -295,8 +295,6 @@ Public Class 成交对话框
                 楼盘成交.DataGridViewX1.Columns(0).Visible = False
                 MyConnect.Close()
             End Try
-
-        End Try
     End Sub
 
     ''' <summary>

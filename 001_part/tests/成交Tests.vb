@@ -62,6 +62,18 @@ Public Class 成交Tests
                d.TextBoxX12.Text = "200"
                Assert.Equal({"500", "50"}, {d.TextBoxX14.Text, d.TextBoxX16.Text})
            End Sub)
+        '未选付款方式，或成交记录存不下（交易价格过长）：不报成功，房源也不标为已成交
+        Assert.Equal("请选择付款方式", 消息于(Sub()
+                                          d.ComboBoxEx1.SelectedIndex = -1
+                                          d.ButtonX1.PerformClick()
+                                      End Sub))
+        Assert.DoesNotContain("成功", 消息于(Sub()
+                                           d.ComboBoxEx1.SelectedIndex = 2
+                                           d.TextBoxX13.Text = New String("5"c, 60)
+                                           d.ButtonX1.PerformClick()
+                                       End Sub))
+        Assert.Equal("", 查询("select 房屋状态 from house where 房源编号=@p0", 编号).Rows(0)(0))
+        执行(Sub() d.TextBoxX13.Text = "5000")
         Assert.Equal("成功添加成交记录", 消息于(Sub() d.ButtonX1.PerformClick()))
 
         Dim 成交 = 查询("select * from house_cj where 房源编号=@p0", 编号).Rows.Cast(Of DataRow)().Single()
