@@ -66,7 +66,7 @@ Public Class 楼盘成交
     End Sub
     Sub 楼盘成交窗口()
         ' Cells(1) is 房源编号, the key used to find the property for the dialog.
-        If DataGridViewX1.CurrentRow.Cells(1).Value = "" Then
+        If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX1.CurrentRow.Cells(1).Value = "" Then
             MessageBox.Show("请先选择行")
         Else
             '转到签约成交窗口
@@ -113,11 +113,14 @@ Public Class 楼盘成交
             Else
                 MessageBox.Show("读取房源信息出错")
             End If
+            con.Close()
 
         End If
     End Sub
     Private Sub DataGridViewX1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
         'datagridview行点击单元格事件
+        ' A click on the header of an empty grid has no current row and loads nothing.
+        If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
         Dim sss = DataGridViewX1.CurrentRow.Cells(0).Value
         '查找表
         Dim con As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -190,6 +193,7 @@ Public Class 楼盘成交
             MessageBox.Show("密码输入错误。无法继续查看")
             登陆用户记录.保密信息 = "0"
         End If
+        con.Close()
     End Sub
 
 
@@ -223,7 +227,7 @@ Public Class 楼盘成交
 
     Private Sub 查看签约情况ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 查看签约情况ToolStripMenuItem.Click
         ' Same 房源编号 lookup as 楼盘成交窗口, but against the deal table house_cj.
-        If DataGridViewX1.CurrentRow.Cells(1).Value = "" Then
+        If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX1.CurrentRow.Cells(1).Value = "" Then
             MessageBox.Show("请先选择行")
         Else
             Dim sss = DataGridViewX1.CurrentRow.Cells(1).Value
@@ -263,6 +267,7 @@ Public Class 楼盘成交
             Else
                 MessageBox.Show("读取成交信息出错，可能该房源并未成交")
             End If
+            con.Close()
 
         End If
     End Sub

@@ -100,6 +100,24 @@ Public Class 成交Tests
            End Sub)
     End Sub
 
+    '搜索不到房源、表格为空时：签约和查看签约情况提示先选择行，点表头不出错
+    <Fact>
+    Sub 楼盘成交表格为空时提示先选择行()
+        超级用户登陆()
+        Dim f As 楼盘成交 = 打开("楼盘成交")
+        执行(Sub()
+               f.TextBoxX1.Text = "无" & 新编号()
+               f.ButtonX3.PerformClick()
+               Assert.Equal(0, f.DataGridViewX1.Rows.Count)
+           End Sub)
+        Assert.Equal("请先选择行|请先选择行", 消息于(Sub()
+                                                f.ButtonX1.PerformClick()
+                                                f.查看签约情况ToolStripMenuItem.PerformClick()
+                                                '点表头：Windows 以行号 -1 引发 CellClick（Mono 的 OnCellClick 不接受 -1，故直接调用处理程序）
+                                                GetType(楼盘成交).GetMethod("DataGridViewX1_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DataGridViewX1, New DataGridViewCellEventArgs(1, -1)})
+                                            End Sub))
+    End Sub
+
     <Fact>
     Sub 查询成交楼盘列出日期范围内的成交并显示详情()
         超级用户登陆()
