@@ -147,6 +147,7 @@ Public Class 客户跟进管理
             Me.TextBoxX4.Text = ""
             Me.TextBoxX2.Text = ""
         End If
+        conn1.Close()
     End Sub
 
     ''' <summary>
@@ -185,6 +186,7 @@ Public Class 客户跟进管理
 
             form.ShowDialog()
         End If
+        conn.Close()
     End Sub
 
     Private Sub TabControlPanel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControlPanel1.Click
@@ -216,13 +218,14 @@ Public Class 客户跟进管理
                 conn1.Open()
                 ' ExecuteReader runs the DELETE as soon as it is called. The reader is not read.
                 Dim reader = cmd1.ExecuteReader()
+                MessageBox.Show("删除成功")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
+                conn1.Close()
 
-                ' Finally runs whether or not the delete threw, so this message and the reload
-                ' happen in both cases.
-                MessageBox.Show("删除成功")
+                ' Finally runs whether or not the delete threw, so the reload happens in both
+                ' cases.
                 Dim conn As New SqlClient.SqlConnection
 
                 conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
@@ -257,11 +260,12 @@ Public Class 客户跟进管理
             Try
                 conn1.Open()
                 Dim reader = cmd1.ExecuteReader()
+                MessageBox.Show("删除成功")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
+                conn1.Close()
 
-                MessageBox.Show("删除成功")
                 Dim conn As New SqlClient.SqlConnection
 
                 conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
@@ -312,5 +316,6 @@ Public Class 客户跟进管理
 
             form.ShowDialog()
         End If
+        conn.Close()
     End Sub
 End Class

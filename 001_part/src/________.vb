@@ -42,6 +42,10 @@ Public Class 增加客户跟进记录
 
                     '执行数据库操作
                     sqlComm.ExecuteNonQuery()
+                    MessageBox.Show("添加成功", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' Hide keeps this form instance alive instead of disposing it; after a failed
+                    ' insert the form stays open for correction.
+                    Me.Hide()
 
                 Catch ex As Exception '响应异常
                     MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -51,7 +55,6 @@ Public Class 增加客户跟进记录
                     If mainConn.State = ConnectionState.Open Then
                         mainConn.Close()
                     End If
-                    MessageBox.Show("添加成功", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                     Dim aa As New 客户跟进管理
 
@@ -83,9 +86,6 @@ Public Class 增加客户跟进记录
 
                     '第六步----------关闭数据库----------------------------------------
                     sqlConnection1.Close()
-
-                    ' Hide keeps this form instance alive instead of disposing it.
-                    Me.Hide()
 
                 End Try
 

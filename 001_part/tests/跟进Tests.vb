@@ -33,12 +33,14 @@ Public Class 跟进Tests
     Sub 搜出客户列出它的跟进记录()
         超级用户登陆()
         Dim 编号 = "跟客" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim 连接数 = 开着的连接数(True)
         Try
             Dim f = 打开客户(编号, "第一次", "第二次")
             Assert.Equal({编号}, 取值(Function() f.DataGridViewX1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(1).Value.ToString()).ToArray()))
             Assert.Equal({"第一次", "第二次"}, 跟进内容(f))
             Assert.Contains("客户编号：" & 编号, 取值(Function() f.TextBoxX4.Text))
             Assert.Contains("客户姓名：客户" & 编号, 取值(Function() f.TextBoxX3.Text))
+            Assert.Equal(连接数, 开着的连接数())
             执行(Sub() f.Close())
         Finally
             清除(编号)
@@ -65,6 +67,12 @@ Public Class 跟进Tests
             Assert.Equal("跟进方式必须填写", 保存("", "约看房"))
             Assert.Equal("跟进内容必须填写", 保存("电话", ""))
             Assert.Empty(跟进(编号))
+            '提醒时间不是日期：存不下，不报成功，窗口留着待改
+            执行(Sub() 增加.提醒时间.Text = "20241345100000")
+            Assert.DoesNotContain("添加成功", 保存("电话", "约看房"))
+            Assert.Empty(跟进(编号))
+            Assert.True(取值(Function() 增加.Visible))
+            执行(Sub() 增加.提醒时间.Text = "20090101000000")
             Assert.Equal("添加成功", 保存("电话", "约看房"))
             Dim 行 = 跟进(编号).Single()
             Assert.Equal({"超级系统用户", "电话", "约看房", "跟进中"}, {行("跟进人员"), 行("跟进方式"), 行("跟进内容"), 行("跟进状态")})
