@@ -240,6 +240,7 @@ Public Class 父窗体
             ' If no row is found, it stays visible.
             ButtonItem22.Visible = False
         End If
+        sqlconnection5.Close()
     End Sub
 
     Private Sub ButtonItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem5.Click

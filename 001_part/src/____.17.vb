@@ -35,6 +35,9 @@ Partial Public Class 编辑客源
         DR = DataGridViewX1.CurrentRow
 
         DRR = CMM.ExecuteReader()
+        ' A failed lookup loads nothing: the error is shown and the id is cleared, so the fields
+        ' left from the previous client cannot be saved under this client's id.
+        If Err.Number <> 0 Then CNN.Close() : Command1.Text = "" : MessageBox.Show(Err.Description, "警告") : Exit Sub
         ' Only the first matching row is read. If no row matches, every field keeps its current
         ' text.
         If DRR.Read Then
@@ -312,6 +315,7 @@ Partial Public Class 编辑客源
                 CheckBoxX2.Checked = False
             End If
         End If
+        CNN.Close()
 
     End Sub
 #End Region

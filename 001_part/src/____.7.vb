@@ -46,8 +46,10 @@ Public Class 管理用户
     End Sub
 
     Private Sub ListViewEx1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewEx1.SelectedIndexChanged
-        ' This event also fires when the selection is emptied, which makes SelectedItems(0) fail;
-        ' with Resume Next any failing line is skipped and the next one runs.
+        ' This event also fires when the selection is emptied; that loads nothing, and the boxes
+        ' keep the last selected account. With Resume Next any failing line is skipped and the
+        ' next one runs.
+        If Me.ListViewEx1.SelectedItems.Count = 0 Then Exit Sub
         On Error Resume Next
         Me.TextBoxX3.Text = Me.ListViewEx1.SelectedItems(0).SubItems(0).Text.ToString()
 
@@ -158,6 +160,7 @@ Public Class 管理用户
 
             End If
         End If
+        con1.Close()
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
@@ -175,11 +178,12 @@ Public Class 管理用户
             Try
                 conn.Open()
                 dr2 = cmd.ExecuteReader()
+                MessageBox.Show("删除用户信息成功", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
+                conn.Close()
                 l()
-                MessageBox.Show("删除用户信息成功", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.TextBoxX1.Text = ""
                 Me.TextBoxX2.Text = ""
                 Me.TextBoxX3.Text = ""
@@ -237,12 +241,12 @@ Public Class 管理用户
             Try
                 cmdB.Connection.Open()
                 cmdB.ExecuteNonQuery()
+                MessageBox.Show("修改成功")
 
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
-                MessageBox.Show("修改成功")
                 cmdB.Connection.Close()
 
             End Try
@@ -265,12 +269,12 @@ Public Class 管理用户
         Try
             cmdC.Connection.Open()
             cmdC.ExecuteNonQuery()
+            MessageBox.Show("修改成功")
 
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Finally
-            MessageBox.Show("修改成功")
             cmdC.Connection.Close()
         End Try
     End Sub

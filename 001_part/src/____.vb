@@ -170,6 +170,7 @@ Public Class 房源查询
             MessageBox.Show("密码输入错误。无法继续查看")
             登陆用户记录.保密信息 = "0"
         End If
+        数据连接.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

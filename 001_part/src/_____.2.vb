@@ -189,6 +189,7 @@ Partial Public Class 编辑客源
             Try
                 cma.Connection.Open()
                 cma.ExecuteNonQuery()
+                MessageBox.Show("成功删除客户信息", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
@@ -197,7 +198,6 @@ Partial Public Class 编辑客源
                 If cn.State = ConnectionState.Open Then
                     cn.Close()
                 End If
-                MessageBox.Show("成功删除客户信息", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
         End If
     End Sub

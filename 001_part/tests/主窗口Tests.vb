@@ -17,6 +17,7 @@ Public Class 主窗口Tests
         '提醒的那一秒里计时器会再次显示按钮，过了这一秒再打开
         等待(Function() Now >= 时间.AddSeconds(1))
 
+        Dim 连接数 = 开着的连接数(True)
         开始(Sub() 点击(窗体.父窗体, "新事务等待处理"))
         Dim 详细 As 详细跟进内容 = Nothing
         等待(Function() 取值(Function()
@@ -30,6 +31,7 @@ Public Class 主窗口Tests
                详细.Close()
            End Sub)
         等待(Function() 取值(Function() Not 窗体.父窗体.ButtonItem22.Visible))
+        Assert.Equal(连接数, 开着的连接数())
     End Sub
 
     <Fact>

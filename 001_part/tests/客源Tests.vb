@@ -98,6 +98,7 @@ Public Class 客源Tests
             Dim 区间 = Function() {f.TextBoxX4, f.TextBoxX5, f.TextBoxX6, f.TextBoxX7, f.TextBoxX8, f.TextBoxX9}.Select(Function(t) t.Text)
             Dim 租 = Function() {f.TextBoxX16, f.TextBoxX18, f.TextBoxX20}
             Dim 购 = Function() {f.TextBoxX17, f.TextBoxX19, f.TextBoxX21}
+            Dim 连接数 = 开着的连接数(True)
             执行(Sub()
                    点行(f.DataGridViewX1, 1, 甲)
                    Assert.Equal((甲, 来源, False, True), (f.TextBoxX2.Text, f.ComboBoxEx1.Text, f.CheckBoxX1.Checked, f.CheckBoxX2.Checked))
@@ -126,6 +127,7 @@ Public Class 客源Tests
                    f.TextBoxX4.Text = "4"
                    f.ComboBoxEx1.SelectedValue = 来源
                End Sub)
+            Assert.Equal(连接数, 开着的连接数())
             Assert.Equal("成功编辑客源信息", 消息于(Sub() 点击(f, "保存")))
             Dim 行 = 客户(乙)
             Assert.Equal({来源, "4", "→", "", "求购", "", "", "300→400", "改购"},

@@ -228,6 +228,7 @@ Public Class 房源Tests
                    点击(f, "房源保密信息")
                    Assert.Equal({True, False}, {f.TextBoxX4.Visible, f.TextBoxX3.Visible})
                End Sub)
+            Dim 连接数 = 开着的连接数(True)
             Assert.Equal("密码输入错误。无法继续查看", 消息于(Sub()
                                                       f.TextBoxX4.Text = "错" & 密码
                                                       f.ButtonX2.PerformClick()
@@ -239,6 +240,7 @@ Public Class 房源Tests
                    Assert.Equal({False, True}, {f.TextBoxX4.Visible, f.TextBoxX3.Visible})
                    Assert.Contains("业主姓名： 业主" & 用户, f.TextBoxX3.Text)
                    Assert.Contains("租 单 价： 35", f.TextBoxX3.Text)
+                   Assert.Equal(连接数, 开着的连接数())
                    '第 1800 次计时后重新隐藏
                    Assert.True(f.Timer1.Enabled)
                    GetType(房源查询).GetField("timeS", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, 1799)

@@ -103,12 +103,23 @@ Public Class 用户Tests
         Assert.Equal("成功添加新用户", 添加(名, "旧密码", "王五", 勾选))
         Dim 窗口 = CType(打开("管理用户"), 管理用户)
         Try
+            Dim 连接数 = 开着的连接数(True)
             执行(Sub() 窗口.ListViewEx1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = 名).Selected = True)
+            Assert.Equal(连接数, 开着的连接数())
             执行(Sub()
                    Assert.Equal({名, "王五"}, {窗口.TextBoxX3.Text, 窗口.TextBoxX1.Text})
                    Assert.Equal(勾选, 权限框.Where(Function(框) CType(窗口.Controls.Find(框, True)(0), CheckBox).Checked))
                    Assert.True(窗口.CheckBoxX120.Checked)
                End Sub)
+            '姓名过长存不下：改不改密码都不报成功
+            For Each 新密码 In {"又一个密码", ""}
+                Assert.DoesNotContain("修改成功", 消息于(Sub()
+                                                       窗口.TextBoxX1.Text = New String("长"c, 51)
+                                                       窗口.TextBoxX2.Text = 新密码
+                                                       窗口.ButtonX1.PerformClick()
+                                                   End Sub))
+            Next
+            Assert.Equal(散列("旧密码"), 用户(名).Rows(0)("login_password"))
             '不填新密码：只改姓名和权限
             Assert.Equal("修改成功", 消息于(Sub()
                                           窗口.TextBoxX1.Text = "王六"
