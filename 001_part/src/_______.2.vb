@@ -31,6 +31,8 @@ Public Class 数据库恢复
         sqlcom.Parameters("@mydatabase").Value = mydatabase
         sqlcom.Parameters.Add("@myfilename", SqlDbType.Char)
         sqlcom.Parameters("@myfilename").Value = filename
+        ' A restore runs as long as the database's size needs; the default 30 s would abort it.
+        sqlcom.CommandTimeout = 0
         Try
             sqlcom.Connection.Open()
             sqlcom.ExecuteNonQuery()
