@@ -101,15 +101,16 @@ namespace Velnovik.JdataGridView
                 sformat.Alignment = StringAlignment.Near;
                 sformat.LineAlignment = StringAlignment.Near;
                 int curX = RowHeadersWidth + 1;
+                // The rows that hold data: all of them, less the empty new row when there is one.
+                int dataRows = NewRowIndex < 0 ? Rows.Count : NewRowIndex;
                 for (int i = 0; i < ColumnCount; i++)
                 {
                     if (Columns[i].Displayed)
                     {
                         int fromX = curX;
                         g.FillRectangle(valBrush, curX, y, GetColumnDisplayRectangle(i, false).Width - 1, 23);
-                        // Only columns shown at full width get a value and move curX along; a
-                        // partly scrolled column is filled but later columns then start at the
-                        // wrong x.
+                        // Only columns shown at full width get a value; a partly scrolled column
+                        // is filled, and every displayed column moves curX along by its shown width.
                         if (GetColumnDisplayRectangle(i, false).Width == Columns[i].Width)
                         {
                             string val = "";
@@ -130,21 +131,20 @@ namespace Velnovik.JdataGridView
                                             // IndexOutOfRangeException, which blanks that column.
                                             if (valA[j] == "C")
                                             {
-                                                val = (Rows.Count - 1).ToString();
+                                                val = dataRows.ToString();
                                             }
                                             else if (valA[j] == "S")
                                             {
                                                 double fVal = 0;
-                                                // Loops stop at Rows.Count - 1, leaving out the last
-                                                // row, which with AllowUserToAddRows set is the
-                                                // empty new row; the "C" count leaves it out too.
-                                                for (int k = 0; k < Rows.Count - 1; k++)
+                                                // Loops stop at dataRows, leaving out the empty new
+                                                // row; the "C" count leaves it out too.
+                                                for (int k = 0; k < dataRows; k++)
                                                 {
-                                                    // Each cell is read through Convert.ToInt32, so a
-                                                    // null cell or a text that is not a whole number
-                                                    // throws, and the catch below then leaves the whole
-                                                    // column blank.
-                                                    fVal += Convert.ToInt32(Rows[k].Cells[i].Value.ToString());
+                                                    // Each cell is read through Convert.ToDouble, so a
+                                                    // null cell or a text that is not a number throws,
+                                                    // and the catch below then leaves the whole column
+                                                    // blank.
+                                                    fVal += Convert.ToDouble(Rows[k].Cells[i].Value.ToString());
                                                 }
                                                 // MyFormat is spliced into the composite format, so
                                                 // "N2" gives "{0:N2}"; a format holding a brace
@@ -155,12 +155,12 @@ namespace Velnovik.JdataGridView
                                             {
                                                 double fVal = 0;
                                                 int count = 0;
-                                                for (int k = 0; k < Rows.Count - 1; k++)
+                                                for (int k = 0; k < dataRows; k++)
                                                 {
-                                                    fVal += Convert.ToInt32(Rows[k].Cells[i].Value.ToString());
+                                                    fVal += Convert.ToDouble(Rows[k].Cells[i].Value.ToString());
                                                     count = k + 1;
                                                 }
-                                                // If only the new row exists, count stays 0 and the
+                                                // If there is no data row, count stays 0 and the
                                                 // result is 0 divided by 0 as a double, which
                                                 // formats as NaN rather than throwing.
                                                 val = string.Format("{0:" + MyFormat + "}", fVal / count);
@@ -190,8 +190,8 @@ namespace Velnovik.JdataGridView
                             {
                                 g.DrawString("", new Font(new FontFamily("Verdana"), 8), Brushes.Black, fromX, y + 6, sformat);
                             }
-                            curX += GetColumnDisplayRectangle(i, false).Width;
                         }
+                        curX += GetColumnDisplayRectangle(i, false).Width;
                         // The label goes in the row header area and is redrawn once per displayed
                         // column, always at the same spot.
                         g.DrawString("总计：", new Font(new FontFamily("Verdana"), 8), Brushes.Black, 4, y + 6, sformat);

@@ -32,16 +32,13 @@ public class IxvoBexTests
         return true;
     }
 
-    [Fact]
-    public void TotalsRowShowsCountSumAndAverage()
+    // The totals cells as they should look: MyColor fill, value drawn 6 px down at the left.
+    static void ShowsTotals(IxvoBex g, params string[] want)
     {
-        var g = Grid(new IxvoBex { IdArray = "0:1:2", ValueArray = "C:S:A", MyColor = Color.LightYellow });
         var shot = Render(g);
-        string[] want = { "3", 425.0.ToString("N2"), (275 / 3.0).ToString("N2") };
         int x = g.RowHeadersWidth + 1, y = g.GetRowDisplayRectangle(g.RowCount - 1, true).Bottom;
         for (int i = 0; i < want.Length; x += g.Columns[i++].Width)
         {
-            // The totals cell as it should look: MyColor fill, value drawn 6 px down at the left.
             var cell = new Bitmap(g.Columns[i].Width - 1, 23);
             using (var cg = Graphics.FromImage(cell))
             {
@@ -50,6 +47,22 @@ public class IxvoBexTests
             }
             Assert.True(Same(shot, x, y, cell, cell.Width, cell.Height), "column " + i + " does not show " + want[i]);
         }
+    }
+
+    [Fact]
+    public void TotalsRowShowsCountSumAndAverage()
+    {
+        var g = Grid(new IxvoBex { IdArray = "0:1:2", ValueArray = "C:S:A", MyColor = Color.LightYellow });
+        ShowsTotals(g, "3", 425.0.ToString("N2"), (275 / 3.0).ToString("N2"));
+    }
+
+    // Without the new row every row counts, and prices with decimals are summed.
+    [Fact]
+    public void TotalsTakeDecimalsAndTheLastRowWhenNoRowCanBeAdded()
+    {
+        var g = Grid(new IxvoBex { AllowUserToAddRows = false, IdArray = "0:1", ValueArray = "C:S", MyColor = Color.LightYellow });
+        g.Rows[2].Cells[1].Value = 210.5;
+        ShowsTotals(g, "3", 425.5.ToString("N2"));
     }
 
     [Fact]
