@@ -4,9 +4,9 @@ Partial Public Class 编辑客源
 
     '更新数据(编辑数据--客源)
     Sub update_kehu()
-        ' Saves the edited form back to the house_kehu row whose ID is in column 0 of the grid's
-        ' current row. Nothing is written when Command1 has empty text; that is treated as no
-        ' entry being selected.
+        ' Saves the edited form back to the house_kehu row whose ID is in Command1, the row the
+        ' last click loaded. Nothing is written when Command1 has empty text; that is treated as
+        ' no entry being selected.
         Dim l1
         Dim l2
         Dim l3
@@ -79,9 +79,9 @@ Partial Public Class 编辑客源
 
             '赋值修改的ID号
             Dim gg
-            ' This relies on the search grid keeping [ID] as its first column, even though that
-            ' column is hidden.
-            gg = Me.DataGridViewX1.CurrentRow.Cells(0).Value.ToString
+            ' The id of the client loaded by the last row click, even after the grid's current row
+            ' has moved on or the grid was searched again.
+            gg = Me.Command1.Text
 
 
             Dim str As String

@@ -10,6 +10,8 @@ Partial Public Class 编辑房源
     ''' </summary>
     Private Sub DataGridViewX1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
         Dim topic As Object
+        ' CurrentRow is Nothing when the grid has no rows.
+        If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
         topic = DataGridViewX1.CurrentRow.Cells(0).Value
         Dim cnn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 

@@ -172,6 +172,7 @@ Partial Public Class 编辑客源
     End Sub
     Private Sub ButtonX3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         '删除功能实现
+        If DataGridViewX1.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
         Dim msgandid = DataGridViewX1.CurrentRow.Cells(0).Value
         ' MsgBox returns MsgBoxResult. The comparison with DialogResult.Yes holds because both
         ' enums give Yes the value 6.

@@ -61,6 +61,8 @@ Public Class 客户跟进管理
 
     Private Sub DataGridViewX1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
 
+        ' CurrentRow is Nothing when the grid has no rows.
+        If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
         ' Cells(1) is 客户编号. It is kept on the form so ButtonX2 can pass it to the add form.
         Me.客户编号.Text = DataGridViewX1.CurrentRow.Cells(1).Value
         Dim ID = DataGridViewX1.CurrentRow.Cells(0).Value
@@ -204,6 +206,7 @@ Public Class 客户跟进管理
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
         ' Both ids are read before the confirmation box. CurrentRow must exist in both grids.
+        If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX2.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
         Dim custid = DataGridViewX2.CurrentRow.Cells(5).Value
         Dim result As DialogResult = MsgBox("请确认是否删除该行信息？", MsgBoxStyle.YesNo, "警告")
         Dim cid
@@ -248,6 +251,7 @@ Public Class 客户跟进管理
     ''' Same steps as the context-menu delete. Keep the two in step.
     ''' </summary>
     Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
+        If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX2.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
         Dim custid = DataGridViewX2.CurrentRow.Cells(5).Value
         Dim result As DialogResult = MsgBox("请确认是否删除该行信息？", MsgBoxStyle.YesNo, "警告")
         Dim cid
@@ -288,6 +292,7 @@ Public Class 客户跟进管理
     ''' </summary>
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
 
+        If DataGridViewX2.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
         Dim ID = DataGridViewX2.CurrentRow.Cells(5).Value
         Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         conn.Open()

@@ -126,6 +126,8 @@ Public Class 客源Tests
                    Assert.True(租().All(Function(t) t.ReadOnly And t.Text = ""))
                    f.TextBoxX4.Text = "4"
                    f.ComboBoxEx1.SelectedValue = 来源
+                   '像按方向键那样移到甲那一行（不引发 CellClick）：保存仍写给载入的乙
+                   f.DataGridViewX1.CurrentCell = f.DataGridViewX1.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.ToString() = 甲).Cells(1)
                End Sub)
             Assert.Equal(连接数, 开着的连接数())
             Assert.Equal("成功编辑客源信息", 消息于(Sub() 点击(f, "保存")))
@@ -165,6 +167,11 @@ Public Class 客源Tests
         End Try
         Assert.Equal("请确认是否删除该客户信息|成功删除客户信息", 消息于(Sub() 点击(f, "删除选择行")))
         Assert.Null(客户(编号))
+        '再搜这个客户已搜不到，表格为空
+        Assert.Equal("请先选择行", 消息于(Sub()
+                                        f.ButtonX1.PerformClick()
+                                        点击(f, "删除选择行")
+                                    End Sub))
         执行(Sub() f.Close())
     End Sub
 

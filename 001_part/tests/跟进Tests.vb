@@ -53,6 +53,11 @@ Public Class 跟进Tests
         Dim 编号 = "增跟" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Try
             Dim f = 打开客户(编号)
+            '还没有跟进记录：删除和修改提示先选择行
+            Assert.Equal("请先选择行|请先选择行", 消息于(Sub()
+                                                    点击(f, "删除")
+                                                    点击(f, "修改")
+                                                End Sub))
             Dim 增加 = 取值(Function()
                               Dim 原有 = Application.OpenForms.OfType(Of 增加客户跟进记录)().ToList()
                               f.ButtonX2.PerformClick()
