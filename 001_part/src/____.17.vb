@@ -8,10 +8,11 @@ Partial Public Class 编辑客源
 
     Private Sub DataGridViewX1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
 
+        ' CurrentRow is Nothing when the grid has no rows.
+        If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
         ' A failing statement is skipped and the next one runs, so a box whose assignment fails
         ' keeps the text it had for the previous client. For example, a range value with no "→"
         ' makes arr(1) fail.
-        If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
         On Error Resume Next
         Dim DR As DataGridViewRow
         Dim bh As Object
