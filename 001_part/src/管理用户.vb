@@ -14,7 +14,7 @@ Public Class 管理用户
     ''' <summary>
     ''' Reloads the list with every login_name in users; runs on load and after a delete.
     ''' </summary>
-    Public Sub l()
+    Public Sub 加载用户列表()
         Me.ListViewEx1.Items.Clear()
         Me.ListViewEx1.Columns.Clear()
         Dim ss As String
@@ -42,7 +42,7 @@ Public Class 管理用户
 
     Private Sub 管理用户_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        l()
+        加载用户列表()
     End Sub
 
     Private Sub ListViewEx1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListViewEx1.SelectedIndexChanged
@@ -183,7 +183,7 @@ Public Class 管理用户
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Finally
                 conn.Close()
-                l()
+                加载用户列表()
                 Me.TextBoxX1.Text = ""
                 Me.TextBoxX2.Text = ""
                 Me.TextBoxX3.Text = ""

@@ -41,7 +41,7 @@ Partial Public Class 系统设定
             TextBoxX29.Text = ""
             TextBoxX28.Text = ""
             物业用途.Text = ""
-            l10()
+            加载物业用途列表()
         End Try
     End Sub
 
@@ -53,16 +53,16 @@ Partial Public Class 系统设定
     ''' straight away.
     ''' </summary>
     Private Sub 系统设定_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        l1()
-        l2()
-        l3()
-        l4()
-        l5()
-        l6()
-        l7()
-        l8()
-        l9()
-        l10()
+        加载来源列表()
+        加载状态列表()
+        加载区域列表()
+        加载类型列表()
+        加载装修列表()
+        加载户型列表()
+        加载产权列表()
+        加载客户状态列表()
+        加载物业类别列表()
+        加载物业用途列表()
     End Sub
 
     Private Sub ListViewEx1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewEx1.Click

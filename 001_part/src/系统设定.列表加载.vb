@@ -7,7 +7,7 @@ Partial Public Class 系统设定
     ''' Reloads the property-source list from HOUSE_FROM. Items and columns are cleared first so
     ''' that repeated calls do not stack duplicate rows or columns.
     ''' </summary>
-    Sub l1()
+    Sub 加载来源列表()
         ListViewEx1.Items.Clear()
 
         ListViewEx1.Columns.Clear()
@@ -71,10 +71,10 @@ Partial Public Class 系统设定
     End Sub
 
     ''' <summary>
-    ''' This follows the same load pattern as l1, for statuses from HOUSE_zt. The header text is
+    ''' This follows the same load pattern as 加载来源列表, for statuses from HOUSE_zt. The header text is
     ''' 来源列表 here as well.
     ''' </summary>
-    Sub l2()
+    Sub 加载状态列表()
         ListViewEx2.Items.Clear()
 
         ListViewEx2.Columns.Clear()
@@ -124,9 +124,9 @@ Partial Public Class 系统设定
     End Sub
 
     ''' <summary>
-    ''' This follows the same load pattern as l1, for districts from HOUSE_qy.
+    ''' This follows the same load pattern as 加载来源列表, for districts from HOUSE_qy.
     ''' </summary>
-    Sub l3()
+    Sub 加载区域列表()
         ListViewEx3.Items.Clear()
 
         ListViewEx3.Columns.Clear()
@@ -176,10 +176,10 @@ Partial Public Class 系统设定
     End Sub
 
     ''' <summary>
-    ''' This follows the same load pattern as l1, for property types from HOUSE_lx, with house_id as
+    ''' This follows the same load pattern as 加载来源列表, for property types from HOUSE_lx, with house_id as
     ''' the key.
     ''' </summary>
-    Sub l4()
+    Sub 加载类型列表()
         ListViewEx4.Items.Clear()
 
         ListViewEx4.Columns.Clear()
@@ -226,9 +226,9 @@ Partial Public Class 系统设定
     End Sub
 
     ''' <summary>
-    ''' This follows the same load pattern as l1, for decoration grades from HOUSE_zx.
+    ''' This follows the same load pattern as 加载来源列表, for decoration grades from HOUSE_zx.
     ''' </summary>
-    Sub l5()
+    Sub 加载装修列表()
         ListViewEx5.Items.Clear()
 
         ListViewEx5.Columns.Clear()

@@ -6,7 +6,7 @@ Partial Public Class 系统设定
     ''' Fills ListViewEx6 from house_hx. Items and columns are cleared first, so calling this again
     ''' rebuilds the list instead of adding a second set of columns and rows.
     ''' </summary>
-    Sub l6()
+    Sub 加载户型列表()
         ListViewEx6.Items.Clear()
         ListViewEx6.Columns.Clear()
         '连接数据库
@@ -41,9 +41,9 @@ Partial Public Class 系统设定
         Next
     End Sub
     ''' <summary>
-    ''' Same layout as l6, for house_cq.
+    ''' Same layout as 加载户型列表, for house_cq.
     ''' </summary>
-    Sub l7()
+    Sub 加载产权列表()
         ListViewEx7.Items.Clear()
         ListViewEx7.Columns.Clear()
         '连接数据库
@@ -72,9 +72,9 @@ Partial Public Class 系统设定
         Next
     End Sub
     ''' <summary>
-    ''' Same layout as l6, for house_kh_zt.
+    ''' Same layout as 加载户型列表, for house_kh_zt.
     ''' </summary>
-    Sub l8()
+    Sub 加载客户状态列表()
         ListViewEx8.Items.Clear()
         ListViewEx8.Columns.Clear()
         '连接数据库
@@ -103,9 +103,9 @@ Partial Public Class 系统设定
         Next
     End Sub
     ''' <summary>
-    ''' Same layout as l6, for HOUSE_class, whose columns are classid and class_name.
+    ''' Same layout as 加载户型列表, for HOUSE_class, whose columns are classid and class_name.
     ''' </summary>
-    Sub l9()
+    Sub 加载物业类别列表()
 
         ListViewEx9.Items.Clear()
         ListViewEx9.Columns.Clear()
@@ -135,9 +135,9 @@ Partial Public Class 系统设定
         Next
     End Sub
     ''' <summary>
-    ''' Same layout as l6, for House_purpose.
+    ''' Same layout as 加载户型列表, for House_purpose.
     ''' </summary>
-    Sub l10()
+    Sub 加载物业用途列表()
         ListViewEx10.Items.Clear()
         ListViewEx10.Columns.Clear()
         '连接数据库
@@ -220,7 +220,7 @@ Partial Public Class 系统设定
                     End If
                     If connection.State = ConnectionState.Open Then connection.Close()
                     ' The source list is reloaded so it shows the new row.
-                    l1()
+                    加载来源列表()
                 End Try
 
             End If
@@ -277,7 +277,7 @@ Partial Public Class 系统设定
             TextBoxX2.Text = ""
             TextBoxX3.Text = ""
             来源设定.Text = ""
-            l1()
+            加载来源列表()
 
         End Try
     End If
@@ -321,7 +321,7 @@ Partial Public Class 系统设定
                 TextBoxX2.Text = ""
                 TextBoxX3.Text = ""
                 来源设定.Text = ""
-                l1()
+                加载来源列表()
             End Try
         End If
     End Sub
@@ -368,7 +368,7 @@ Partial Public Class 系统设定
                     TextBoxX5.Text = ""
                     TextBoxX6.Text = ""
                     状态设定.Text = ""
-                    l2()
+                    加载状态列表()
                 End Try
             End If
         End If
@@ -427,7 +427,7 @@ Partial Public Class 系统设定
                         connection.Close()
                     End If
 
-                    l2()
+                    加载状态列表()
                 End Try
             End If
             conn.Close()

@@ -43,7 +43,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            l8()
+            加载客户状态列表()
         End Try
     End Sub
 
@@ -88,7 +88,7 @@ Partial Public Class 系统设定
             Me.TextBoxX23.Text = ""
             Me.TextBoxX22.Text = ""
             Me.客户状态.Text = ""
-            l8()
+            加载客户状态列表()
         End Try
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public Class 系统设定
             Me.TextBoxX23.Text = ""
             Me.TextBoxX22.Text = ""
             客户状态.Text = ""
-            l8()
+            加载客户状态列表()
         End Try
 
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            l9()
+            加载物业类别列表()
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Partial Public Class 系统设定
             Me.TextBoxX26.Text = ""
             Me.TextBoxX25.Text = ""
             Me.物业类别.Text = ""
-            l9()
+            加载物业类别列表()
         End Try
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class 系统设定
             Me.TextBoxX26.Text = ""
             Me.TextBoxX25.Text = ""
             物业类别.Text = ""
-            l9()
+            加载物业类别列表()
         End Try
 
     End Sub
@@ -258,7 +258,7 @@ Partial Public Class 系统设定
             If sqlConnection.State = ConnectionState.Open Then
                 sqlConnection.Close()
             End If
-            l10()
+            加载物业用途列表()
         End Try
     End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class 系统设定
             Me.TextBoxX29.Text = ""
             Me.TextBoxX28.Text = ""
             物业用途.Text = ""
-            l10()
+            加载物业用途列表()
         End Try
     End Sub
 

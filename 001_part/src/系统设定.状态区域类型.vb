@@ -47,7 +47,7 @@ Partial Public Class 系统设定
                     TextBoxX5.Text = ""
                     TextBoxX6.Text = ""
                     状态设定.Text = ""
-                    l2()
+                    加载状态列表()
                 End Try
             End If
             mysqlConnection.Close()
@@ -87,7 +87,7 @@ Partial Public Class 系统设定
                     TextBoxX8.Text = ""
                     TextBoxX9.Text = ""
                     房屋区域.Text = ""
-                    l3()
+                    加载区域列表()
                 End Try
             End If
             mysqlConnection.Close()
@@ -118,7 +118,7 @@ Partial Public Class 系统设定
                 TextBoxX8.Text = ""
                 TextBoxX9.Text = ""
                 房屋区域.Text = ""
-                l3()
+                加载区域列表()
             End Try
         End If
     End Sub
@@ -158,7 +158,7 @@ Partial Public Class 系统设定
                     ' insert connection.
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    l3()
+                    加载区域列表()
                 End Try
             End If
             mysqlConnection.Close()
@@ -195,7 +195,7 @@ Partial Public Class 系统设定
                 Finally
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    l4()
+                    加载类型列表()
                 End Try
             End If
             mysqlConnection.Close()
@@ -235,7 +235,7 @@ Partial Public Class 系统设定
                     TextBoxX11.Text = ""
                     TextBoxX12.Text = ""
                     房屋类型.Text = ""
-                    l4()
+                    加载类型列表()
                 End Try
             End If
             mysqlConnection.Close()
@@ -271,7 +271,7 @@ Partial Public Class 系统设定
                 Finally
                     If mysqlConnection.State = ConnectionState.Open Then mysqlConnection.Close()
                     If sqlCon.State = ConnectionState.Open Then sqlCon.Close()
-                    l5()
+                    加载装修列表()
                 End Try
             End If
             mysqlConnection.Close()

@@ -52,7 +52,7 @@ Partial Public Class 系统设定
                 TextBoxX14.Text = ""
                 TextBoxX15.Text = ""
                 装修标准.Text = ""
-                l5()
+                加载装修列表()
             End Try
         End If
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class 系统设定
             TextBoxX11.Text = ""
             TextBoxX12.Text = ""
             房屋类型.Text = ""
-            l4()
+            加载类型列表()
         End Try
     End Sub
     Sub 删除装修()
@@ -113,7 +113,7 @@ Partial Public Class 系统设定
             TextBoxX14.Text = ""
             TextBoxX15.Text = ""
             装修标准.Text = ""
-            l5()
+            加载装修列表()
         End Try
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class 系统设定
             If conform.State = ConnectionState.Open Then
                 conform.Close()
             End If
-            l6()
+            加载户型列表()
         End Try
     End Sub
     ''' <summary>
@@ -212,7 +212,7 @@ Partial Public Class 系统设定
                 TextBoxX17.Text = ""
                 TextBoxX18.Text = ""
                 户型.Text = ""
-                l6()
+                加载户型列表()
             End Try
         End If
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class 系统设定
             TextBoxX17.Text = ""
             TextBoxX18.Text = ""
             户型.Text = ""
-            l6()
+            加载户型列表()
         End Try
     End Sub
     Sub 添加产权()
@@ -282,7 +282,7 @@ Partial Public Class 系统设定
             If conform.State = ConnectionState.Open Then
                 conform.Close()
             End If
-            l7()
+            加载产权列表()
         End Try
     End Sub
     Sub 编辑产权()
@@ -333,7 +333,7 @@ Partial Public Class 系统设定
                 TextBoxX20.Text = ""
                 TextBoxX21.Text = ""
                 Command1.Text = ""
-                l7()
+                加载产权列表()
             End Try
         End If
     End Sub
@@ -363,7 +363,7 @@ Partial Public Class 系统设定
             TextBoxX20.Text = ""
             TextBoxX21.Text = ""
             Command1.Text = ""
-            l7()
+            加载产权列表()
         End Try
     End Sub
 End Class

@@ -25,7 +25,7 @@ Partial Public Class 编辑房源
         reader = cmd.ExecuteReader()
         ' Only the first returned row is used.
         If reader.Read() Then
-            ' Command9 carries the loaded listing's id. de() deletes by this value and treats an
+            ' Command9 carries the loaded listing's id. 删除房源() deletes by this value and treats an
             ' empty text as nothing selected.
             Command9.Text = reader("id")
             ' A DBNull cannot be converted to String, so every nullable column is checked before
@@ -494,7 +494,7 @@ Partial Public Class 编辑房源
     ''' <summary>
     ''' Deletes the listing whose id is held in Command9, only after the user confirms with Yes.
     ''' </summary>
-    Sub de()
+    Sub 删除房源()
         If Command9.Text = "" Then
             MessageBox.Show("请选择要删除的条目")
         Else
@@ -527,7 +527,7 @@ Partial Public Class 编辑房源
                     ' deleting the same id again.
                     Command9.Text = ""
 
-                    se()
+                    搜索房源()
                 End Try
             End If
 

@@ -65,7 +65,7 @@ Partial Public Class 编辑房源
                     myConnection.Close()
                 End If
                 Command9.Text = ""
-                se()
+                搜索房源()
             End Try
             Exit Sub
 
@@ -130,7 +130,7 @@ Partial Public Class 编辑房源
                     myConnection.Close()
                 End If
                 Command9.Text = ""
-                se()
+                搜索房源()
             End Try
             Exit Sub
         End If
@@ -274,6 +274,6 @@ Partial Public Class 编辑房源
     End Sub
 
     Private Sub ButtonX3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
-        de()
+        删除房源()
     End Sub
 End Class

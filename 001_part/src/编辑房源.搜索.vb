@@ -5,7 +5,7 @@ Partial Public Class 编辑房源
     ''' <summary>
     ''' Reloads the grid; the full list is unordered, while search results are newest id first.
     ''' </summary>
-    Public Sub se()
+    Public Sub 搜索房源()
 
         ' Only an exactly empty box lists everything. Spaces alone take the search branch.
         If TextBoxX1.Text = "" Then '在文本一检测到没有输入显示全部信息。
@@ -48,7 +48,7 @@ Partial Public Class 编辑房源
     End Sub
 
     Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX1.Click
-        se()
+        搜索房源()
     End Sub
 
 End Class
