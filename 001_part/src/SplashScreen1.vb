@@ -26,7 +26,7 @@ Public NotInheritable Class SplashScreen1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Command1's text is the tick counter, starting at "1"; at the default 100 ms interval
         ' "18" arrives after 17 ticks, about 1.7 s.
-        Command1.Text = Val(Command1.Text) + Val("1")
+        Command1.Text = Val(Command1.Text) + 1
         If Command1.Text = "5" Then
             LabelX1.Text = "数据库连接成功" & Chr(10) & "系统正在初始化请稍候"
         ElseIf Command1.Text = "13" Then

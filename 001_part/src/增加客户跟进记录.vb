@@ -56,7 +56,7 @@ Public Class 增加客户跟进记录
                         mainConn.Close()
                     End If
 
-                    Dim aa As New 客户跟进管理
+                    Dim form As New 客户跟进管理
 
 
                     '第一步-------------准备连接数据库--------------------------------------
@@ -78,11 +78,11 @@ Public Class 增加客户跟进记录
                     sqlDataAdapter1.Fill(dataTable1)
 
                     '第五步-------------将新的数据显示在界面上-----------------------
-                    aa.DataGridViewX2.DataSource = dataTable1
+                    form.DataGridViewX2.DataSource = dataTable1
                     ' Indexes follow the SELECT column order: 0 is 跟进时间 and 3 is 跟进内容, so
                     ' reordering the SELECT shifts these widths onto other columns.
-                    aa.DataGridViewX2.Columns.Item(0).Width = 200
-                    aa.DataGridViewX2.Columns.Item(3).Width = 300
+                    form.DataGridViewX2.Columns.Item(0).Width = 200
+                    form.DataGridViewX2.Columns.Item(3).Width = 300
 
                     '第六步----------关闭数据库----------------------------------------
                     sqlConnection1.Close()

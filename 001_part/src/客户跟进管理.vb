@@ -11,10 +11,10 @@ Public Class 客户跟进管理
             Dim conn As New SqlClient.SqlConnection
             conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
             conn.Open()
-            Dim cccc As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU]", conn)
-            Dim dataset As New DataTable
-            cccc.Fill(dataset)
-            DataGridViewX1.DataSource = dataset
+            Dim da As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU]", conn)
+            Dim table As New DataTable
+            da.Fill(table)
+            DataGridViewX1.DataSource = table
             ' Column 0 is ID. It is hidden but kept because CellClick reads it from Cells(0).
             DataGridViewX1.Columns(0).Visible = False
             conn.Close()
@@ -26,22 +26,22 @@ Public Class 客户跟进管理
             ' may span a column boundary. For example, 来源 "中介" + 状态 "有效" gives "中介有效", which
             ' matches "介有". With SQL Server's default null concatenation, a NULL in any of these
             ' columns makes the whole string NULL, so that row never matches.
-            Dim cccc As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [客户编号] desc ", conn)
-            cccc.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
-            Dim dataset As New DataTable
-            cccc.Fill(dataset)
-            DataGridViewX1.DataSource = dataset
+            Dim da As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [客户编号] desc ", conn)
+            da.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
+            Dim table As New DataTable
+            da.Fill(table)
+            DataGridViewX1.DataSource = table
             DataGridViewX1.Columns(0).Visible = False
             conn.Close()
         ElseIf CheckBoxX3.Checked = True Then
             Dim conn As New SqlClient.SqlConnection
             conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
             conn.Open()
-            Dim cccc As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [id] desc ", conn)
-            cccc.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
-            Dim dataset As New DataTable
-            cccc.Fill(dataset)
-            DataGridViewX1.DataSource = dataset
+            Dim da As New SqlClient.SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [id] desc ", conn)
+            da.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
+            Dim table As New DataTable
+            da.Fill(table)
+            DataGridViewX1.DataSource = table
             DataGridViewX1.Columns(0).Visible = False
             conn.Close()
         End If
@@ -70,11 +70,11 @@ Public Class 客户跟进管理
         conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
         conn.Open()
         ' Follow-up notes are looked up by comparing 对应客户编号 with this customer's 客户编号.
-        Dim ccc As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @id", conn)
-        ccc.SelectCommand.Parameters.AddWithValue("@id", Me.客户编号.Text)
-        Dim dataset As New DataTable
-        ccc.Fill(dataset)
-        DataGridViewX2.DataSource = dataset
+        Dim da As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @id", conn)
+        da.SelectCommand.Parameters.AddWithValue("@id", Me.客户编号.Text)
+        Dim table As New DataTable
+        da.Fill(table)
+        DataGridViewX2.DataSource = table
         ' These indices follow the SELECT order: 0 跟进时间, 3 跟进内容, 5 id. The edit, view and delete
         ' handlers read the id from Cells(5), so reordering the SELECT breaks them.
         Me.DataGridViewX2.Columns(0).Width = 200
@@ -207,7 +207,7 @@ Public Class 客户跟进管理
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
         ' Both ids are read before the confirmation box. CurrentRow must exist in both grids.
         If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX2.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
-        Dim custid = DataGridViewX2.CurrentRow.Cells(5).Value
+        Dim gjid = DataGridViewX2.CurrentRow.Cells(5).Value
         Dim result As DialogResult = MsgBox("请确认是否删除该行信息？", MsgBoxStyle.YesNo, "警告")
         Dim cid
         ' The list is reloaded by 客户编号 from Cells(1), while CellClick loads it by the ID column.
@@ -215,12 +215,12 @@ Public Class 客户跟进管理
         If result = Windows.Forms.DialogResult.Yes Then
             Dim conn1 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             Dim cmd1 As New SqlCommand("delete from [house_khgj] where [id] = @id", conn1)
-            cmd1.Parameters.AddWithValue("@id", Convert.ToString(custid))
+            cmd1.Parameters.AddWithValue("@id", Convert.ToString(gjid))
 
             Try
                 conn1.Open()
                 ' ExecuteReader runs the DELETE as soon as it is called. The reader is not read.
-                Dim reader = cmd1.ExecuteReader()
+                cmd1.ExecuteReader()
                 MessageBox.Show("删除成功")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -233,11 +233,11 @@ Public Class 客户跟进管理
 
                 conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
                 conn.Open()
-                Dim ccc As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @cid", conn)
-                ccc.SelectCommand.Parameters.AddWithValue("@cid", Convert.ToString(cid))
-                Dim dataset As New DataTable
-                ccc.Fill(dataset)
-                DataGridViewX2.DataSource = dataset
+                Dim da As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @cid", conn)
+                da.SelectCommand.Parameters.AddWithValue("@cid", Convert.ToString(cid))
+                Dim table As New DataTable
+                da.Fill(table)
+                DataGridViewX2.DataSource = table
                 Me.DataGridViewX2.Columns(0).Width = 200
                 Me.DataGridViewX2.Columns(3).Width = 300
                 Me.DataGridViewX2.Columns(5).Visible = False
@@ -252,18 +252,18 @@ Public Class 客户跟进管理
     ''' </summary>
     Private Sub ButtonX4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX4.Click
         If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX2.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
-        Dim custid = DataGridViewX2.CurrentRow.Cells(5).Value
+        Dim gjid = DataGridViewX2.CurrentRow.Cells(5).Value
         Dim result As DialogResult = MsgBox("请确认是否删除该行信息？", MsgBoxStyle.YesNo, "警告")
         Dim cid
         cid = DataGridViewX1.CurrentRow.Cells(1).Value
         If result = Windows.Forms.DialogResult.Yes Then
             Dim conn1 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             Dim cmd1 As New SqlCommand("delete from [house_khgj] where [id] = @id", conn1)
-            cmd1.Parameters.AddWithValue("@id", Convert.ToString(custid))
+            cmd1.Parameters.AddWithValue("@id", Convert.ToString(gjid))
 
             Try
                 conn1.Open()
-                Dim reader = cmd1.ExecuteReader()
+                cmd1.ExecuteReader()
                 MessageBox.Show("删除成功")
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -274,11 +274,11 @@ Public Class 客户跟进管理
 
                 conn.ConnectionString = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
                 conn.Open()
-                Dim ccc As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @cid", conn)
-                ccc.SelectCommand.Parameters.AddWithValue("@cid", Convert.ToString(cid))
-                Dim dataset As New DataTable
-                ccc.Fill(dataset)
-                DataGridViewX2.DataSource = dataset
+                Dim da As New SqlClient.SqlDataAdapter("SELECT [跟进时间],[跟进人员] ,[跟进方式],[跟进内容],[跟进状态],[id] FROM [house_khgj] where  对应客户编号= @cid", conn)
+                da.SelectCommand.Parameters.AddWithValue("@cid", Convert.ToString(cid))
+                Dim table As New DataTable
+                da.Fill(table)
+                DataGridViewX2.DataSource = table
                 Me.DataGridViewX2.Columns(0).Width = 200
                 Me.DataGridViewX2.Columns(3).Width = 300
                 Me.DataGridViewX2.Columns(5).Visible = False

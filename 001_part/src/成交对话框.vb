@@ -18,17 +18,13 @@ Public Class 成交对话框
     End Sub
 
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
-        Dim l由SQL语句创建连接对象 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        l由SQL语句创建连接对象.Open()
-        Dim MyConnect As SqlConnection
+        Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        conn.Open()
         Dim sqlcom As SqlCommand
-        Dim dpSet As DataSet
-        Dim sChoice As String
-        Dim MyDataAdapter As SqlDataAdapter
         Dim DataReader As SqlDataReader
         ' The lookup uses the combo's text, so a typed code works as well as a picked one. Only
         ' the first matching row is read.
-        sqlcom = New SqlCommand("select * from [house_kehu] where [客户编号] = @kehuid ", l由SQL语句创建连接对象)
+        sqlcom = New SqlCommand("select * from [house_kehu] where [客户编号] = @kehuid ", conn)
         sqlcom.Parameters.AddWithValue("@kehuid", ComboBoxEx2.Text)
         DataReader = sqlcom.ExecuteReader
         If DataReader.Read = True Then
@@ -52,15 +48,15 @@ Public Class 成交对话框
     ''' itself.
     ''' </summary>
     Private Sub 成交对话框_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i由SQL语句创建连接对象 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim I由SQL语句创建 As String = "select * from HOUSE_kehu"
-        Dim i由SQL语言中产生 As DataSet = New DataSet '创建dataset     
-        Dim DataAdapter As New SqlDataAdapter(I由SQL语句创建, i由SQL语句创建连接对象)
-        DataAdapter.Fill(i由SQL语言中产生, "dw") '从SQL语句中生产数据集
-        Me.ComboBoxEx2.DataSource = i由SQL语言中产生.Tables(0)
+        Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim sql As String = "select * from HOUSE_kehu"
+        Dim ds As DataSet = New DataSet '创建dataset     
+        Dim DataAdapter As New SqlDataAdapter(sql, conn)
+        DataAdapter.Fill(ds, "dw") '从SQL语句中生产数据集
+        Me.ComboBoxEx2.DataSource = ds.Tables(0)
         Me.ComboBoxEx2.DisplayMember = "客户编号"
         Me.ComboBoxEx2.ValueMember = "客户编号"
-        i由SQL语言中产生 = Nothing
+        ds = Nothing
         DataAdapter = Nothing
     End Sub
 
@@ -127,7 +123,7 @@ Public Class 成交对话框
             End If
             ' Royalty is the commission total times the percentage over 100. For example, 3000 and
             ' 1.5 give 45. Val reads an empty or non-numeric box as 0.
-            TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / Val("100")
+            TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / 100
         End If
     End Sub
 
@@ -141,7 +137,7 @@ Public Class 成交对话框
             MessageBox.Show("请输入提成比例")
             Exit Sub
         End If
-        TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / Val("100")
+        TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / 100
     End Sub
 
     Private Sub TextBoxX16_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX16.KeyPress
@@ -162,7 +158,7 @@ Public Class 成交对话框
             MessageBox.Show("请输入提成比例")
             Exit Sub
         End If
-        TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / Val("100")
+        TextBoxX16.Text = Val(TextBoxX14.Text) * Val(TextBoxX15.Text) / 100
     End Sub
 
     Private Sub TextBoxX13_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX13.KeyPress
@@ -187,68 +183,68 @@ Public Class 成交对话框
         Else
             business = "出售"
         End If
-        Dim iID = TextBoxX1.Text
-        Dim iAddr = TextBoxX2.Text
+        Dim houseID = TextBoxX1.Text
+        Dim propertyName = TextBoxX2.Text
         Dim iOwnerName = TextBoxX3.Text
-        Dim iPhone2 = ComboBoxEx2.Text
-        Dim kehuXing = TextBoxX6.Text
-        Dim iPhone = TextBoxX7.Text
-        Dim idate = TextBoxX8.Text
-        Dim iaddress = TextBoxX9.Text
-        Dim purchase = TextBoxX10.Text
+        Dim kehuID = ComboBoxEx2.Text
+        Dim kehuName = TextBoxX6.Text
+        Dim mobile = TextBoxX7.Text
+        Dim phone = TextBoxX8.Text
+        Dim address = TextBoxX9.Text
+        Dim contractNo = TextBoxX10.Text
         ' The price is stored with its unit label, for example "2500" plus "元/月" gives "2500元/月".
-        Dim paymenet = TextBoxX13.Text + LabelX21.Text
+        Dim price = TextBoxX13.Text + LabelX21.Text
         ' A payment mode must be chosen before saving; with no selection nothing is saved.
         If ComboBoxEx1.SelectedItem Is Nothing Then MessageBox.Show("请选择付款方式", "警告") : Exit Sub
         Dim paymentmode = ComboBoxEx1.SelectedItem.ToString
         Dim kehuCommission = TextBoxX11.Text
         Dim ownerCommission = TextBoxX12.Text
-        Dim Caommissiontotal = TextBoxX14.Text
+        Dim commissionTotal = TextBoxX14.Text
         ' For example, "1.5" is stored as "1.5%".
         Dim royaltyproportion = TextBoxX15.Text & "%"
         Dim royalty = TextBoxX16.Text
         Dim DueDate = DateTimeInput1.Value
         Dim remark = TextBoxX17.Text
-        Dim userid = 登陆用户记录.真实姓名
+        Dim staffName = 登陆用户记录.真实姓名
         Dim settime = DateTimeInput2.Value
 
         Dim strSql As String
         '----------------------增加的SQL语句
         strSql = "insert house_cj(成交类型,房源编号, 物业名称, 业主名称, " & " 客户编号, 客户姓名 , 联系手机 , 联系电话, 联系地址, 合同编号, 交易价格," & " 付款方式 , 客户佣金 , 业主佣金 , 佣金总额  ," & " 提成比例 , 提成总额 , 到期日期, 备注 , 成交员工,成交时间)" & "values(@business,@iID,@iAddr,@iOwnerName,@iPhone2,@kehuXing,@iPhone,@idate,@iaddress,@purchase,@paymenet,@paymentmode,@kehuCommission,@ownerCommission,@Caommissiontotal,@royaltyproportion,@royalty,@DueDate,@remark,@userid,@settime)" '插入语句的变量
-        Dim l创建SQL语句连接对象 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim l由SQL语句创建 As New SqlCommand(strSql, l创建SQL语句连接对象)
-        l由SQL语句创建.Parameters.AddWithValue("@business", business)
-        l由SQL语句创建.Parameters.AddWithValue("@iID", iID)
-        l由SQL语句创建.Parameters.AddWithValue("@iAddr", iAddr)
-        l由SQL语句创建.Parameters.AddWithValue("@iOwnerName", iOwnerName)
-        l由SQL语句创建.Parameters.AddWithValue("@iPhone2", iPhone2)
-        l由SQL语句创建.Parameters.AddWithValue("@kehuXing", kehuXing)
-        l由SQL语句创建.Parameters.AddWithValue("@iPhone", iPhone)
-        l由SQL语句创建.Parameters.AddWithValue("@idate", idate)
-        l由SQL语句创建.Parameters.AddWithValue("@iaddress", iaddress)
-        l由SQL语句创建.Parameters.AddWithValue("@purchase", purchase)
-        l由SQL语句创建.Parameters.AddWithValue("@paymenet", paymenet)
-        l由SQL语句创建.Parameters.AddWithValue("@paymentmode", paymentmode)
-        l由SQL语句创建.Parameters.AddWithValue("@kehuCommission", kehuCommission)
-        l由SQL语句创建.Parameters.AddWithValue("@ownerCommission", ownerCommission)
-        l由SQL语句创建.Parameters.AddWithValue("@Caommissiontotal", Caommissiontotal)
-        l由SQL语句创建.Parameters.AddWithValue("@royaltyproportion", royaltyproportion)
-        l由SQL语句创建.Parameters.AddWithValue("@royalty", royalty)
+        Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim cmd As New SqlCommand(strSql, conn)
+        cmd.Parameters.AddWithValue("@business", business)
+        cmd.Parameters.AddWithValue("@iID", houseID)
+        cmd.Parameters.AddWithValue("@iAddr", propertyName)
+        cmd.Parameters.AddWithValue("@iOwnerName", iOwnerName)
+        cmd.Parameters.AddWithValue("@iPhone2", kehuID)
+        cmd.Parameters.AddWithValue("@kehuXing", kehuName)
+        cmd.Parameters.AddWithValue("@iPhone", mobile)
+        cmd.Parameters.AddWithValue("@idate", phone)
+        cmd.Parameters.AddWithValue("@iaddress", address)
+        cmd.Parameters.AddWithValue("@purchase", contractNo)
+        cmd.Parameters.AddWithValue("@paymenet", price)
+        cmd.Parameters.AddWithValue("@paymentmode", paymentmode)
+        cmd.Parameters.AddWithValue("@kehuCommission", kehuCommission)
+        cmd.Parameters.AddWithValue("@ownerCommission", ownerCommission)
+        cmd.Parameters.AddWithValue("@Caommissiontotal", commissionTotal)
+        cmd.Parameters.AddWithValue("@royaltyproportion", royaltyproportion)
+        cmd.Parameters.AddWithValue("@royalty", royalty)
         ' Both dates are sent as strings in the current culture's format.
-        l由SQL语句创建.Parameters.AddWithValue("@DueDate", CStr(DueDate))
-        l由SQL语句创建.Parameters.AddWithValue("@remark", remark)
+        cmd.Parameters.AddWithValue("@DueDate", CStr(DueDate))
+        cmd.Parameters.AddWithValue("@remark", remark)
         ' Appending "" turns a Nothing name into an empty string.
-        l由SQL语句创建.Parameters.AddWithValue("@userid", userid & "")
-        l由SQL语句创建.Parameters.AddWithValue("@settime", CStr(settime))
+        cmd.Parameters.AddWithValue("@userid", staffName & "")
+        cmd.Parameters.AddWithValue("@settime", CStr(settime))
         Try
-            l由SQL语句创建.Connection.Open() '创建并打开SQL连接
-            l由SQL语句创建.ExecuteNonQuery() '执行SQL
+            cmd.Connection.Open() '创建并打开SQL连接
+            cmd.ExecuteNonQuery() '执行SQL
         Catch ex As Exception
             MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Finally
-            If l创建SQL语句连接对象.State = ConnectionState.Open Then
-                l创建SQL语句连接对象.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
         End Try
             '----------------------更新的SQL语句
@@ -262,9 +258,9 @@ Public Class 成交对话框
             MyConnection2 = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             MyCommand2 = New SqlCommand(strSql2, MyConnection2)
             MyCommand2.Parameters.AddWithValue("@settime", CStr(settime))
-            MyCommand2.Parameters.AddWithValue("@purchase", purchase)
+            MyCommand2.Parameters.AddWithValue("@purchase", contractNo)
             MyCommand2.Parameters.AddWithValue("@kehuName", TextBoxX6.Text)
-            MyCommand2.Parameters.AddWithValue("@kehuID", iPhone2)
+            MyCommand2.Parameters.AddWithValue("@kehuID", kehuID)
             MyCommand2.Parameters.AddWithValue("@houseID", TextBoxX1.Text)
             '----------------------使用Try-Catch-Finally语句处理错误
             Try

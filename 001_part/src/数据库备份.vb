@@ -19,13 +19,12 @@ Public Class 数据库备份
             Return
         End If
         Dim filename As String = TextBoxX1.Text
-        Dim mydatabase As String = My.Settings.datebase
         ' The path is opened by the SQL Server service, so it must be valid on the server machine.
         Dim sql As String = "use master;backup database @mydatabase to disk = @myfilename;"
         Dim sqlcon As New SqlConnection("server=" + sqlserverurl + ";UID=" + uid + ";PWD=" + pwd + "; database=" + database + "")
         Dim sqlcom As New SqlCommand(sql, sqlcon)
         sqlcom.Parameters.Add("@mydatabase", SqlDbType.Char)
-        sqlcom.Parameters("@mydatabase").Value = mydatabase
+        sqlcom.Parameters("@mydatabase").Value = database
         sqlcom.Parameters.Add("@myfilename", SqlDbType.Char)
         sqlcom.Parameters("@myfilename").Value = filename
         ' A backup runs as long as the database's size needs; the default 30 s would abort it.

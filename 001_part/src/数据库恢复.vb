@@ -21,14 +21,13 @@ Public Class 数据库恢复
             Return
         End If
         Dim filename As String = TextBoxX1.Text
-        Dim mydatabase As String = database
         ' A restore fails while any session uses the database; use master moves this connection
         ' off it, but other open windows can still block it.
         Dim sql As String = "use master;restore database @mydatabase from disk = @myfilename;"
         Dim sqlcon As New SqlConnection("server=" + sqlserverurl + ";UID=" + uid + ";PWD=" + pwd + "; database=" + database + "")
         Dim sqlcom As New SqlCommand(sql, sqlcon)
         sqlcom.Parameters.Add("@mydatabase", SqlDbType.Char)
-        sqlcom.Parameters("@mydatabase").Value = mydatabase
+        sqlcom.Parameters("@mydatabase").Value = database
         sqlcom.Parameters.Add("@myfilename", SqlDbType.Char)
         sqlcom.Parameters("@myfilename").Value = filename
         ' A restore runs as long as the database's size needs; the default 30 s would abort it.

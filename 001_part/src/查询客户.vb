@@ -20,7 +20,7 @@ Public Class 查询客户
             ' The unfiltered list has no ORDER BY, so neither sort option applies here.
             Dim dataAdapter = New SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU]", sc)
             Dim dataTable = New DataTable()
-            Dim dataSet = dataAdapter.Fill(dataTable)
+            dataAdapter.Fill(dataTable)
             DataGridViewX1.DataSource = dataTable
             ' Column 0 is [ID]. It is hidden but kept, because CellClick reads the customer key
             ' from Cells(0).
@@ -42,7 +42,7 @@ Public Class 查询客户
                 Dim dataAdapter = New SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [客户编号] desc ", sc)
                 dataAdapter.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
                 Dim dataTable = New DataTable()
-                Dim dataSet = dataAdapter.Fill(dataTable)
+                dataAdapter.Fill(dataTable)
                 DataGridViewX1.DataSource = dataTable
                 DataGridViewX1.Columns(0).Visible = False
 
@@ -57,7 +57,7 @@ Public Class 查询客户
                 Dim dataAdapter = New SqlDataAdapter("SELECT [ID],[客户编号] ,[来源],[状态],[物业名称],[物业用途] ,[物业类别],[装修程度],[所在区域],[需求状态]  FROM [HOUSE_KEHU] where [客户编号]+[来源]+[状态]+[物业名称]+[物业用途]+[物业类别]+[装修程度]+[所在区域]+[需求状态] like '%' + @keyword + '%'  order by [id] desc ", sc)
                 dataAdapter.SelectCommand.Parameters.AddWithValue("@keyword", TextBoxX1.Text)
                 Dim dataTable = New DataTable()
-                Dim dataSet = dataAdapter.Fill(dataTable)
+                dataAdapter.Fill(dataTable)
                 DataGridViewX1.DataSource = dataTable
                 DataGridViewX1.Columns(0).Visible = False
 

@@ -90,8 +90,7 @@ Public Class 查询成交楼盘
             Else
                 DateTimeInput3.ValueObject = v_dr.Item("成交时间")
             End If
-            Dim objdata
-            objdata = v_dr.Item("客户编号")
+            Dim kehuID = v_dr.Item("客户编号")
 
             ' 房源编号, 客户编号 and 成交对应合同号 are assigned without the DBNull check, so the house row must
             ' have all three set.
@@ -105,7 +104,7 @@ Public Class 查询成交楼盘
             conn1.Open()
             Dim v_cmd1 As SqlCommand '定义命令行变量 
             v_cmd1 = New SqlCommand("select * from house_kehu where 客户编号 =@kehu", conn1)
-            v_cmd1.Parameters.AddWithValue("@kehu", objdata)
+            v_cmd1.Parameters.AddWithValue("@kehu", kehuID)
             Dim v_dr1 As SqlDataReader '定义查询语句变量
 
             v_dr1 = v_cmd1.ExecuteReader() ' 运行数据库查询语句
@@ -146,7 +145,7 @@ Public Class 查询成交楼盘
             Dim v_cmd2 As SqlCommand '定义命令行变量 
             ' The contract of this deal: this customer's row for the clicked listing.
             v_cmd2 = New SqlCommand("select * from house_cj where 客户编号 =@kehu and 房源编号 =@fangyuan", conn2)
-            v_cmd2.Parameters.AddWithValue("@kehu", objdata)
+            v_cmd2.Parameters.AddWithValue("@kehu", kehuID)
             v_cmd2.Parameters.AddWithValue("@fangyuan", TextBoxX1.Text)
             Dim v_dr2 As SqlDataReader '定义查询语句变量
 

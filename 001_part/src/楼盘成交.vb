@@ -70,11 +70,11 @@ Public Class 楼盘成交
             MessageBox.Show("请先选择行")
         Else
             '转到签约成交窗口
-            Dim sss = DataGridViewX1.CurrentRow.Cells(1).Value
+            Dim houseNo = DataGridViewX1.CurrentRow.Cells(1).Value
             Dim con As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             con.Open()
             Dim cmd As New SqlCommand("select * from [house] where [房源编号] = @number ", con)
-            cmd.Parameters.AddWithValue("@number", sss)
+            cmd.Parameters.AddWithValue("@number", houseNo)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             If dr.Read = True Then
                 Dim form = New 成交对话框
@@ -121,13 +121,13 @@ Public Class 楼盘成交
         'datagridview行点击单元格事件
         ' A click on the header of an empty grid has no current row and loads nothing.
         If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
-        Dim sss = DataGridViewX1.CurrentRow.Cells(0).Value
+        Dim id = DataGridViewX1.CurrentRow.Cells(0).Value
         '查找表
         Dim con As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         con.Open()
         Dim cmd As New SqlCommand("SELECT *  FROM house where [id] = @id", con)
         ' A cell holding Nothing is sent as NULL, which matches no id, so the error branch runs.
-        cmd.Parameters.AddWithValue("@id", If(sss, DBNull.Value))
+        cmd.Parameters.AddWithValue("@id", If(id, DBNull.Value))
         Dim dr As SqlDataReader = cmd.ExecuteReader
         If dr.Read = True Then
 
@@ -230,11 +230,11 @@ Public Class 楼盘成交
         If DataGridViewX1.CurrentRow Is Nothing OrElse DataGridViewX1.CurrentRow.Cells(1).Value = "" Then
             MessageBox.Show("请先选择行")
         Else
-            Dim sss = DataGridViewX1.CurrentRow.Cells(1).Value
+            Dim houseNo = DataGridViewX1.CurrentRow.Cells(1).Value
             Dim con As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             con.Open()
             Dim cmd As New SqlCommand("select * from [house_cj] where [房源编号] = @number ", con)
-            cmd.Parameters.AddWithValue("@number", sss)
+            cmd.Parameters.AddWithValue("@number", houseNo)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             If dr.Read = True Then
                 Dim form = New 查看签约情况
@@ -253,13 +253,9 @@ Public Class 楼盘成交
                 form.TextBoxX11.Text = dr.Item("客户佣金")
                 form.TextBoxX12.Text = dr.Item("业主佣金")
                 form.TextBoxX14.Text = dr.Item("佣金总额")
-                Dim permitted As Boolean = False
-                Dim strchar As Object
-                strchar = dr.Item("提成比例")
-                permitted = True
                 ' Keeps only the part before the percent sign, e.g. "5%" gives "5".
-                Dim log = Split(strchar, "%")
-                form.TextBoxX15.Text = log(0)
+                Dim ratio = Split(dr.Item("提成比例"), "%")
+                form.TextBoxX15.Text = ratio(0)
                 form.TextBoxX16.Text = dr.Item("提成总额")
                 form.DateTimeInput1.Value = dr.Item("到期日期")
                 form.TextBoxX17.Text = dr.Item("备注")

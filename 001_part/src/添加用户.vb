@@ -22,13 +22,11 @@ Public Class 添加用户
             MessageBox.Show("非法用户，密码中不能含有符号")
             Exit Sub
         End If
-        Dim Quanxion As Object = ""
         ' Each slot's position follows the checkbox number: 111 is slot 1 and 128 is slot 18. Slot
         ' 10 is always "Y" and slots 12-14 and 16 are always "n", so all 18 slots keep their
         ' places.
-        Quanxion = CheckBoxX111.CheckValue + "," + CheckBoxX112.CheckValue + "," + CheckBoxX113.CheckValue + "," + CheckBoxX114.CheckValue + "," + CheckBoxX115.CheckValue + "," + CheckBoxX116.CheckValue + "," + CheckBoxX117.CheckValue + "," + CheckBoxX118.CheckValue + "," + CheckBoxX119.CheckValue + "," + "Y" + "," + CheckBoxX121.CheckValue + "," + "n" + "," + "n" + "," + "n" + "," + CheckBoxX125.CheckValue + "," + "n" + "," + CheckBoxX127.CheckValue + "," + CheckBoxX128.CheckValue + ""
-        Dim pwda As String = ""
-        pwda = mySHA(TextBoxX2.Text)
+        Dim quanxian As String = CheckBoxX111.CheckValue + "," + CheckBoxX112.CheckValue + "," + CheckBoxX113.CheckValue + "," + CheckBoxX114.CheckValue + "," + CheckBoxX115.CheckValue + "," + CheckBoxX116.CheckValue + "," + CheckBoxX117.CheckValue + "," + CheckBoxX118.CheckValue + "," + CheckBoxX119.CheckValue + "," + "Y" + "," + CheckBoxX121.CheckValue + "," + "n" + "," + "n" + "," + "n" + "," + CheckBoxX125.CheckValue + "," + "n" + "," + CheckBoxX127.CheckValue + "," + CheckBoxX128.CheckValue + ""
+        Dim pwda As String = mySHA(TextBoxX2.Text)
         If TextBoxX3.Text = "" Then
             MessageBox.Show("用户名不能为空")
             Exit Sub
@@ -42,7 +40,7 @@ Public Class 添加用户
         Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         Dim sqlcmd As New SqlCommand(sqlstring, conn)
         sqlcmd.Parameters.AddWithValue("@login_name", TextBoxX3.Text)
-        sqlcmd.Parameters.AddWithValue("@login_quanxian", CStr(Quanxion))
+        sqlcmd.Parameters.AddWithValue("@login_quanxian", quanxian)
         sqlcmd.Parameters.AddWithValue("@login_password", pwda)
         sqlcmd.Parameters.AddWithValue("@login_username", TextBoxX1.Text)
         Try

@@ -76,9 +76,6 @@ Public Class 父窗体
         ' The reminder time must equal this string to the second. A reminder is caught only while
         ' the current second matches, so a tick must land inside that second.
         nowtime = Format(Now, "yyyy-MM-dd HH:mm:ss")
-        Dim pass As String
-        pass = 索唐加密.mySHA(Form1.TextBoxX2.Text)
-
         Dim sqlconnection3 As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
         sqlconnection3.Open()
         Cmd1 = New SqlCommand("select * from [house_khgj] where 是否提醒='True' and 跟进状态='跟进中' and 提醒时间=@nowtime", sqlconnection3)

@@ -49,8 +49,6 @@ Module 登陆模块
             '读取登陆用户的权限功能列表
             Dim 字符串 = _rd("login_quanxian")
             Dim 权限分离
-            Dim tmpbool As Boolean
-            tmpbool = True
             '-----------------------------------
             权限分离 = Split(字符串, ",")
             If 权限分离(0) = "Y" Then

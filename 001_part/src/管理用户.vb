@@ -70,9 +70,7 @@ Public Class 管理用户
             ' login_quanxian is a comma list where only "Y" counts as granted. CheckBoxX1nn reads
             ' field nn-111, so field 14 maps to CheckBoxX125 and field 17 to CheckBoxX128. Fields
             ' 11 to 13 and 15 have no checkbox here.
-            Dim str As String = quanxian_yuanshi
-            Dim c = True
-            Dim op = Split(str, ",")
+            Dim op = Split(quanxian_yuanshi, ",")
 
             If op(0) = "Y" Then
                 Me.CheckBoxX111.Checked = True
@@ -174,10 +172,9 @@ Public Class 管理用户
             Dim conn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
             Dim cmd As New SqlCommand("delete from [users] where [login_name] = @login_name", conn)
             cmd.Parameters.AddWithValue("@login_name", deleteKeyinfo)
-            Dim dr2 As SqlDataReader
             Try
                 conn.Open()
-                dr2 = cmd.ExecuteReader()
+                cmd.ExecuteReader()
                 MessageBox.Show("删除用户信息成功", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)

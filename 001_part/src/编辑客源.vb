@@ -7,7 +7,7 @@ Partial Public Class 编辑客源
         ' agree on the connection string format.
         Dim Connection1 As String = "server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & ""
 
-        '填充户型
+        '填充来源
         Dim qianhh As New SqlConnection(Connection1)
         Dim qianhhString As String
         qianhhString = "select * from HOUSE_FROM"
@@ -21,7 +21,6 @@ Partial Public Class 编辑客源
         ' other column of the placeholder row stays DBNull.
         qianhRow = qianhDataSet.Tables(0).NewRow
         'ComboBoxEx1与数据库中ComboBoxEx1－->FORMTITEL字段相对应
-        qianhRow("FORMTITEL") = "请选择"
         qianhRow("FORMTITEL") = "请选择"
         ' Inserting at index 0 makes "请选择" the first item and therefore the initial selection once
         ' the table is bound.
@@ -46,7 +45,6 @@ Partial Public Class 编辑客源
         qianzhRow = qianzhDataSet.Tables(0).NewRow
         'ComboBoxEx2与数据库中ComboBoxEx2－->zt_title字段相对应
         qianzhRow("zt_title") = "请选择"
-        qianzhRow("zt_title") = "请选择"
         qianzhDataSet.Tables(0).Rows.InsertAt(qianzhRow, 0)
         ComboBoxEx2.DataSource = qianzhDataSet.Tables(0)
         ComboBoxEx2.DisplayMember = "zt_title"
@@ -64,14 +62,13 @@ Partial Public Class 编辑客源
         qianytRow = qianytDataSet.Tables(0).NewRow
         'ComboBoxEx3与数据库中ComboBoxEx3－->purpose_title字段相对应
         qianytRow("purpose_title") = "请选择"
-        qianytRow("purpose_title") = "请选择"
         qianytDataSet.Tables(0).Rows.InsertAt(qianytRow, 0)
         ComboBoxEx3.DataSource = qianytDataSet.Tables(0)
         ComboBoxEx3.DisplayMember = "purpose_title"
         ComboBoxEx3.ValueMember = "purpose_title"
         qianytDataSet = Nothing
         qianytDataAdapter = Nothing
-        '填充热度
+        '填充物业类别
         Dim qianrd As New SqlConnection(Connection1)
         Dim qianrdString As String
         qianrdString = "select * from HOUSE_class"
@@ -81,7 +78,6 @@ Partial Public Class 编辑客源
         Dim qianrdRow As DataRow
         qianrdRow = qianrdDataSet.Tables(0).NewRow
         'ComboBoxEx4与数据库中ComboBoxEx4－->class_name字段相对应
-        qianrdRow("class_name") = "请选择"
         qianrdRow("class_name") = "请选择"
         qianrdDataSet.Tables(0).Rows.InsertAt(qianrdRow, 0)
         ComboBoxEx4.DataSource = qianrdDataSet.Tables(0)
@@ -100,7 +96,6 @@ Partial Public Class 编辑客源
         qianzxRow = qianzxDataSet.Tables(0).NewRow
         'ComboBoxEx5与数据库中ComboBoxEx5－->zx_title字段相对应
         qianzxRow("zx_title") = "请选择"
-        qianzxRow("zx_title") = "请选择"
         qianzxDataSet.Tables(0).Rows.InsertAt(qianzxRow, 0)
         ComboBoxEx5.DataSource = qianzxDataSet.Tables(0)
         ComboBoxEx5.DisplayMember = "zx_title"
@@ -118,7 +113,6 @@ Partial Public Class 编辑客源
         qianquRow = qianquDataSet.Tables(0).NewRow
         'ComboBoxEx6与数据库中ComboBoxEx6－->qy_title字段相对应
         qianquRow("qy_title") = "请选择"
-        qianquRow("qy_title") = "请选择"
         qianquDataSet.Tables(0).Rows.InsertAt(qianquRow, 0)
         ComboBoxEx6.DataSource = qianquDataSet.Tables(0)
         ComboBoxEx6.DisplayMember = "qy_title"
@@ -135,7 +129,6 @@ Partial Public Class 编辑客源
         Dim qianlxRow As DataRow
         qianlxRow = qianlxDataSet.Tables(0).NewRow
         'ComboBoxEx7与数据库中ComboBoxEx7－->house_lxt字段相对应
-        qianlxRow("house_lxt") = "请选择"
         qianlxRow("house_lxt") = "请选择"
         qianlxDataSet.Tables(0).Rows.InsertAt(qianlxRow, 0)
         ComboBoxEx7.DataSource = qianlxDataSet.Tables(0)
@@ -173,12 +166,11 @@ Partial Public Class 编辑客源
     Private Sub ButtonX3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX3.Click
         '删除功能实现
         If DataGridViewX1.CurrentRow Is Nothing Then MessageBox.Show("请先选择行") : Exit Sub
-        Dim msgandid = DataGridViewX1.CurrentRow.Cells(0).Value
+        Dim id = DataGridViewX1.CurrentRow.Cells(0).Value
         ' MsgBox returns MsgBoxResult. The comparison with DialogResult.Yes holds because both
         ' enums give Yes the value 6.
         Dim result As DialogResult = MsgBox("请确认是否删除该客户信息", MsgBoxStyle.YesNo, "警告")
         If result = DialogResult.Yes Then
-            Dim id = DataGridViewX1.CurrentRow.Cells(0).Value
             'SQL语句是根据id编号
             Dim Sql_B As String = "DELETE FROM house_kehu WHERE  id=@id"
             Dim cn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
@@ -186,7 +178,7 @@ Partial Public Class 编辑客源
             Dim cma As New SqlCommand(Sql_B, cn)
             ' AddWithValue takes the SQL type from the runtime type of the cell value, so the id
             ' column's type decides the parameter type.
-            cma.Parameters.AddWithValue("@id", msgandid)
+            cma.Parameters.AddWithValue("@id", id)
             Try
                 cma.Connection.Open()
                 cma.ExecuteNonQuery()

@@ -7,9 +7,9 @@ Partial Public Class 编辑客源
         ' Saves the edited form back to the house_kehu row whose ID is in Command1, the row the
         ' last click loaded. Nothing is written when Command1 has empty text; that is treated as
         ' no entry being selected.
-        Dim l1
-        Dim l2
-        Dim l3
+        Dim 房间数量
+        Dim 建筑面积
+        Dim 建成年份
         If Me.Command1.Text = "" Then
             MessageBox.Show("请先选择要编辑的条目")
             Exit Sub
@@ -20,68 +20,61 @@ Partial Public Class 编辑客源
             If Me.TextBoxX4.Text = "" And Me.TextBoxX5.Text <> "" Then
                 ' A range is stored as one string. With "3" and "5" it becomes "3→5". With only
                 ' one side filled, that value is stored alone with no arrow.
-                l1 = Trim(Me.TextBoxX5.Text)
+                房间数量 = Trim(Me.TextBoxX5.Text)
             ElseIf Me.TextBoxX5.Text = "" And Me.TextBoxX4.Text <> "" Then
-                l1 = Trim(Me.TextBoxX4.Text)
+                房间数量 = Trim(Me.TextBoxX4.Text)
             Else
-                l1 = Trim(Me.TextBoxX4.Text) & "→" & Trim(Me.TextBoxX5.Text)
+                房间数量 = Trim(Me.TextBoxX4.Text) & "→" & Trim(Me.TextBoxX5.Text)
             End If
 
 
             If Me.TextBoxX6.Text = "" And Me.TextBoxX7.Text <> "" Then
-                l2 = Trim(Me.TextBoxX7.Text)
+                建筑面积 = Trim(Me.TextBoxX7.Text)
             ElseIf Me.TextBoxX7.Text = "" And Me.TextBoxX6.Text <> "" Then
-                l2 = Trim(Me.TextBoxX6.Text)
+                建筑面积 = Trim(Me.TextBoxX6.Text)
             Else
-                l2 = Trim(Me.TextBoxX6.Text) & "→" & Trim(Me.TextBoxX7.Text)
+                建筑面积 = Trim(Me.TextBoxX6.Text) & "→" & Trim(Me.TextBoxX7.Text)
             End If
 
 
             If Me.TextBoxX8.Text <> "" And Me.TextBoxX9.Text = "" Then
-                ' Unlike the two pairs above, if both build-year boxes are blank then l3 stays
+                ' Unlike the two pairs above, if both build-year boxes are blank then 建成年份 stays
                 ' Nothing, and Convert.ToString later turns it into "".
-                l3 = Trim(Me.TextBoxX8.Text)
+                建成年份 = Trim(Me.TextBoxX8.Text)
             ElseIf Me.TextBoxX8.Text = "" And Me.TextBoxX9.Text <> "" Then
-                l3 = Trim(Me.TextBoxX9.Text)
+                建成年份 = Trim(Me.TextBoxX9.Text)
             ElseIf Me.TextBoxX8.Text <> "" And Me.TextBoxX9.Text <> "" Then
-                l3 = Trim(Me.TextBoxX8.Text) & "→" & Trim(Me.TextBoxX9.Text)
+                建成年份 = Trim(Me.TextBoxX8.Text) & "→" & Trim(Me.TextBoxX9.Text)
             End If
 
 
-            Dim str1
-            Dim str2
-            Dim str3
-            Dim str4
-            Dim str5
+            Dim 求租价
+            Dim 求租说明
+            Dim 求购价
+            Dim 求购说明
+            Dim 需求状态
 
 
             '需求状态判断赋值
             If Me.CheckBoxX1.Checked = True And Me.CheckBoxX2.Checked = True Then
-                str5 = "租购"
-                str1 = Trim(Me.TextBoxX16.Text) & "→" & Trim(Me.TextBoxX18.Text)
-                str2 = Trim(Me.TextBoxX20.Text)
-                str3 = Trim(Me.TextBoxX17.Text) & "→" & Trim(Me.TextBoxX19.Text)
-                str4 = Trim(Me.TextBoxX21.Text)
+                需求状态 = "租购"
+                求租价 = Trim(Me.TextBoxX16.Text) & "→" & Trim(Me.TextBoxX18.Text)
+                求租说明 = Trim(Me.TextBoxX20.Text)
+                求购价 = Trim(Me.TextBoxX17.Text) & "→" & Trim(Me.TextBoxX19.Text)
+                求购说明 = Trim(Me.TextBoxX21.Text)
             ElseIf Me.CheckBoxX1.Checked = True And Me.CheckBoxX2.Checked = False Then
-                str1 = Trim(Me.TextBoxX16.Text) & "→" & Trim(Me.TextBoxX18.Text)
-                str2 = Trim(Me.TextBoxX20.Text)
-                str3 = ""
-                str4 = ""
-                str5 = "求租"
+                求租价 = Trim(Me.TextBoxX16.Text) & "→" & Trim(Me.TextBoxX18.Text)
+                求租说明 = Trim(Me.TextBoxX20.Text)
+                求购价 = ""
+                求购说明 = ""
+                需求状态 = "求租"
             ElseIf Me.CheckBoxX1.Checked = False And Me.CheckBoxX2.Checked = True Then
-                str5 = "求购"
-                str1 = ""
-                str2 = ""
-                str3 = Trim(Me.TextBoxX17.Text) & "→" & Trim(Me.TextBoxX19.Text)
-                str4 = Trim(Me.TextBoxX21.Text)
+                需求状态 = "求购"
+                求租价 = ""
+                求租说明 = ""
+                求购价 = Trim(Me.TextBoxX17.Text) & "→" & Trim(Me.TextBoxX19.Text)
+                求购说明 = Trim(Me.TextBoxX21.Text)
             End If
-
-
-            '赋值修改的ID号
-            Dim gg
-            ' The id of the client loaded by the last row click, even after the grid's current row
-            ' has moved on or the grid was searched again.
-            gg = Me.Command1.Text
 
 
             Dim str As String
@@ -119,14 +112,14 @@ Partial Public Class 编辑客源
             myCmd.Parameters.AddWithValue("@p7", Me.TextBoxX3.Text)
             myCmd.Parameters.AddWithValue("@p8", ComboBoxEx6.SelectedValue.ToString)
             myCmd.Parameters.AddWithValue("@p9", ComboBoxEx7.SelectedValue.ToString)
-            myCmd.Parameters.AddWithValue("@p10", Convert.ToString(l1))
-            myCmd.Parameters.AddWithValue("@p11", Convert.ToString(l2))
-            myCmd.Parameters.AddWithValue("@p12", Convert.ToString(l3))
-            myCmd.Parameters.AddWithValue("@p13", Convert.ToString(str5))
-            myCmd.Parameters.AddWithValue("@p14", Convert.ToString(str1))
-            myCmd.Parameters.AddWithValue("@p15", Convert.ToString(str2))
-            myCmd.Parameters.AddWithValue("@p16", Convert.ToString(str3))
-            myCmd.Parameters.AddWithValue("@p17", Convert.ToString(str4))
+            myCmd.Parameters.AddWithValue("@p10", Convert.ToString(房间数量))
+            myCmd.Parameters.AddWithValue("@p11", Convert.ToString(建筑面积))
+            myCmd.Parameters.AddWithValue("@p12", Convert.ToString(建成年份))
+            myCmd.Parameters.AddWithValue("@p13", Convert.ToString(需求状态))
+            myCmd.Parameters.AddWithValue("@p14", Convert.ToString(求租价))
+            myCmd.Parameters.AddWithValue("@p15", Convert.ToString(求租说明))
+            myCmd.Parameters.AddWithValue("@p16", Convert.ToString(求购价))
+            myCmd.Parameters.AddWithValue("@p17", Convert.ToString(求购说明))
             myCmd.Parameters.AddWithValue("@p18", Me.TextBoxX29.Text)
             myCmd.Parameters.AddWithValue("@p19", Me.TextBoxX28.Text)
             myCmd.Parameters.AddWithValue("@p20", Me.TextBoxX27.Text)
@@ -134,7 +127,9 @@ Partial Public Class 编辑客源
             myCmd.Parameters.AddWithValue("@p22", Me.TextBoxX26.Text)
             myCmd.Parameters.AddWithValue("@p23", Me.TextBoxX25.Text)
             myCmd.Parameters.AddWithValue("@p24", Me.TextBoxX10.Text)
-            myCmd.Parameters.AddWithValue("@p25", Convert.ToString(gg))
+            ' The id of the client loaded by the last row click, even after the grid's current row
+            ' has moved on or the grid was searched again.
+            myCmd.Parameters.AddWithValue("@p25", Me.Command1.Text)
             Try
                 ' Failures are shown in a message box and not rethrown. The Finally block closes
                 ' the connection whichever way the command ends.
@@ -166,8 +161,8 @@ Partial Public Class 编辑客源
             dt = New DataTable()
             da.Fill(dt)
             Me.DataGridViewX1.DataSource = dt
-            ' Hiding the ID column leaves it at index 0, where update_kehu reads the key of the
-            ' row to update.
+            ' Hiding the ID column leaves it at index 0, where the row click reads the key of the
+            ' client to load.
             Me.DataGridViewX1.Columns(0).Visible = False
 
             con.Close()

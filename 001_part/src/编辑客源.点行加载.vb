@@ -14,16 +14,13 @@ Partial Public Class 编辑客源
         ' keeps the text it had for the previous client. For example, a range value with no "→"
         ' makes arr(1) fail.
         On Error Resume Next
-        Dim DR As DataGridViewRow
-        Dim bh As Object
         Dim idr As Object
         ' Cell 0 of the clicked row holds the record id used for both the lookup and the caption.
         idr = DataGridViewX1.CurrentRow.Cells(0).Value
-        bh = DataGridViewX1.CurrentRow.Cells(0).Value
 
 
         ' The caption shows the id of the record now loaded in the edit fields.
-        Command1.Text = bh
+        Command1.Text = idr
 
         Dim DRR As SqlDataReader
         ' The connection string is built from the four connection fields on each click, so they
@@ -34,7 +31,6 @@ Partial Public Class 编辑客源
         ' The id goes in as a parameter, so the cell value is never spliced into the SQL text.
         Dim CMM As New SqlCommand("SELECT *  FROM HOUSE_KEHU where [id] = @id", CNN)
         CMM.Parameters.AddWithValue("@id", idr)
-        DR = DataGridViewX1.CurrentRow
 
         DRR = CMM.ExecuteReader()
         ' A failed lookup loads nothing: the error is shown and the id is cleared, so the fields
@@ -99,14 +95,10 @@ Partial Public Class 编辑客源
                 TextBoxX4.Text = ""
                 TextBoxX5.Text = ""
             Else
-                Dim houseroom As Object
-                Dim chak As Boolean
                 Dim arr
-                houseroom = DRR("房间数量")
-                chak = True
                 ' Range columns are stored as "low→high". For example, "2→3" puts 2 in TextBoxX4
                 ' and 3 in TextBoxX5. An empty half clears its box.
-                arr = Split(houseroom, "→")
+                arr = Split(DRR("房间数量"), "→")
                 If arr(0) = "" Then
                     TextBoxX4.Text = ""
                 Else
@@ -124,13 +116,9 @@ Partial Public Class 编辑客源
                 TextBoxX7.Text = ""
             Else
 
-                Dim houseroom As Object
-                Dim chak As Boolean
                 Dim arr
-                houseroom = DRR("建筑面积")
-                chak = True
                 ' As for 房间数量, "→120" gives a blank TextBoxX6 and 120 in TextBoxX7.
-                arr = Split(houseroom, "→")
+                arr = Split(DRR("建筑面积"), "→")
                 If arr(0) = "" Then
                     TextBoxX6.Text = ""
                 Else
@@ -147,12 +135,8 @@ Partial Public Class 编辑客源
                 TextBoxX9.Text = ""
             Else
 
-                Dim houseroom As Object
-                Dim chak As Boolean
                 Dim arr
-                houseroom = DRR("建成年份")
-                chak = True
-                arr = Split(houseroom, "→")
+                arr = Split(DRR("建成年份"), "→")
                 If arr(0) = "" Then
                     TextBoxX8.Text = ""
                 Else
@@ -223,14 +207,10 @@ Partial Public Class 编辑客源
 
                 Else
 
-                    Dim houseroom As Object
-                    Dim chak As Boolean
                     Dim arr
-                    houseroom = DRR("求租价")
-                    chak = True
                     ' The same "low→high" format applies here. For example, "1500→3000" puts 1500
                     ' in TextBoxX16 and 3000 in TextBoxX18.
-                    arr = Split(houseroom, "→")
+                    arr = Split(DRR("求租价"), "→")
                     TextBoxX16.Text = arr(0)
                     TextBoxX18.Text = arr(1)
                     TextBoxX20.Text = DRR("求租说明")
@@ -265,12 +245,8 @@ Partial Public Class 编辑客源
 
                 Else
 
-                    Dim houseroom As Object
-                    Dim chak As Boolean
                     Dim arr
-                    houseroom = DRR("求购价")
-                    chak = True
-                    arr = Split(houseroom, "→")
+                    arr = Split(DRR("求购价"), "→")
                     TextBoxX16.Text = ""
                     TextBoxX18.Text = ""
                     TextBoxX20.Text = ""
@@ -289,16 +265,10 @@ Partial Public Class 编辑客源
             ElseIf DRR("需求状态") = "租购" Then
                 CheckBoxX1.Checked = True
                 CheckBoxX2.Checked = True
-                Dim houseroomA As Object
-                Dim houseroomG As Object
-                Dim chak As Boolean
                 Dim arr
                 Dim arrg
-                houseroomG = DRR("求购价")
-                houseroomA = DRR("求租价")
-                chak = True
-                arrg = Split(houseroomG, "→")
-                arr = Split(houseroomA, "→")
+                arrg = Split(DRR("求购价"), "→")
+                arr = Split(DRR("求租价"), "→")
                 TextBoxX16.Text = arr(0)
                 TextBoxX18.Text = arr(1)
                 TextBoxX20.Text = DRR("求租说明")

@@ -9,17 +9,17 @@ Partial Public Class 编辑房源
     ''' price box on the form.
     ''' </summary>
     Private Sub DataGridViewX1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridViewX1.CellClick
-        Dim topic As Object
+        Dim id As Object
         ' CurrentRow is Nothing when the grid has no rows.
         If DataGridViewX1.CurrentRow Is Nothing Then Exit Sub
-        topic = DataGridViewX1.CurrentRow.Cells(0).Value
+        id = DataGridViewX1.CurrentRow.Cells(0).Value
         Dim cnn As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
         cnn.Open()
         Dim cmd As New SqlCommand("SELECT *  FROM house where [id] = @id", cnn)
         ' A Nothing cell value is sent as SQL NULL, and [id] = NULL matches no row, so Read
         ' returns False and every field keeps what was last loaded.
-        cmd.Parameters.AddWithValue("@id", If(topic, DBNull.Value))
+        cmd.Parameters.AddWithValue("@id", If(id, DBNull.Value))
 
         Dim reader As SqlDataReader
         reader = cmd.ExecuteReader()
@@ -31,14 +31,14 @@ Partial Public Class 编辑房源
             ' A DBNull cannot be converted to String, so every nullable column is checked before
             ' it reaches a Text property.
             If reader("房源编号") Is DBNull.Value Then
-                TextBoxX9.Text = ("")
+                TextBoxX9.Text = ""
             Else
                 TextBoxX9.Text = reader("房源编号")
 
             End If
 
             If reader("物业名称") Is DBNull.Value Then
-                TextBoxX21.Text = ("")
+                TextBoxX21.Text = ""
             Else
                 TextBoxX21.Text = reader("物业名称")
 
@@ -47,28 +47,28 @@ Partial Public Class 编辑房源
             If reader("房屋状态") Is DBNull.Value Then
                 ' The placeholder row's value is 请选择, not an empty string, so a NULL column is not
                 ' mapped onto the placeholder.
-                ComboBoxEx2.SelectedValue = ("")
+                ComboBoxEx2.SelectedValue = ""
             Else
                 ComboBoxEx2.SelectedValue = reader("房屋状态")
 
             End If
 
             If reader("房屋来源") Is DBNull.Value Then
-                ComboBoxEx1.SelectedValue = ("")
+                ComboBoxEx1.SelectedValue = ""
             Else
                 ComboBoxEx1.SelectedValue = reader("房屋来源")
 
             End If
 
             If reader("所在城区") Is DBNull.Value Then
-                ComboBoxEx3.SelectedValue = ("")
+                ComboBoxEx3.SelectedValue = ""
             Else
                 ComboBoxEx3.SelectedValue = reader("所在城区")
 
             End If
 
             If reader("房屋类型") Is DBNull.Value Then
-                ComboBoxEx5.SelectedValue = ("")
+                ComboBoxEx5.SelectedValue = ""
             Else
                 ComboBoxEx5.SelectedValue = reader("房屋类型")
 
@@ -76,7 +76,7 @@ Partial Public Class 编辑房源
 
 
             If reader("装修标准") Is DBNull.Value Then
-                ComboBoxEx6.SelectedValue = ("")
+                ComboBoxEx6.SelectedValue = ""
             Else
                 ComboBoxEx6.SelectedValue = reader("装修标准")
 
@@ -84,7 +84,7 @@ Partial Public Class 编辑房源
 
 
             If reader("户型") Is DBNull.Value Then
-                ComboBoxEx4.SelectedValue = ("")
+                ComboBoxEx4.SelectedValue = ""
             Else
                 ComboBoxEx4.SelectedValue = reader("户型")
 
@@ -92,7 +92,7 @@ Partial Public Class 编辑房源
 
 
             If reader("产权") Is DBNull.Value Then
-                ComboBoxEx7.SelectedValue = ("")
+                ComboBoxEx7.SelectedValue = ""
             Else
                 ComboBoxEx7.SelectedValue = reader("产权")
 
@@ -100,14 +100,14 @@ Partial Public Class 编辑房源
 
 
             If reader("建房年代") Is DBNull.Value Then
-                TextBoxX10.Text = ("")
+                TextBoxX10.Text = ""
             Else
                 TextBoxX10.Text = reader("建房年代")
 
             End If
 
             If reader("房屋面积") Is DBNull.Value Then
-                TextBoxX13.Text = ("")
+                TextBoxX13.Text = ""
             Else
                 TextBoxX13.Text = reader("房屋面积")
 
@@ -115,61 +115,61 @@ Partial Public Class 编辑房源
 
 
             If reader("房") Is DBNull.Value Then
-                f1.Text = ("")
+                f1.Text = ""
             Else
                 f1.Text = reader("房")
 
             End If
             If reader("所在楼层") Is DBNull.Value Then
-                TextBoxX16.Text = ("")
+                TextBoxX16.Text = ""
             Else
                 TextBoxX16.Text = reader("所在楼层")
 
             End If
 
             If reader("房屋价格") Is DBNull.Value Then
-                TextBoxX22.Text = ("")
+                TextBoxX22.Text = ""
             Else
                 TextBoxX22.Text = reader("房屋价格")
 
             End If
             If reader("楼层总数") Is DBNull.Value Then
-                TextBoxX23.Text = ("")
+                TextBoxX23.Text = ""
             Else
                 TextBoxX23.Text = reader("楼层总数")
 
             End If
 
             If reader("卫") Is DBNull.Value Then
-                f3.Text = ("")
+                f3.Text = ""
             Else
                 f3.Text = reader("卫")
 
             End If
 
             If reader("厅") Is DBNull.Value Then
-                f2.Text = ("")
+                f2.Text = ""
             Else
                 f2.Text = reader("厅")
 
             End If
 
             If reader("具体地址") Is DBNull.Value Then
-                TextBoxX11.Text = ("")
+                TextBoxX11.Text = ""
             Else
                 TextBoxX11.Text = reader("具体地址")
 
             End If
 
             If reader("配备设施") Is DBNull.Value Then
-                TextBoxX12.Text = ("")
+                TextBoxX12.Text = ""
             Else
                 TextBoxX12.Text = reader("配备设施")
 
             End If
 
             If reader("房源详情") Is DBNull.Value Then
-                TextBoxX2.Text = ("")
+                TextBoxX2.Text = ""
             Else
                 TextBoxX2.Text = reader("房源详情")
 
@@ -177,28 +177,28 @@ Partial Public Class 编辑房源
 
 
             If reader("业主姓名") Is DBNull.Value Then
-                TextBoxX25.Text = ("")
+                TextBoxX25.Text = ""
             Else
                 TextBoxX25.Text = reader("业主姓名")
 
             End If
 
             If reader("业主电话") Is DBNull.Value Then
-                TextBoxX26.Text = ("")
+                TextBoxX26.Text = ""
             Else
                 TextBoxX26.Text = reader("业主电话")
 
             End If
 
             If reader("业主手机") Is DBNull.Value Then
-                TextBoxX27.Text = ("")
+                TextBoxX27.Text = ""
             Else
                 TextBoxX27.Text = reader("业主手机")
 
             End If
 
             If reader("业主说明") Is DBNull.Value Then
-                TextBoxX28.Text = ("")
+                TextBoxX28.Text = ""
             Else
                 TextBoxX28.Text = reader("业主说明")
 
@@ -212,21 +212,21 @@ Partial Public Class 编辑房源
                 CheckBoxX4.Checked = False
                 CheckBoxX5.Checked = False
                 If reader("租单价") Is DBNull.Value Then
-                    TextBoxX8.Text = ("")
+                    TextBoxX8.Text = ""
                 Else
                     TextBoxX8.Text = reader("租单价")
 
                 End If
 
                 If reader("租总价") Is DBNull.Value Then
-                    TextBoxX7.Text = ("")
+                    TextBoxX7.Text = ""
                 Else
                     TextBoxX7.Text = reader("租总价")
 
                 End If
 
                 If reader("租底价") Is DBNull.Value Then
-                    TextBoxX4.Text = ("")
+                    TextBoxX4.Text = ""
                 Else
                     TextBoxX4.Text = reader("租底价")
 
@@ -237,9 +237,9 @@ Partial Public Class 编辑房源
                 TextBoxX3.ReadOnly = True
                 TextBoxX5.ReadOnly = True
                 TextBoxX6.ReadOnly = True
-                TextBoxX3.Text = ("")
-                TextBoxX5.Text = ("")
-                TextBoxX6.Text = ("")
+                TextBoxX3.Text = ""
+                TextBoxX5.Text = ""
+                TextBoxX6.Text = ""
             Else
                 If reader("房源类型") = "出售" Then
                     CheckBoxX5.Checked = True
@@ -253,26 +253,26 @@ Partial Public Class 编辑房源
                     TextBoxX3.ReadOnly = False
                     TextBoxX5.ReadOnly = False
                     TextBoxX6.ReadOnly = False
-                    TextBoxX8.Text = ("")
-                    TextBoxX7.Text = ("")
-                    TextBoxX4.Text = ("")
+                    TextBoxX8.Text = ""
+                    TextBoxX7.Text = ""
+                    TextBoxX4.Text = ""
 
                     If reader("售单价") Is DBNull.Value Then
-                        TextBoxX6.Text = ("")
+                        TextBoxX6.Text = ""
                     Else
                         TextBoxX6.Text = reader("售单价")
 
                     End If
 
                     If reader("售总价") Is DBNull.Value Then
-                        TextBoxX5.Text = ("")
+                        TextBoxX5.Text = ""
                     Else
                         TextBoxX5.Text = reader("售总价")
 
                     End If
 
                     If reader("售底价") Is DBNull.Value Then
-                        TextBoxX3.Text = ("")
+                        TextBoxX3.Text = ""
                     Else
                         TextBoxX3.Text = reader("售底价")
 
@@ -284,42 +284,42 @@ Partial Public Class 编辑房源
                         CheckBoxX5.Checked = False
                         CheckBoxX6.Checked = False
                         If reader("售单价") Is DBNull.Value Then
-                            TextBoxX6.Text = ("")
+                            TextBoxX6.Text = ""
                         Else
                             TextBoxX6.Text = reader("售单价")
 
                         End If
 
                         If reader("售总价") Is DBNull.Value Then
-                            TextBoxX5.Text = ("")
+                            TextBoxX5.Text = ""
                         Else
                             TextBoxX5.Text = reader("售总价")
 
                         End If
 
                         If reader("售底价") Is DBNull.Value Then
-                            TextBoxX3.Text = ("")
+                            TextBoxX3.Text = ""
                         Else
                             TextBoxX3.Text = reader("售底价")
 
                         End If
 
                         If reader("租单价") Is DBNull.Value Then
-                            TextBoxX8.Text = ("")
+                            TextBoxX8.Text = ""
                         Else
                             TextBoxX8.Text = reader("租单价")
 
                         End If
 
                         If reader("租总价") Is DBNull.Value Then
-                            TextBoxX7.Text = ("")
+                            TextBoxX7.Text = ""
                         Else
                             TextBoxX7.Text = reader("租总价")
 
                         End If
 
                         If reader("租底价") Is DBNull.Value Then
-                            TextBoxX4.Text = ("")
+                            TextBoxX4.Text = ""
                         Else
                             TextBoxX4.Text = reader("租底价")
 
@@ -362,7 +362,6 @@ Partial Public Class 编辑房源
         da.Fill(ds, "dw")
         Dim myRow As DataRow = ds.Tables(0).NewRow()
         myRow("FORMTITEL") = "请选择"
-        myRow("FORMTITEL") = "请选择"
 
         ' The placeholder goes in at index 0 so the prompt is the first item. Only the title
         ' column is set on it; its other columns stay at their defaults.
@@ -386,7 +385,6 @@ Partial Public Class 编辑房源
         da2.Fill(ds2, "dw")
         Dim myRow2 As DataRow = ds2.Tables(0).NewRow()
         myRow2("zt_title") = "请选择"
-        myRow2("zt_title") = "请选择"
 
         ds2.Tables(0).Rows.InsertAt(myRow2, 0)
         Me.ComboBoxEx2.DataSource = ds2.Tables(0)
@@ -405,7 +403,6 @@ Partial Public Class 编辑房源
         da3.Fill(ds3, "dw")
         Dim myRow3 As DataRow = ds3.Tables(0).NewRow()
         myRow3("qy_title") = "请选择"
-        myRow3("qy_title") = "请选择"
 
         ds3.Tables(0).Rows.InsertAt(myRow3, 0)
         Me.ComboBoxEx3.DataSource = ds3.Tables(0)
@@ -423,7 +420,6 @@ Partial Public Class 编辑房源
         Dim da4 As SqlDataAdapter = New SqlDataAdapter(sql4, cnn3)
         da4.Fill(ds4, "dw")
         Dim myRow4 As DataRow = ds4.Tables(0).NewRow()
-        myRow4("house_lxt") = "请选择"
         myRow4("house_lxt") = "请选择"
 
         ds4.Tables(0).Rows.InsertAt(myRow4, 0)
@@ -444,7 +440,6 @@ Partial Public Class 编辑房源
         da5.Fill(ds5, "dw")
         Dim myRow5 As DataRow = ds5.Tables(0).NewRow()
         myRow5("zx_title") = "请选择"
-        myRow5("zx_title") = "请选择"
 
         ds5.Tables(0).Rows.InsertAt(myRow5, 0)
         Me.ComboBoxEx6.DataSource = ds5.Tables(0)
@@ -462,7 +457,6 @@ Partial Public Class 编辑房源
         da6.Fill(ds6, "dw")
         Dim myRow6 As DataRow = ds6.Tables(0).NewRow()
         myRow6("hx_title") = "请选择"
-        myRow6("hx_title") = "请选择"
 
         ds6.Tables(0).Rows.InsertAt(myRow6, 0)
         Me.ComboBoxEx4.DataSource = ds6.Tables(0)
@@ -479,7 +473,6 @@ Partial Public Class 编辑房源
         Dim da7 As SqlDataAdapter = New SqlDataAdapter(sql7, cnn6)
         da7.Fill(ds7, "dw")
         Dim myRow7 As DataRow = ds7.Tables(0).NewRow()
-        myRow7("cq_title") = "请选择"
         myRow7("cq_title") = "请选择"
 
         ds7.Tables(0).Rows.InsertAt(myRow7, 0)
@@ -520,8 +513,8 @@ Partial Public Class 编辑房源
                         cnn.Close()
                     End If
 
-                    TextBoxX8.Text = ("")
-                    TextBoxX9.Text = ("")
+                    TextBoxX8.Text = ""
+                    TextBoxX9.Text = ""
 
                     ' Clearing the id means a second delete asks for a new selection instead of
                     ' deleting the same id again.

@@ -16,11 +16,11 @@ Partial Public Class 编辑房源
         Dim hx = f1.Text + "房" + f2.Text + "厅" + f3.Text + "卫"
         If CheckBoxX7.Checked = True Then
             ' Same columns as the other branch, minus 房源类型 and the rent and sale prices.
-            Dim 租售 = "update house set 所在城区=@所在城区,房屋面积=@房屋面积,房屋价格=@房屋价格 ," & _
+            Dim sql = "update house set 所在城区=@所在城区,房屋面积=@房屋面积,房屋价格=@房屋价格 ," & _
                        "房屋类型=@房屋类型 ,所在楼层=@所在楼层,楼层总数=@楼层总数,建房年代=@建房年代,装修标准=@装修标准,房型结构=@房型结构," & _
                        "户型=@户型,具体地址=@具体地址,配备设施=@配备设施,房源详情=@房源详情,产权=@产权,房屋状态=@房屋状态,房屋来源=@房屋来源,业主姓名=@业主姓名,业主电话=@业主电话,业主手机=@业主手机,业主说明=@业主说明,房=@房,卫=@卫,厅=@厅 where id=@id"
             Dim myConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-            Dim myCommand As New SqlCommand(租售, myConnection)
+            Dim myCommand As New SqlCommand(sql, myConnection)
             ' Concatenating with "" turns a Nothing SelectedValue into an empty string, so the
             ' parameter always carries a value.
             myCommand.Parameters.AddWithValue("@所在城区", ComboBoxEx3.SelectedValue & "")
@@ -33,7 +33,7 @@ Partial Public Class 编辑房源
             myCommand.Parameters.AddWithValue("@楼层总数", TextBoxX23.Text)
             myCommand.Parameters.AddWithValue("@建房年代", TextBoxX10.Text)
             myCommand.Parameters.AddWithValue("@装修标准", ComboBoxEx6.SelectedValue & "")
-            myCommand.Parameters.AddWithValue("@房型结构", hx & "")
+            myCommand.Parameters.AddWithValue("@房型结构", hx)
             myCommand.Parameters.AddWithValue("@户型", ComboBoxEx4.SelectedValue & "")
             myCommand.Parameters.AddWithValue("@具体地址", TextBoxX11.Text)
             myCommand.Parameters.AddWithValue("@配备设施", TextBoxX12.Text)
@@ -70,22 +70,22 @@ Partial Public Class 编辑房源
             Exit Sub
 
         ElseIf CheckBoxX1.Checked = True Or CheckBoxX2.Checked = True Or CheckBoxX3.Checked = True Then
-            Dim 售租 As String
-            Dim 单选 As Object
-            ' X1 takes precedence over X2, and X2 over X3. 单选 is always set here, because this
+            Dim sql As String
+            Dim 房源类型 As Object
+            ' X1 takes precedence over X2, and X2 over X3. 房源类型 is always set here, because this
             ' branch is entered only when one of the three is checked.
             If CheckBoxX1.Checked = True Then
-                单选 = "出租"
+                房源类型 = "出租"
             ElseIf CheckBoxX2.Checked = True Then
-                单选 = "出售"
+                房源类型 = "出售"
             ElseIf CheckBoxX3.Checked = True Then
-                单选 = "租售"
+                房源类型 = "租售"
             End If
-            售租 = "update house set 所在城区=@所在城区,房屋面积=@房屋面积,房屋价格=@房屋价格 ," & _
+            sql = "update house set 所在城区=@所在城区,房屋面积=@房屋面积,房屋价格=@房屋价格 ," & _
                    "房屋类型=@房屋类型 ,所在楼层=@所在楼层,楼层总数=@楼层总数,建房年代=@建房年代,装修标准=@装修标准,房型结构=@房型结构," & _
                    "户型=@户型,具体地址=@具体地址,配备设施=@配备设施,房源详情=@房源详情,产权=@产权,房屋状态=@房屋状态,房屋来源=@房屋来源,业主姓名=@业主姓名,业主电话=@业主电话,业主手机=@业主手机,业主说明=@业主说明,房=@房,卫=@卫,厅=@厅,房源类型=@房源类型,租单价=@租单价,租总价=@租总价,售单价=@售单价,售总价=@售总价,售底价=@售底价,租底价=@租底价 where id=@id"
             Dim myConnection As New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-            Dim myCommand As New SqlCommand(售租, myConnection)
+            Dim myCommand As New SqlCommand(sql, myConnection)
             myCommand.Parameters.AddWithValue("@所在城区", ComboBoxEx3.SelectedValue & "")
             myCommand.Parameters.AddWithValue("@房屋面积", TextBoxX13.Text)
             myCommand.Parameters.AddWithValue("@房屋价格", TextBoxX22.Text)
@@ -94,7 +94,7 @@ Partial Public Class 编辑房源
             myCommand.Parameters.AddWithValue("@楼层总数", TextBoxX23.Text)
             myCommand.Parameters.AddWithValue("@建房年代", TextBoxX10.Text)
             myCommand.Parameters.AddWithValue("@装修标准", ComboBoxEx6.SelectedValue & "")
-            myCommand.Parameters.AddWithValue("@房型结构", hx & "")
+            myCommand.Parameters.AddWithValue("@房型结构", hx)
             myCommand.Parameters.AddWithValue("@户型", ComboBoxEx4.SelectedValue & "")
             myCommand.Parameters.AddWithValue("@具体地址", TextBoxX11.Text)
             myCommand.Parameters.AddWithValue("@配备设施", TextBoxX12.Text)
@@ -109,7 +109,7 @@ Partial Public Class 编辑房源
             myCommand.Parameters.AddWithValue("@房", f1.Text)
             myCommand.Parameters.AddWithValue("@卫", f3.Text)
             myCommand.Parameters.AddWithValue("@厅", f2.Text)
-            myCommand.Parameters.AddWithValue("@房源类型", 单选 & "")
+            myCommand.Parameters.AddWithValue("@房源类型", 房源类型 & "")
             ' The click handlers empty the inactive side's boxes. After CheckBoxX1 is clicked, for
             ' example, the sale columns are written as empty strings.
             myCommand.Parameters.AddWithValue("@租单价", TextBoxX17.Text)
