@@ -16,7 +16,7 @@ Public NotInheritable Class SplashScreen1
             ' The countdown to the login window runs only once Open has succeeded.
             Timer1.Start()
         Catch ex As Exception
-            LabelX1.Text = "<font color=#ED1C24>数据库连接错误</font>" & Chr(10) & "请检查数据库连接"
+            LabelX1.Text = "<font color=#ED1C24>数据库连接错误</font>" & vbLf & "请检查数据库连接"
             ButtonX1.Visible = True
         Finally
             myConnection.Close()
@@ -28,9 +28,9 @@ Public NotInheritable Class SplashScreen1
         ' "18" arrives after 17 ticks, about 1.7 s.
         Command1.Text = Val(Command1.Text) + 1
         If Command1.Text = "5" Then
-            LabelX1.Text = "数据库连接成功" & Chr(10) & "系统正在初始化请稍候"
+            LabelX1.Text = "数据库连接成功" & vbLf & "系统正在初始化请稍候"
         ElseIf Command1.Text = "13" Then
-            LabelX1.Text = "数据库连接成功" & Chr(10) & "系统正在初始化请稍候" & Chr(10) & "正在进入系统"
+            LabelX1.Text = "数据库连接成功" & vbLf & "系统正在初始化请稍候" & vbLf & "正在进入系统"
         ElseIf Command1.Text = "18" Then
             Form1.Show()
             Me.Hide()

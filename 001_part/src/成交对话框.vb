@@ -61,9 +61,9 @@ Public Class 成交对话框
     End Sub
 
     Private Sub TextBoxX11_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX11.KeyPress
-        ' Digits, backspace (ChrW(8)) and "." pass through. Any other key is swallowed and the
+        ' Digits, backspace and "." pass through. Any other key is swallowed and the
         ' commission total is recomputed from both commission boxes.
-        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -89,7 +89,7 @@ Public Class 成交对话框
     End Sub
 
     Private Sub TextBoxX12_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX12.KeyPress
-        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -110,7 +110,7 @@ Public Class 成交对话框
     End Sub
 
     Private Sub TextBoxX15_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX15.KeyPress
-        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c) Then
             e.Handled = False
         Else
             e.Handled = True
@@ -162,7 +162,7 @@ Public Class 成交对话框
     End Sub
 
     Private Sub TextBoxX13_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBoxX13.KeyPress
-        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
+        If (e.KeyChar >= "0" And e.KeyChar <= "9" Or e.KeyChar = ControlChars.Back Or e.KeyChar = "."c) Then
             e.Handled = False
         Else
             e.Handled = True

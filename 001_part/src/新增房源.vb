@@ -44,7 +44,7 @@ Public Class 新增房源
             MessageBox.Show("房源编号必须填写", "警告", MessageBoxButtons.OK)
             Exit Sub
         End If
-        Dim 单选 = If(CheckBoxX1.Checked, "出租", If(CheckBoxX2.Checked, "出售", "租售"))
+        Dim 房源类型 = If(CheckBoxX1.Checked, "出租", If(CheckBoxX2.Checked, "出售", "租售"))
         Dim sql = "insert into house (房源编号,物业名称,房源类型,所在城区,房屋面积,房屋价格,房屋类型,所在楼层,楼层总数,建房年代,装修标准,房,厅,卫,房型结构," & _
                   "户型,具体地址,配备设施,房源详情,产权,房屋状态,房屋来源,添加人员,添加分店,业主姓名,业主电话,业主手机,业主说明,租单价,租总价,租底价,售单价,售总价,售底价) values " & _
                   "(@房源编号,@物业名称,@房源类型,@所在城区,@房屋面积,@房屋价格,@房屋类型,@所在楼层,@楼层总数,@建房年代,@装修标准,@房,@厅,@卫,@房型结构," & _
@@ -53,7 +53,7 @@ Public Class 新增房源
         Dim myCommand As New SqlCommand(sql, myConnection)
         myCommand.Parameters.AddWithValue("@房源编号", Trim(TextBoxX9.Text))
         myCommand.Parameters.AddWithValue("@物业名称", TextBoxX21.Text)
-        myCommand.Parameters.AddWithValue("@房源类型", 单选)
+        myCommand.Parameters.AddWithValue("@房源类型", 房源类型)
         myCommand.Parameters.AddWithValue("@所在城区", ComboBoxEx3.SelectedValue & "")
         myCommand.Parameters.AddWithValue("@房屋面积", TextBoxX13.Text)
         myCommand.Parameters.AddWithValue("@房屋价格", TextBoxX22.Text)

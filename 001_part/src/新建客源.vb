@@ -49,8 +49,8 @@ Public Class 新建客源
             Exit Sub
         End If
         ' update_kehu stores an empty build year as "" but the other two empty ranges as "→".
-        Dim l3 = If(TextBoxX8.Text = "" And TextBoxX9.Text = "", "", 区间(TextBoxX8.Text, TextBoxX9.Text))
-        Dim str5 = If(CheckBoxX1.Checked, If(CheckBoxX2.Checked, "租购", "求租"), If(CheckBoxX2.Checked, "求购", ""))
+        Dim 建成年份 = If(TextBoxX8.Text = "" And TextBoxX9.Text = "", "", 区间(TextBoxX8.Text, TextBoxX9.Text))
+        Dim 需求状态 = If(CheckBoxX1.Checked, If(CheckBoxX2.Checked, "租购", "求租"), If(CheckBoxX2.Checked, "求购", ""))
         Dim str = "insert into house_kehu ([客户编号],[来源],[状态],[物业名称],[物业用途],[物业类别],[装修程度],[具体地址],[所在区域],[房屋类型],[房间数量],[建筑面积],[建成年份]," & _
                   "[需求状态],[求租价],[求租说明],[求购价],[求购说明],[详细信息],[客户姓名],[联系电话],[联系手机],[联系地址],[备注说明],[其他需求],[添加人员]) values " & _
                   "(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25)"
@@ -68,8 +68,8 @@ Public Class 新建客源
         myCmd.Parameters.AddWithValue("@p9", ComboBoxEx7.SelectedValue & "")
         myCmd.Parameters.AddWithValue("@p10", 区间(TextBoxX4.Text, TextBoxX5.Text))
         myCmd.Parameters.AddWithValue("@p11", 区间(TextBoxX6.Text, TextBoxX7.Text))
-        myCmd.Parameters.AddWithValue("@p12", l3)
-        myCmd.Parameters.AddWithValue("@p13", str5)
+        myCmd.Parameters.AddWithValue("@p12", 建成年份)
+        myCmd.Parameters.AddWithValue("@p13", 需求状态)
         myCmd.Parameters.AddWithValue("@p14", If(CheckBoxX1.Checked, Trim(TextBoxX16.Text) & "→" & Trim(TextBoxX18.Text), ""))
         myCmd.Parameters.AddWithValue("@p15", If(CheckBoxX1.Checked, Trim(TextBoxX20.Text), ""))
         myCmd.Parameters.AddWithValue("@p16", If(CheckBoxX2.Checked, Trim(TextBoxX17.Text) & "→" & Trim(TextBoxX19.Text), ""))

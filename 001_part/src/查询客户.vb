@@ -91,18 +91,18 @@ Public Class 查询客户
         reader = sqlcom.ExecuteReader()
 
         If reader.Read = True Then
-            TextBoxX2.Text = "客户编号：" + reader("客户编号") + Chr(13) + Chr(10) + "客户来源：" + reader("来源") + Chr(13) + Chr(10) + "客户状态：" + reader("状态") + Chr(13) + Chr(10) + "物业名称：" + reader("物业名称") + Chr(13) + Chr(10) + "物业用途：" + reader("物业用途") + Chr(13) + Chr(10) + "物业类别：" + reader("物业类别") + Chr(13) + Chr(10) + "装修程度：" + reader("装修程度") + Chr(13) + Chr(10) + "具体地点：" + reader("具体地址") + Chr(13) + Chr(10) + "所在区域：" + reader("所在区域") + Chr(13) + Chr(10) + "房屋类型：" + reader("房屋类型")
+            TextBoxX2.Text = "客户编号：" + reader("客户编号") + vbCrLf + "客户来源：" + reader("来源") + vbCrLf + "客户状态：" + reader("状态") + vbCrLf + "物业名称：" + reader("物业名称") + vbCrLf + "物业用途：" + reader("物业用途") + vbCrLf + "物业类别：" + reader("物业类别") + vbCrLf + "装修程度：" + reader("装修程度") + vbCrLf + "具体地点：" + reader("具体地址") + vbCrLf + "所在区域：" + reader("所在区域") + vbCrLf + "房屋类型：" + reader("房屋类型")
             ' Only these three 需求状态 values rewrite TextBoxX4. Any other value leaves the previous
             ' row's text there.
             If reader("需求状态") = "租购" Then
-                TextBoxX4.Text = "房间数量：" + reader("房间数量") + Chr(13) + Chr(10) + "建筑面积：" + reader("建筑面积") + Chr(13) + Chr(10) + "建成年份：" + reader("建成年份") + Chr(13) + Chr(10) + "求租价：" + reader("求租价") + Chr(13) + Chr(10) + "求租说明：" + reader("求租说明") + Chr(13) + Chr(10) + "求购价：" + reader("求购价") + Chr(13) + Chr(10) + "求购说明：" + reader("求购说明") + Chr(13) + Chr(10) + "详细信息：" + reader("详细信息")
+                TextBoxX4.Text = "房间数量：" + reader("房间数量") + vbCrLf + "建筑面积：" + reader("建筑面积") + vbCrLf + "建成年份：" + reader("建成年份") + vbCrLf + "求租价：" + reader("求租价") + vbCrLf + "求租说明：" + reader("求租说明") + vbCrLf + "求购价：" + reader("求购价") + vbCrLf + "求购说明：" + reader("求购说明") + vbCrLf + "详细信息：" + reader("详细信息")
             ElseIf reader("需求状态") = "求租" Then
-                TextBoxX4.Text = "房间数量：" + reader("房间数量") + Chr(13) + Chr(10) + "建筑面积：" + reader("建筑面积") + Chr(13) + Chr(10) + "建成年份：" + reader("建成年份") + Chr(13) + Chr(10) + "求租价：" + reader("求租价") + Chr(13) + Chr(10) + "求租说明：" + reader("求租说明")
+                TextBoxX4.Text = "房间数量：" + reader("房间数量") + vbCrLf + "建筑面积：" + reader("建筑面积") + vbCrLf + "建成年份：" + reader("建成年份") + vbCrLf + "求租价：" + reader("求租价") + vbCrLf + "求租说明：" + reader("求租说明")
             ElseIf reader("需求状态") = "求购" Then
-                TextBoxX4.Text = "房间数量：" + reader("房间数量") + Chr(13) + Chr(10) + "建筑面积：" + reader("建筑面积") + Chr(13) + Chr(10) + "建成年份：" + reader("建成年份") + Chr(13) + Chr(10) + "求购价：" + reader("求购价") + Chr(13) + Chr(10) + "求购说明：" + reader("求购说明") + Chr(13) + Chr(10) + "详细信息：" + reader("详细信息")
+                TextBoxX4.Text = "房间数量：" + reader("房间数量") + vbCrLf + "建筑面积：" + reader("建筑面积") + vbCrLf + "建成年份：" + reader("建成年份") + vbCrLf + "求购价：" + reader("求购价") + vbCrLf + "求购说明：" + reader("求购说明") + vbCrLf + "详细信息：" + reader("详细信息")
             End If
 
-            TextBoxX3.Text = "客户姓名：" + reader("客户姓名") + Chr(13) + Chr(10) + "联系电话：" + reader("联系电话") + Chr(13) + Chr(10) + "联系手机：" + reader("联系手机") + Chr(13) + Chr(10) + "联系地址：" + reader("联系地址") + Chr(13) + Chr(10) + "备注说明：" + reader("备注说明")
+            TextBoxX3.Text = "客户姓名：" + reader("客户姓名") + vbCrLf + "联系电话：" + reader("联系电话") + vbCrLf + "联系手机：" + reader("联系手机") + vbCrLf + "联系地址：" + reader("联系地址") + vbCrLf + "备注说明：" + reader("备注说明")
 
 
             TextBoxX5.Text = reader("详细信息")
