@@ -14,16 +14,16 @@ Partial Public Class 系统设定
 
         ' The connection string is rebuilt on every call from sqlserverurl, uid, pwd and database,
         ' so a change to those values takes effect on the next reload.
-        Dim coon1 As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim conn As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
-        coon1.Open()
+        conn.Open()
 
         Dim adaptor As SqlDataAdapter
         Dim cmd As SqlCommand
 
         Dim ds1 As DataSet = New DataSet()
 
-        cmd = New SqlCommand("select * from HOUSE_FROM", coon1)
+        cmd = New SqlCommand("select * from HOUSE_FROM", conn)
 
         adaptor = New SqlDataAdapter(cmd)
 
@@ -31,7 +31,7 @@ Partial Public Class 系统设定
         ' Close below is what releases it.
         adaptor.Fill(ds1)
 
-        coon1.Close()
+        conn.Close()
 
         ' The ID column is only 10 pixels wide. The key stays in each row while the title column
         ' carries the visible text.
@@ -79,22 +79,22 @@ Partial Public Class 系统设定
 
         ListViewEx2.Columns.Clear()
 
-        Dim coon1 As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim conn As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
-        coon1.Open()
+        conn.Open()
 
         Dim adaptor As SqlDataAdapter
         Dim cmd As SqlCommand
 
         Dim ds1 As DataSet = New DataSet()
 
-        cmd = New SqlCommand("select * from [HOUSE_zt]", coon1)
+        cmd = New SqlCommand("select * from [HOUSE_zt]", conn)
 
         adaptor = New SqlDataAdapter(cmd)
 
         adaptor.Fill(ds1)
 
-        coon1.Close()
+        conn.Close()
 
         ListViewEx2.Columns.Add("ID", 10, HorizontalAlignment.Center)
 
@@ -131,22 +131,22 @@ Partial Public Class 系统设定
 
         ListViewEx3.Columns.Clear()
 
-        Dim coon1 As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim conn As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
-        coon1.Open()
+        conn.Open()
 
         Dim adaptor As SqlDataAdapter
         Dim cmd As SqlCommand
 
         Dim ds1 As DataSet = New DataSet()
 
-        cmd = New SqlCommand("select * from [HOUSE_qy]", coon1)
+        cmd = New SqlCommand("select * from [HOUSE_qy]", conn)
 
         adaptor = New SqlDataAdapter(cmd)
 
         adaptor.Fill(ds1)
 
-        coon1.Close()
+        conn.Close()
 
         ListViewEx3.Columns.Add("ID", 10, HorizontalAlignment.Center)
 
@@ -184,19 +184,19 @@ Partial Public Class 系统设定
 
         ListViewEx4.Columns.Clear()
 
-        Dim coon1 As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim conn As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
-        coon1.Open()
+        conn.Open()
 
         Dim ds1 As DataSet = New DataSet()
 
-        Dim cmd As SqlCommand = New SqlCommand("select * from [HOUSE_lx]", coon1)
+        Dim cmd As SqlCommand = New SqlCommand("select * from [HOUSE_lx]", conn)
 
         Dim adaptor As SqlDataAdapter = New SqlDataAdapter(cmd)
 
         adaptor.Fill(ds1)
 
-        coon1.Close()
+        conn.Close()
 
         ListViewEx4.Columns.Add("ID", 10, HorizontalAlignment.Center)
 
@@ -233,19 +233,19 @@ Partial Public Class 系统设定
 
         ListViewEx5.Columns.Clear()
 
-        Dim coon1 As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim conn As SqlConnection = New SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
 
-        coon1.Open()
+        conn.Open()
 
         Dim ds1 As DataSet = New DataSet()
 
-        Dim cmd As SqlCommand = New SqlCommand("select * from [HOUSE_zx]", coon1)
+        Dim cmd As SqlCommand = New SqlCommand("select * from [HOUSE_zx]", conn)
 
         Dim adaptor As SqlDataAdapter = New SqlDataAdapter(cmd)
 
         adaptor.Fill(ds1)
 
-        coon1.Close()
+        conn.Close()
 
         ListViewEx5.Columns.Add("ID", 10, HorizontalAlignment.Center)
 

@@ -29,8 +29,8 @@ Partial Public Class 系统设定
             str = "update house_zx set zx_title=@title where zx_id=@id"
             ' The write uses a second connection because cn still holds the open reader, and
             ' SqlClient allows only one open reader per connection.
-            Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-            Dim command As New SqlClient.SqlCommand(str, conform)
+            Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+            Dim command As New SqlClient.SqlCommand(str, conn)
             command.Parameters.AddWithValue("@title", TextBoxX15.Text)
             ' The id goes in as text, and SQL Server converts it to the zx_id column's type. A
             ' failed conversion is caught below and its message is shown.
@@ -45,8 +45,8 @@ Partial Public Class 系统设定
             Finally
                 ' This block runs whether or not the update succeeds, so the inputs and selection
                 ' are cleared in both cases.
-                If conform.State = ConnectionState.Open Then
-                    conform.Close()
+                If conn.State = ConnectionState.Open Then
+                    conn.Close()
                 End If
                 cn.Close()
                 TextBoxX14.Text = ""
@@ -67,8 +67,8 @@ Partial Public Class 系统设定
         ' The row is matched only by house_id, so no more than the selected entry is removed,
         ' given that id is unique.
         Dim str As String = "DELETE FROM house_lx WHERE  house_id=@id"
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@id", 房屋类型.Text)
 
         Try
@@ -79,8 +79,8 @@ Partial Public Class 系统设定
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Finally
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             TextBoxX11.Text = ""
             TextBoxX12.Text = ""
@@ -96,8 +96,8 @@ Partial Public Class 系统设定
         ' As with the other deletes, the id is passed as text and converted by SQL Server against
         ' zx_id.
         Dim str As String = "DELETE FROM house_zx WHERE  zx_id=@id"
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@id", 装修标准.Text)
         Try
             command.Connection.Open()
@@ -107,8 +107,8 @@ Partial Public Class 系统设定
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Finally
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             TextBoxX14.Text = ""
             TextBoxX15.Text = ""
@@ -144,8 +144,8 @@ Partial Public Class 系统设定
         ' default.
         Dim str As String = "insert house_hx(hx_title)values(@title)"
         ' The insert needs its own connection because cn's reader is still open.
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@title", TextBoxX16.Text)
         Try
             command.Connection.Open()
@@ -159,8 +159,8 @@ Partial Public Class 系统设定
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             加载户型列表()
         End Try
@@ -193,8 +193,8 @@ Partial Public Class 系统设定
             ' house_hx is keyed by hx_id, which comes from the 户型 selection.
             str = "update house_hx set hx_title=@title where hx_id=@id"
             ' This is a separate connection because cn still has the duplicate-check reader open.
-            Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-            Dim command As New SqlClient.SqlCommand(str, conform)
+            Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+            Dim command As New SqlClient.SqlCommand(str, conn)
             command.Parameters.AddWithValue("@title", TextBoxX18.Text)
             command.Parameters.AddWithValue("@id", 户型.Text)
             Try
@@ -205,8 +205,8 @@ Partial Public Class 系统设定
                 MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Finally
-                If conform.State = ConnectionState.Open Then
-                    conform.Close()
+                If conn.State = ConnectionState.Open Then
+                    conn.Close()
                 End If
                 cn.Close()
                 TextBoxX17.Text = ""
@@ -223,8 +223,8 @@ Partial Public Class 系统设定
         End If
         ' hx_id is taken from 户型.Text, the same source the edit routine uses.
         Dim str As String = "DELETE FROM house_hx WHERE  hx_id=@id"
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@id", 户型.Text)
         Try
             command.Connection.Open()
@@ -234,8 +234,8 @@ Partial Public Class 系统设定
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Finally
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             TextBoxX17.Text = ""
             TextBoxX18.Text = ""
@@ -265,8 +265,8 @@ Partial Public Class 系统设定
 
         ' Only cq_title is written, and other columns of house_cq take their defaults.
         Dim str As String = "insert house_cq(cq_title)values(@title)"
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@title", TextBoxX19.Text)
         Try
             command.Connection.Open()
@@ -279,8 +279,8 @@ Partial Public Class 系统设定
             If cn.State = ConnectionState.Open Then
                 cn.Close()
             End If
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             加载产权列表()
         End Try
@@ -312,8 +312,8 @@ Partial Public Class 系统设定
             ' tables.
             str = "update house_cq set cq_title=@title where id=@id"
             ' A second connection is needed because cn's reader stays open.
-            Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-            Dim command As New SqlClient.SqlCommand(str, conform)
+            Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+            Dim command As New SqlClient.SqlCommand(str, conn)
             command.Parameters.AddWithValue("@title", TextBoxX21.Text)
             command.Parameters.AddWithValue("@id", Command1.Text)
             Try
@@ -324,8 +324,8 @@ Partial Public Class 系统设定
                 MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Finally
-                If conform.State = ConnectionState.Open Then
-                    conform.Close()
+                If conn.State = ConnectionState.Open Then
+                    conn.Close()
                 End If
                 cn.Close()
                 ' The old name, new name and selection are all cleared, whatever the outcome of
@@ -345,8 +345,8 @@ Partial Public Class 系统设定
         End If
         ' Rows are matched on house_cq.id, taken from Command1.Text.
         Dim str As String = "DELETE FROM house_cq WHERE  id=@id"
-        Dim conform As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
-        Dim command As New SqlClient.SqlCommand(str, conform)
+        Dim conn As New SqlClient.SqlConnection("server=" & sqlserverurl & ";UID=" & uid & ";PWD=" & pwd & "; database=" & database & "")
+        Dim command As New SqlClient.SqlCommand(str, conn)
         command.Parameters.AddWithValue("@id", Command1.Text)
 
         Try
@@ -357,8 +357,8 @@ Partial Public Class 系统设定
             MessageBox.Show(Ex.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Finally
-            If conform.State = ConnectionState.Open Then
-                conform.Close()
+            If conn.State = ConnectionState.Open Then
+                conn.Close()
             End If
             TextBoxX20.Text = ""
             TextBoxX21.Text = ""
